@@ -1,0 +1,32 @@
+Public Class PicDefine
+    ''' <summary>
+    ''' Bounds are upper indices, so 16 by 240 bytes; 16 bytes of 8 bits match picHeight 128, and
+    ''' 240 matches picWidth.
+    ''' </summary>
+    Public Shared PicData(15, 239) As Byte
+    ''' <summary>
+    ''' Same layout: 8 bytes of 8 bits give 64, with 128 matching picWidth1700.
+    ''' </summary>
+    Public Shared PicData1700(7, 127) As Byte '图片数据,128*64
+
+    Public Shared isLoadPicture As Boolean
+    Public Shared selectPic As Bitmap
+    Public Shared Font1 As Font
+    Public Shared Font2 As Font
+    Public Shared Font3 As Font
+    Public Shared Font4 As Font
+    Public Shared Font5 As Font
+    '警告窗口显示状态
+    Public Shared warnFrmShow As Boolean
+
+    Public Shared warnFrm As Form
+    Public Shared warnFrm1700 As Form
+
+    Public Const picWidth As Integer = 240
+    Public Const picHeight As Integer = 128
+
+    Public Const picWidth1700 As Integer = 128
+    Public Const picHeight1700 As Integer = 64
+
+    Public Shared userPagePic As Bitmap '用户页面示例图
+End Class
