@@ -68,9 +68,9 @@ Module Common_APC1700
     ''' </summary>
     Public Sub AddComboItem(ByRef Combo As ComboBox, ByVal Str_C() As String, ByVal Str_TW() As String, ByVal Str_E() As String)
         Combo.Items.Clear()
-        If Common.Language = Common._Language.Simpl_Chinese Then
+        If Common.Language = Common._Language.SimplifiedChinese Then
             Combo.Items.AddRange(Str_C)
-        ElseIf Common.Language = Common._Language.Tradition_Chinese Then
+        ElseIf Common.Language = Common._Language.TraditionalChinese Then
             Combo.Items.AddRange(Str_TW)
         Else
             Combo.Items.AddRange(Str_E)
@@ -420,9 +420,9 @@ ErrorHand1:
     ''' table.
     ''' </summary>
     Public Function Info(ByVal inftxt As ParaSet_APC1700.info_Text) As String
-        If Language = _Language.Simpl_Chinese Then
+        If Language = _Language.SimplifiedChinese Then
             Return ParaSet_APC1700.info_Text_C(inftxt)
-        ElseIf Language = _Language.Tradition_Chinese Then
+        ElseIf Language = _Language.TraditionalChinese Then
             Return ParaSet_APC1700.info_Text_TW(inftxt)
         Else
             Return ParaSet_APC1700.info_Text_E(inftxt)
@@ -797,9 +797,9 @@ ErrorHand1:
     ''' <returns>对应语言的字符串</returns>
     Public Function GetLanString(ByVal Index As Int32, ByVal Str20_C() As String, ByVal Str20_TW() As String, ByVal Str20_E() As String) As String
         ' Same language rule as Info. Index is not range-checked.
-        If Common.Language = _Language.Simpl_Chinese Then
+        If Common.Language = _Language.SimplifiedChinese Then
             Return Str20_C(Index)
-        ElseIf Common.Language = _Language.Tradition_Chinese Then
+        ElseIf Common.Language = _Language.TraditionalChinese Then
             Return Str20_TW(Index)
         Else
             Return Str20_E(Index)

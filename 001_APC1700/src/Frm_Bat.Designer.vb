@@ -94,7 +94,7 @@ Partial Class Frm_Bat
         Me.EditConfig_1.CUnit = "V"
         Me.EditConfig_1.CValue = CType(0, Long)
         Me.EditConfig_1.CView = "CView"
-        Me.EditConfig_1.CViewStyle = UserControl.EditConfig_.CVType.Numeric
+        Me.EditConfig_1.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_1.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_1.Location = New System.Drawing.Point(38, 22)
         Me.EditConfig_1.Margin = New System.Windows.Forms.Padding(0)
@@ -158,7 +158,7 @@ Partial Class Frm_Bat
         Me.EditConfig_7.CUnit = "s"
         Me.EditConfig_7.CValue = CType(0, Long)
         Me.EditConfig_7.CView = "CView"
-        Me.EditConfig_7.CViewStyle = UserControl.EditConfig_.CVType.SmallNum
+        Me.EditConfig_7.CViewStyle = UserControl.EditConfig_.CVType.TrackBar
         Me.EditConfig_7.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_7.Location = New System.Drawing.Point(16, 61)
         Me.EditConfig_7.Margin = New System.Windows.Forms.Padding(0)
@@ -182,7 +182,7 @@ Partial Class Frm_Bat
         Me.EditConfig_6.CUnit = "V"
         Me.EditConfig_6.CValue = CType(0, Long)
         Me.EditConfig_6.CView = "CView"
-        Me.EditConfig_6.CViewStyle = UserControl.EditConfig_.CVType.Numeric
+        Me.EditConfig_6.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_6.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_6.Location = New System.Drawing.Point(16, 32)
         Me.EditConfig_6.Margin = New System.Windows.Forms.Padding(0)
@@ -206,7 +206,7 @@ Partial Class Frm_Bat
         Me.EditConfig_5.CUnit = "V"
         Me.EditConfig_5.CValue = CType(0, Long)
         Me.EditConfig_5.CView = "CView"
-        Me.EditConfig_5.CViewStyle = UserControl.EditConfig_.CVType.Numeric
+        Me.EditConfig_5.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_5.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_5.Location = New System.Drawing.Point(16, 3)
         Me.EditConfig_5.Margin = New System.Windows.Forms.Padding(0)
@@ -268,7 +268,7 @@ Partial Class Frm_Bat
         Me.EditConfig_4.CUnit = "s"
         Me.EditConfig_4.CValue = CType(0, Long)
         Me.EditConfig_4.CView = "CView"
-        Me.EditConfig_4.CViewStyle = UserControl.EditConfig_.CVType.SmallNum
+        Me.EditConfig_4.CViewStyle = UserControl.EditConfig_.CVType.TrackBar
         Me.EditConfig_4.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_4.Location = New System.Drawing.Point(16, 62)
         Me.EditConfig_4.Margin = New System.Windows.Forms.Padding(0)
@@ -292,7 +292,7 @@ Partial Class Frm_Bat
         Me.EditConfig_3.CUnit = "%"
         Me.EditConfig_3.CValue = CType(0, Long)
         Me.EditConfig_3.CView = "CView"
-        Me.EditConfig_3.CViewStyle = UserControl.EditConfig_.CVType.Numeric
+        Me.EditConfig_3.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_3.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_3.Location = New System.Drawing.Point(16, 33)
         Me.EditConfig_3.Margin = New System.Windows.Forms.Padding(0)
@@ -316,7 +316,7 @@ Partial Class Frm_Bat
         Me.EditConfig_2.CUnit = "%"
         Me.EditConfig_2.CValue = CType(0, Long)
         Me.EditConfig_2.CView = "CView"
-        Me.EditConfig_2.CViewStyle = UserControl.EditConfig_.CVType.Numeric
+        Me.EditConfig_2.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_2.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_2.Location = New System.Drawing.Point(16, 4)
         Me.EditConfig_2.Margin = New System.Windows.Forms.Padding(0)
@@ -364,7 +364,7 @@ Partial Class Frm_Bat
         Me.EditConfig_10.CUnit = "s"
         Me.EditConfig_10.CValue = CType(0, Long)
         Me.EditConfig_10.CView = "CView"
-        Me.EditConfig_10.CViewStyle = UserControl.EditConfig_.CVType.SmallNum
+        Me.EditConfig_10.CViewStyle = UserControl.EditConfig_.CVType.TrackBar
         Me.EditConfig_10.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_10.Location = New System.Drawing.Point(16, 61)
         Me.EditConfig_10.Margin = New System.Windows.Forms.Padding(0)
@@ -388,7 +388,7 @@ Partial Class Frm_Bat
         Me.EditConfig_9.CUnit = "%"
         Me.EditConfig_9.CValue = CType(0, Long)
         Me.EditConfig_9.CView = "CView"
-        Me.EditConfig_9.CViewStyle = UserControl.EditConfig_.CVType.Numeric
+        Me.EditConfig_9.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_9.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_9.Location = New System.Drawing.Point(16, 32)
         Me.EditConfig_9.Margin = New System.Windows.Forms.Padding(0)
@@ -412,7 +412,7 @@ Partial Class Frm_Bat
         Me.EditConfig_8.CUnit = "%"
         Me.EditConfig_8.CValue = CType(0, Long)
         Me.EditConfig_8.CView = "CView"
-        Me.EditConfig_8.CViewStyle = UserControl.EditConfig_.CVType.Numeric
+        Me.EditConfig_8.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_8.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_8.Location = New System.Drawing.Point(16, 5)
         Me.EditConfig_8.Margin = New System.Windows.Forms.Padding(0)

@@ -107,7 +107,7 @@ Public Class Frm_Bat
    ''' Any language other than the two Chinese ones falls back to English.
    ''' </summary>
    Private Sub Linguister()
-      If Language = _Language.Chinese_Simple Then
+      If Language = _Language.SimplifiedChinese Then
          CheckBox5.Text = "充电失败设置"
          EditConfig_5.CName = "设置值"
          EditConfig_6.CName = "返回值"
@@ -122,7 +122,7 @@ Public Class Frm_Bat
          EditConfig_8.CName = "设置值"
          EditConfig_9.CName = "返回值"
          EditConfig_10.CName = "延时值"
-      ElseIf Language = _Language.Chinese_Traditional Then
+      ElseIf Language = _Language.TraditionalChinese Then
          CheckBox5.Text = "充電失敗設置"
          EditConfig_5.CName = "設置值"
          EditConfig_6.CName = "返回值"

@@ -11,7 +11,7 @@ Partial Public Class Frm_GensState
 
         ' Chinese_C selects the Simplified Chinese captions. The ElseIf below selects Traditional
         ' Chinese for Chinese_T.
-        If DALDARA.Common.Language = DALDARA.Common._Language.Chinese_C Then
+        If DALDARA.Common.Language = DALDARA.Common._Language.SimplifiedChinese Then
             GroupBox1.Text = "发动机信息"
             LblC_11.Text = "发动机转速"
             LblC_12.Text = "充电机电压"
@@ -176,7 +176,7 @@ Partial Public Class Frm_GensState
             Label28.Text = "电池1充电电流"
             Label29.Text = "电池2充电电流"
 
-        ElseIf DALDARA.Common.Language = DALDARA.Common._Language.Chinese_T Then
+        ElseIf DALDARA.Common.Language = DALDARA.Common._Language.TraditionalChinese Then
             GroupBox1.Text = "發動機信息"
             LblC_11.Text = "發動機轉速"
             LblC_12.Text = "充電機電壓"
@@ -539,11 +539,11 @@ Partial Public Class Frm_GensState
         ''' step, or tooltips and captions will show different languages.
         ''' </summary>
         Private Sub SetTip(ByRef pic As PictureBox, ByVal str_C As String, ByVal str_TW As String, ByVal str_E As String)
-            If DALDARA.Common.Language = DALDARA.Common._Language.Chinese_C Then
+            If DALDARA.Common.Language = DALDARA.Common._Language.SimplifiedChinese Then
                 ' SetToolTip replaces any tooltip text already registered for this picture box, so
                 ' repeated hovers do not stack entries.
                 ToolTip1.SetToolTip(pic, str_C)
-            ElseIf DALDARA.Common.Language = DALDARA.Common._Language.Chinese_T Then
+            ElseIf DALDARA.Common.Language = DALDARA.Common._Language.TraditionalChinese Then
                 ToolTip1.SetToolTip(pic, str_TW)
             Else
                 ToolTip1.SetToolTip(pic, str_E)

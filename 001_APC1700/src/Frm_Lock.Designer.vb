@@ -231,7 +231,7 @@ Partial Class Frm_Lock
         Me.EditConfig_6.CUnit = "s"
         Me.EditConfig_6.CValue = CType(0, Long)
         Me.EditConfig_6.CView = "CView"
-        Me.EditConfig_6.CViewStyle = UserControl.EditConfig_.CVType.Num_Track
+        Me.EditConfig_6.CViewStyle = UserControl.EditConfig_.CVType.TrackBar
         Me.EditConfig_6.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_6.Location = New System.Drawing.Point(-1, 7)
         Me.EditConfig_6.Margin = New System.Windows.Forms.Padding(0)

@@ -177,7 +177,7 @@ Public Class Frm_Lock
 #End Region
 
     Private Sub Linguister()
-        If Language = _Language.中文 Then
+        If Language = _Language.SimplifiedChinese Then
             GroupBox4.Text = "云猫"
             CheckBox2.Text = "云猫加密使能"
             Label22.Text = "云猫加密密码"
@@ -186,7 +186,7 @@ Public Class Frm_Lock
 
             CheckBox4.Text = "锁机"
             Label20.Text = "锁机密码"
-        ElseIf Language = _Language.繁體中文 Then
+        ElseIf Language = _Language.TraditionalChinese Then
             GroupBox4.Text = "雲貓"
             CheckBox2.Text = "雲貓加密使能"
             Label22.Text = "雲貓加密密碼"

@@ -265,7 +265,7 @@ Partial Class Frm_Maintain
         Me.EditConfig_1.CUnit = "h"
         Me.EditConfig_1.CValue = CType(0, Long)
         Me.EditConfig_1.CView = "CView"
-        Me.EditConfig_1.CViewStyle = UserControl.EditConfig_.CVType.CEdit
+        Me.EditConfig_1.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_1.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_1.Location = New System.Drawing.Point(6, 0)
         Me.EditConfig_1.Margin = New System.Windows.Forms.Padding(0)
@@ -289,7 +289,7 @@ Partial Class Frm_Maintain
         Me.EditConfig_2.CUnit = "h"
         Me.EditConfig_2.CValue = CType(0, Long)
         Me.EditConfig_2.CView = "CView"
-        Me.EditConfig_2.CViewStyle = UserControl.EditConfig_.CVType.CEdit
+        Me.EditConfig_2.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_2.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_2.Location = New System.Drawing.Point(6, 22)
         Me.EditConfig_2.Margin = New System.Windows.Forms.Padding(0)

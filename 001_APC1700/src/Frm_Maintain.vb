@@ -172,7 +172,7 @@ Public Class Frm_Maintain
         Me.Text = GetDisplayStr(ParaSet_APC1700.Maintain_name_C, ParaSet_APC1700.Maintain_name_TW, ParaSet_APC1700.Maintain_name_E, index)
         CheckBox1.Text = GetDisplayStr(ParaSet_APC1700.Maintain_name_C, ParaSet_APC1700.Maintain_name_TW, ParaSet_APC1700.Maintain_name_E, index)
 
-        If DALDARA.Common.Language = DALDARA.Common._Language.Simple_Chinese Then
+        If DALDARA.Common.Language = DALDARA.Common._Language.SimplifiedChinese Then
             CheckBox2.Text = "重置维护时间"
             Label1.Text = "维护时间到动作"
             Label3.Text = "计时方式"
@@ -182,7 +182,7 @@ Public Class Frm_Maintain
             EditConfig_2.CName = "时间"
             Label2.Text = "动作"
 
-        ElseIf DALDARA.Common.Language = DALDARA.Common._Language.Traditional_Chinese Then
+        ElseIf DALDARA.Common.Language = DALDARA.Common._Language.TraditionalChinese Then
             CheckBox2.Text = "重置維護時間"
             Label1.Text = "維護時間到動作"
             Label3.Text = "計時方式"
@@ -217,9 +217,9 @@ Public Class Frm_Maintain
         If Index > Str_C.Length - 1 Then
             Return "******"
         End If
-        If DALDARA.Common.Language = DALDARA.Common._Language.Simple_Chinese Then
+        If DALDARA.Common.Language = DALDARA.Common._Language.SimplifiedChinese Then
             Return Str_C(Index)
-        ElseIf DALDARA.Common.Language = DALDARA.Common._Language.Traditional_Chinese Then
+        ElseIf DALDARA.Common.Language = DALDARA.Common._Language.TraditionalChinese Then
             Return Str_TW(Index)
         Else
             Return Str_E(Index)

@@ -260,9 +260,9 @@ Partial Public Class Frm_Monitor
             ' Bit 8 of word 43 overrides the state code: "idle" is shown and the countdown is
             ' hidden.
             If Common_APC1700.BitDataN(Define_APC1700.BitData(43), 8) Then
-                If Common.Language = Common._Language.Chinese Then   '判断当前语言为中文
+                If Common.Language = Common._Language.SimplifiedChinese Then   '判断当前语言为中文
                     LblV_111.Text = "怠速运行"
-                ElseIf Common.Language = Common._Language.TW Then   '判断当前语言为中文
+                ElseIf Common.Language = Common._Language.TraditionalChinese Then   '判断当前语言为中文
                     LblV_111.Text = "怠速運行"
                 Else
                     LblV_111.Text = "Idle Runing"
@@ -273,9 +273,9 @@ Partial Public Class Frm_Monitor
                 ' The state code in word 44 indexes the GensState text table for the current
                 ' language.
                 If Define_APC1700.RealTimeData(44) = 0 Then
-                    If Common.Language = Common._Language.Chinese Then   '判断当前语言为中文
+                    If Common.Language = Common._Language.SimplifiedChinese Then   '判断当前语言为中文
                         LblV_111.Text = ParaSet_APC1700.GensState_C(Define_APC1700.RealTimeData(44))
-                    ElseIf Common.Language = Common._Language.TW Then   '判断当前语言为中文
+                    ElseIf Common.Language = Common._Language.TraditionalChinese Then   '判断当前语言为中文
                         LblV_111.Text = ParaSet_APC1700.GensState_TW(Define_APC1700.RealTimeData(44))
                     Else
                         LblV_111.Text = ParaSet_APC1700.GensState_E(Define_APC1700.RealTimeData(44))
@@ -283,9 +283,9 @@ Partial Public Class Frm_Monitor
                     LblC_112.Visible = False
                     LblV_112.Visible = False
                 Else
-                    If Common.Language = Common._Language.Chinese Then   '判断当前语言为中文
+                    If Common.Language = Common._Language.SimplifiedChinese Then   '判断当前语言为中文
                         LblV_111.Text = ParaSet_APC1700.GensState_C(Define_APC1700.RealTimeData(44))
-                    ElseIf Common.Language = Common._Language.TW Then   '判断当前语言为中文
+                    ElseIf Common.Language = Common._Language.TraditionalChinese Then   '判断当前语言为中文
                         LblV_111.Text = ParaSet_APC1700.GensState_TW(Define_APC1700.RealTimeData(44))
                     Else
                         LblV_111.Text = ParaSet_APC1700.GensState_E(Define_APC1700.RealTimeData(44))
@@ -315,9 +315,9 @@ Partial Public Class Frm_Monitor
             ' Word 47 is in tenths and is rounded to a whole number, e.g. 125 → "13". When it is
             ' zero only the state text is shown.
             If Define_APC1700.RealTimeData(47) > 0 Then StartTime = Format(Val(Define_APC1700.RealTimeData(47)) / 10, "0")
-            If Common.Language = Common._Language.Chinese Then '判断当前语言为中文
+            If Common.Language = Common._Language.SimplifiedChinese Then '判断当前语言为中文
                 LblV_113.Text = ParaSet_APC1700.RemoteStartState_C(Define_APC1700.RealTimeData(46)) & "  " & StartTime
-            ElseIf Common.Language = Common._Language.TW Then '判断当前语言为中文
+            ElseIf Common.Language = Common._Language.TraditionalChinese Then '判断当前语言为中文
                 LblV_113.Text = ParaSet_APC1700.RemoteStartState_TW(Define_APC1700.RealTimeData(46)) & "  " & StartTime
             Else
                 LblV_113.Text = ParaSet_APC1700.RemoteStartState_E(Define_APC1700.RealTimeData(46)) & "  " & StartTime
@@ -473,11 +473,11 @@ Partial Public Class Frm_Monitor
             ' p*16+q, e.g. word 3 bit 4 → index 36.
             Dim AlarmString(95) As String
             Select Case Common.Language
-                Case Common._Language.Chinese '中文
+                Case Common._Language.SimplifiedChinese '中文
                     For j As UInt16 = 0 To UBound(AlarmString, 1)
                         AlarmString(j) = ParaSet_APC1700.ShutDown_C_real(j)
                     Next
-                Case Common._Language.TW
+                Case Common._Language.TraditionalChinese
                     For j As UInt16 = 0 To UBound(AlarmString, 1)
                         AlarmString(j) = ParaSet_APC1700.ShutDown_TW_real(j)
                     Next
@@ -530,11 +530,11 @@ Partial Public Class Frm_Monitor
             ' are no longer needed once the alarm list is built.
             ReDim AlarmString(95)
             Select Case Common.Language
-                Case Common._Language.Chinese '中文
+                Case Common._Language.SimplifiedChinese '中文
                     For j As UInt16 = 0 To UBound(AlarmString, 1)
                         AlarmString(j) = ParaSet_APC1700.Warn_C_real(j)
                     Next
-                Case Common._Language.TW '中文
+                Case Common._Language.TraditionalChinese '中文
                     For j As UInt16 = 0 To UBound(AlarmString, 1)
                         AlarmString(j) = ParaSet_APC1700.Warn_TW_real(j)
                     Next

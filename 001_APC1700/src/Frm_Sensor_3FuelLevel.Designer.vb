@@ -94,7 +94,7 @@ Partial Class Frm_Sensor_3FuelLevel
         Me.EditConfig_9.CUnit = "L"
         Me.EditConfig_9.CValue = CType(0, Long)
         Me.EditConfig_9.CView = "CView"
-        Me.EditConfig_9.CViewStyle = UserControl.EditConfig_.CVType.CNumber
+        Me.EditConfig_9.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_9.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_9.Location = New System.Drawing.Point(33, 8)
         Me.EditConfig_9.Margin = New System.Windows.Forms.Padding(0)
@@ -154,7 +154,7 @@ Partial Class Frm_Sensor_3FuelLevel
         Me.EditConfig_8.CUnit = "s"
         Me.EditConfig_8.CValue = CType(0, Long)
         Me.EditConfig_8.CView = "CView"
-        Me.EditConfig_8.CViewStyle = UserControl.EditConfig_.CVType.CScrollBar
+        Me.EditConfig_8.CViewStyle = UserControl.EditConfig_.CVType.TrackBar
         Me.EditConfig_8.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_8.Location = New System.Drawing.Point(30, 62)
         Me.EditConfig_8.Margin = New System.Windows.Forms.Padding(0)
@@ -178,7 +178,7 @@ Partial Class Frm_Sensor_3FuelLevel
         Me.EditConfig_7.CUnit = "%"
         Me.EditConfig_7.CValue = CType(0, Long)
         Me.EditConfig_7.CView = "CView"
-        Me.EditConfig_7.CViewStyle = UserControl.EditConfig_.CVType.CNumber
+        Me.EditConfig_7.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_7.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_7.Location = New System.Drawing.Point(30, 34)
         Me.EditConfig_7.Margin = New System.Windows.Forms.Padding(0)
@@ -202,7 +202,7 @@ Partial Class Frm_Sensor_3FuelLevel
         Me.EditConfig_6.CUnit = "%"
         Me.EditConfig_6.CValue = CType(0, Long)
         Me.EditConfig_6.CView = "CView"
-        Me.EditConfig_6.CViewStyle = UserControl.EditConfig_.CVType.CNumber
+        Me.EditConfig_6.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_6.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_6.Location = New System.Drawing.Point(30, 5)
         Me.EditConfig_6.Margin = New System.Windows.Forms.Padding(0)

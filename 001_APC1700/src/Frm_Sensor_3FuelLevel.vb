@@ -110,7 +110,7 @@ Public Class Frm_Sensor_3FuelLevel
     Private Sub Linguister()
         '界面语言
 
-        If Language = _Language.Chinese Then
+        If Language = _Language.SimplifiedChinese Then
             '-------------------------------------------Chinese
             GroupBox1.Text = "燃油位传感器设置"
             Label3.Text = "信号来源"
@@ -123,7 +123,7 @@ Public Class Frm_Sensor_3FuelLevel
             CheckBox4.Text = "油箱容积设置"
             EditConfig_9.CName = "油箱容积"
 
-        ElseIf Language = _Language.Taiwan Then
+        ElseIf Language = _Language.TraditionalChinese Then
             '-------------------------------------------Chinese（Taiwan）
             GroupBox1.Text = "燃油位傳感器設置"
             Label3.Text = "信號來源"

@@ -102,7 +102,7 @@ Partial Class Frm_Stop
         Me.EditConfig_1.CUnit = "min"
         Me.EditConfig_1.CValue = 0
         Me.EditConfig_1.CView = "30000min"
-        Me.EditConfig_1.CViewStyle = UserControl.EditConfig_.CVType.Normal
+        Me.EditConfig_1.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_1.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_1.Location = New System.Drawing.Point(4, 60)
         Me.EditConfig_1.Margin = New System.Windows.Forms.Padding(0)

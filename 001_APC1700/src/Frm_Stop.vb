@@ -154,14 +154,14 @@ Public Class Frm_Stop
     End Sub
     '多语言
     Private Sub Linguister()
-        If Language = _Language.Chinese Then  '中文
+        If Language = _Language.SimplifiedChinese Then  '中文
             CheckBox1.Text = "自动开机禁止"
             Label2.Text = "循环设置"
             Label3.Text = "不开机时刻(日)"
             Label4.Text = "不开机时刻(时)"
             Label5.Text = "不开机时刻(分)"
             EditConfig_1.CName = "持续运行时间"
-        ElseIf Language = _Language.Taiwan Then  '台湾语言
+        ElseIf Language = _Language.TraditionalChinese Then  '台湾语言
             CheckBox1.Text = "自動開機禁止"
             Label2.Text = "循環設置"
             Label3.Text = "不開機時刻(日)"

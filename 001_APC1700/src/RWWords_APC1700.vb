@@ -2,7 +2,7 @@ Option Compare Text
 
 Imports DALDARA
 Imports APC.Common
-Imports APC.PicDefine
+Imports DALDARA.PicDefine
 Imports APC1700.Common_APC1700
 Imports APC1700.ParaSet_APC1700
 Imports APC1700.Define_APC1700

@@ -181,7 +181,7 @@ Public Class APC715N
         ' needs the same key in every branch. If Language matches no case, the tree stays
         ' empty and TV.Nodes(0) below throws.
         Select Case Language
-            Case _Language.CHN
+            Case _Language.SimplifiedChinese
                 ' Parents must be added before their children. Each child is reached through
                 ' Nodes("key"), which returns Nothing for a key not yet present and makes the
                 ' following .Nodes call throw.
@@ -281,7 +281,7 @@ Public Class APC715N
                 TV.Nodes.Add("Adjust", "数据校准")
                 TV.Nodes("Adjust").Nodes.Add("TimeAdjust", "日期/时间及累计数据")
 
-            Case _Language.CHT
+            Case _Language.TraditionalChinese
                 TV.Nodes.Add("Config", "模塊配置")
                 TV.Nodes("Config").Nodes.Add("Module", "模塊設置")
                 TV.Nodes("Config").Nodes.Add("Timer", "定時器設置")
@@ -368,7 +368,7 @@ Public Class APC715N
                 TV.Nodes("Adjust").Nodes.Add("TimeAdjust", "日期/時間及累計數據")
 
 
-            Case _Language.ENG
+            Case _Language.English
                 TV.Nodes.Add("Config", "Module")
                 TV.Nodes("Config").Nodes.Add("Module", "Module Settings")
                 TV.Nodes("Config").Nodes.Add("Timer", "Timers")

@@ -13,9 +13,9 @@ Public Class APC715NFunction
     Public Shared Function Info_615(ByVal inftxt As Integer) As String
         ' Only the Chinese and Taiwan settings pick their own table. Every other language value
         ' reads the English table, so inftxt must be valid for whichever table is chosen.
-        If DALDARA.Common.Language = DALDARA.Common._Language.Chinese Then
+        If DALDARA.Common.Language = DALDARA.Common._Language.SimplifiedChinese Then
             Return ParaSet_APC715N.info_Text_C(inftxt)
-        ElseIf DALDARA.Common.Language = DALDARA.Common._Language.Taiwan Then
+        ElseIf DALDARA.Common.Language = DALDARA.Common._Language.TraditionalChinese Then
             Return ParaSet_APC715N.info_Text_TW(inftxt)
         Else
             Return ParaSet_APC715N.info_Text_E(inftxt)
@@ -34,9 +34,9 @@ Public Class APC715NFunction
     Public Shared Function GetLanString(ByVal Index As UShort, ByVal Str_C() As String, _
                                         ByVal Str_TW() As String, ByVal Str_E() As String) As String
         Try
-            If DALDARA.Common.Language = DALDARA.Common._Language.Chinese Then
+            If DALDARA.Common.Language = DALDARA.Common._Language.SimplifiedChinese Then
                 Return Str_C(Index)
-            ElseIf DALDARA.Common.Language = DALDARA.Common._Language.Taiwan Then
+            ElseIf DALDARA.Common.Language = DALDARA.Common._Language.TraditionalChinese Then
                 Return Str_TW(Index)
             Else
                 Return Str_E(Index)
@@ -64,12 +64,12 @@ Public Class APC715NFunction
 
         ' The suffixes follow the current display language, not the language the operator wrote
         ' the label in. A label typed in Chinese and shown in English mode gets an English suffix.
-        If DALDARA.Common.Language = DALDARA.Common._Language.Chinese Then
+        If DALDARA.Common.Language = DALDARA.Common._Language.SimplifiedChinese Then
             str_Open = "开路"
             str_High = "高"
             str_Low = "低"
             str_Error = "错误"
-        ElseIf DALDARA.Common.Language = DALDARA.Common._Language.Taiwan Then
+        ElseIf DALDARA.Common.Language = DALDARA.Common._Language.TraditionalChinese Then
             str_Open = "開路"
             str_High = "高"
             str_Low = "低"

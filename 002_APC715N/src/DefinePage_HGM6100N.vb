@@ -35,9 +35,9 @@ Public Class DefinePage_HGM6100N
                     PicNewPage.Visible = False
 
                     ' Label text follows the current Language setting.
-                    If Language = _Language.zh_CN Then
+                    If Language = _Language.SimplifiedChinese Then
                         Label7.Text = "正常运行"
-                    ElseIf Language = _Language.zh_TW Then
+                    ElseIf Language = _Language.TraditionalChinese Then
                         Label7.Text = "正常運行"
                     Else
                         Label7.Text = "Normal Running"
@@ -57,11 +57,11 @@ Public Class DefinePage_HGM6100N
                     PnlUserpage.Visible = False
                     PicNewPage.Visible = False
 
-                    If Language = _Language.zh_CN Then
+                    If Language = _Language.SimplifiedChinese Then
                         Label1.Text = "无停机报警"
                         Label2.Text = "无警告报警"
                         Label7.Text = "正常运行"
-                    ElseIf Language = _Language.zh_TW Then
+                    ElseIf Language = _Language.TraditionalChinese Then
                         Label1.Text = "無停機報警"
                         Label2.Text = "無警告報警"
                     Else

@@ -203,7 +203,7 @@ Public Class Frm_AIN8
     Private Sub Linguister()
 
         ' Any language other than the two Chinese ones gets the English captions.
-        If Language = _Language.Chinese Then
+        If Language = _Language.SimplifiedChinese Then
             GroupBox2.Text = "扩展AIN8模块"
             LblC_24.Text = "可编程传感器1"
             LblC_25.Text = "可编程传感器2"
@@ -214,7 +214,7 @@ Public Class Frm_AIN8
             LblC_30.Text = "可编程传感器7"
             LblC_31.Text = "可编程传感器8"
 
-        ElseIf Language = _Language.ChineseT Then
+        ElseIf Language = _Language.TraditionalChinese Then
             GroupBox2.Text = "擴展AIN8模塊"
             LblC_24.Text = "可編程感測器1"
             LblC_25.Text = "可編程感測器2"

@@ -337,11 +337,11 @@ Partial Public Class Frm_Calibrate_APC715
                 End If
 
                 ' 测量传感器变化   第二大项第一行   除尘计时----
-                If Language = 中文 Then
+                If Language = _Language.SimplifiedChinese Then
                     ' Any language other than simplified or traditional Chinese falls back to the
                     ' English text.
                     LblV_31.Text = DeadlineAction_C(JZSJData(56))
-                ElseIf Language = 中文繁体 Then
+                ElseIf Language = _Language.TraditionalChinese Then
                     LblV_31.Text = DeadlineAction_TW(JZSJData(56))
                 Else
                     LblV_31.Text = DeadlineAction_E(JZSJData(56))

@@ -246,7 +246,7 @@ Partial Public Class Frm_Calibrate_APC715
     ''' to the form needs its text in all three branches.
     ''' </summary>
     Private Sub Linguister()
-        If Language = _Language.简体中文 Then
+        If Language = _Language.SimplifiedChinese Then
             GroupBox1.Text = "传感器"
             LblC_11.Text = "可编程传感器1"
             LblC_12.Text = "可编程传感器2"
@@ -319,7 +319,7 @@ Partial Public Class Frm_Calibrate_APC715
             RadioButton27.Text = "电阻型"
             RadioButton30.Text = "电阻型"
 
-        ElseIf Language = _Language.繁体中文 Then
+        ElseIf Language = _Language.TraditionalChinese Then
             GroupBox1.Text = "傳感器"
             LblC_11.Text = "可編程傳感器1"
             LblC_12.Text = "可編程傳感器2"

@@ -1,4 +1,4 @@
-Imports APC.Common.ComCmd
+Imports DALDARA.Common.ComCmd
 Imports APC715N.Common_APC715N
 Imports APC715N.Define_APC715N
 

@@ -178,7 +178,7 @@ Partial Class Frm_GW
         Me.EditConfig_5.CUnit = "s"
         Me.EditConfig_5.CValue = CType(0, Long)
         Me.EditConfig_5.CView = "CView"
-        Me.EditConfig_5.CViewStyle = UserControl.EditConfig_.CVType.CH1
+        Me.EditConfig_5.CViewStyle = UserControl.EditConfig_.CVType.TrackBar
         Me.EditConfig_5.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_5.Location = New System.Drawing.Point(6, 32)
         Me.EditConfig_5.Margin = New System.Windows.Forms.Padding(0)
@@ -202,7 +202,7 @@ Partial Class Frm_GW
         Me.EditConfig_3.CUnit = "kPa"
         Me.EditConfig_3.CValue = CType(-9000, Long)
         Me.EditConfig_3.CView = "CView"
-        Me.EditConfig_3.CViewStyle = UserControl.EditConfig_.CVType.INT
+        Me.EditConfig_3.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_3.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_3.Location = New System.Drawing.Point(6, 3)
         Me.EditConfig_3.Margin = New System.Windows.Forms.Padding(0)
@@ -226,7 +226,7 @@ Partial Class Frm_GW
         Me.EditConfig_2.CUnit = "s"
         Me.EditConfig_2.CValue = CType(0, Long)
         Me.EditConfig_2.CView = "CView"
-        Me.EditConfig_2.CViewStyle = UserControl.EditConfig_.CVType.CH1
+        Me.EditConfig_2.CViewStyle = UserControl.EditConfig_.CVType.TrackBar
         Me.EditConfig_2.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_2.Location = New System.Drawing.Point(6, 34)
         Me.EditConfig_2.Margin = New System.Windows.Forms.Padding(0)
@@ -250,7 +250,7 @@ Partial Class Frm_GW
         Me.EditConfig_1.CUnit = "kPa"
         Me.EditConfig_1.CValue = CType(-9000, Long)
         Me.EditConfig_1.CView = "CView"
-        Me.EditConfig_1.CViewStyle = UserControl.EditConfig_.CVType.INT
+        Me.EditConfig_1.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_1.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_1.Location = New System.Drawing.Point(6, 5)
         Me.EditConfig_1.Margin = New System.Windows.Forms.Padding(0)

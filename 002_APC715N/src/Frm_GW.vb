@@ -83,7 +83,7 @@ Public Class Frm_GW
     End Sub
 
     Private Sub Linguister()
-        If DALDARA.Common.Language = DALDARA.Common._Language.简体中文 Then
+        If DALDARA.Common.Language = DALDARA.Common._Language.SimplifiedChinese Then
             Me.GroupBox1.Text = "管网压力"
             Label3.Text = "信号来源"
             CheckBox1.Text = "开机返回"
@@ -92,7 +92,7 @@ Public Class Frm_GW
             CheckBox2.Text = "过低开机"
             EditConfig_3.CName = "阈值"
             EditConfig_5.CName = "延时值"
-        ElseIf DALDARA.Common.Language = DALDARA.Common._Language.繁体中文 Then
+        ElseIf DALDARA.Common.Language = DALDARA.Common._Language.TraditionalChinese Then
             Me.GroupBox1.Text = "管網壓力"
             Label3.Text = "信號來源"
             CheckBox1.Text = "開機返回"

@@ -7,11 +7,11 @@ Partial Public Class Frm_GensState
     ''' </summary>
     Private Function GetInputString(ByVal Index As Config_2000, ByVal MonitorStr As String, ByVal ID As Byte) As String '输入(外部输入、开关输入、远程控制
         Dim tempstr As String
-        If DALDARA.Common.Language = _Language.Chinese Then
+        If DALDARA.Common.Language = _Language.SimplifiedChinese Then
             tempstr = Input_C(BigConfig_2000.ConfigList(Index).ModValue)
 
 
-        ElseIf DALDARA.Common.Language = _Language.TW Then
+        ElseIf DALDARA.Common.Language = _Language.TraditionalChinese Then
             tempstr = Input_TW(BigConfig_2000.ConfigList(Index).ModValue)
         Else
             tempstr = Input_E(BigConfig_2000.ConfigList(Index).ModValue)
@@ -41,11 +41,11 @@ Partial Public Class Frm_GensState
 
 
 
-        If DALDARA.Common.Language = _Language.Chinese Then
+        If DALDARA.Common.Language = _Language.SimplifiedChinese Then
             tempstr = Output_C(BigConfig_2200.ConfigList(Index).ModValue)
 
 
-        ElseIf DALDARA.Common.Language = _Language.TW Then
+        ElseIf DALDARA.Common.Language = _Language.TraditionalChinese Then
             tempstr = Output_TW(BigConfig_2200.ConfigList(Index).ModValue)
         Else
             tempstr = Output_E(BigConfig_2200.ConfigList(Index).ModValue)

@@ -8,7 +8,7 @@ Partial Public Class Frm_GensState
     ''' two, or after a language switch it keeps the text of the previous language or the designer.
     ''' </summary>
     Private Sub Linguister()
-        If DALDARA.Common.Language = DALDARA.Common._Language.C Then
+        If DALDARA.Common.Language = DALDARA.Common._Language.SimplifiedChinese Then
             GroupBox1.Text = "发动机信息"
             LblC_11.Text = "发动机转速"
             LblC_12.Text = "充电机电压"
@@ -181,7 +181,7 @@ Partial Public Class Frm_GensState
             Label28.Text = "电池1充电电流"
             Label29.Text = "电池2充电电流"
 
-        ElseIf DALDARA.Common.Language = DALDARA.Common._Language.TW Then
+        ElseIf DALDARA.Common.Language = DALDARA.Common._Language.TraditionalChinese Then
             GroupBox1.Text = "發動機信息"
             LblC_11.Text = "發動機轉速"
             LblC_12.Text = "充電機電壓"
@@ -602,9 +602,9 @@ Partial Public Class Frm_GensState
     ''' text.
     ''' </summary>
     Private Sub SetTip(ByRef pic As PictureBox, ByVal str_C As String, ByVal str_TW As String, ByVal str_E As String)
-        If DALDARA.Common.Language = DALDARA.Common._Language.C Then
+        If DALDARA.Common.Language = DALDARA.Common._Language.SimplifiedChinese Then
             ToolTip1.SetToolTip(pic, str_C)
-        ElseIf DALDARA.Common.Language = DALDARA.Common._Language.TW Then
+        ElseIf DALDARA.Common.Language = DALDARA.Common._Language.TraditionalChinese Then
             ToolTip1.SetToolTip(pic, str_TW)
         Else
             ToolTip1.SetToolTip(pic, str_E)

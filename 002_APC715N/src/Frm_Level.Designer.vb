@@ -99,7 +99,7 @@ Partial Class Frm_Level
         Me.EditConfig_6.CUnit = "s"
         Me.EditConfig_6.CValue = CType(0, Long)
         Me.EditConfig_6.CView = "CView"
-        Me.EditConfig_6.CViewStyle = UserControl.EditConfig_.CVType.Time
+        Me.EditConfig_6.CViewStyle = UserControl.EditConfig_.CVType.TrackBar
         Me.EditConfig_6.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_6.Location = New System.Drawing.Point(6, 63)
         Me.EditConfig_6.Margin = New System.Windows.Forms.Padding(0)
@@ -123,7 +123,7 @@ Partial Class Frm_Level
         Me.EditConfig_5.CUnit = "%"
         Me.EditConfig_5.CValue = CType(0, Long)
         Me.EditConfig_5.CView = "CView"
-        Me.EditConfig_5.CViewStyle = UserControl.EditConfig_.CVType.Int
+        Me.EditConfig_5.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_5.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_5.Location = New System.Drawing.Point(6, 34)
         Me.EditConfig_5.Margin = New System.Windows.Forms.Padding(0)
@@ -147,7 +147,7 @@ Partial Class Frm_Level
         Me.EditConfig_4.CUnit = "%"
         Me.EditConfig_4.CValue = CType(0, Long)
         Me.EditConfig_4.CView = "CView"
-        Me.EditConfig_4.CViewStyle = UserControl.EditConfig_.CVType.Int
+        Me.EditConfig_4.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_4.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_4.Location = New System.Drawing.Point(6, 5)
         Me.EditConfig_4.Margin = New System.Windows.Forms.Padding(0)

@@ -60,14 +60,14 @@ Public Class Frm_Level
     End Sub
 
     Private Sub Linguister()
-        If DALDARA.Common.Language = DALDARA.Common._Language.SimpleC Then  '语言切换
+        If DALDARA.Common.Language = DALDARA.Common._Language.SimplifiedChinese Then  '语言切换
             GroupBox1.Text = "燃油位传感器"
             CheckBox2.Text = "燃油泵输出"
             EditConfig_4.CName = "打开"
             EditConfig_5.CName = "关闭"
             EditConfig_6.CName = "最大打开时间"
             Label3.Text = "信号来源"
-        ElseIf DALDARA.Common.Language = DALDARA.Common._Language.Traditional Then
+        ElseIf DALDARA.Common.Language = DALDARA.Common._Language.TraditionalChinese Then
             GroupBox1.Text = "燃油位傳感器"
             CheckBox2.Text = "燃油泵輸出"
             EditConfig_4.CName = "打開"

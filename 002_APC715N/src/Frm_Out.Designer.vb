@@ -126,7 +126,7 @@ Partial Class Frm_Out
         Me.EditConfig_8.CUnit = "kPa"
         Me.EditConfig_8.CValue = CType(0, Long)
         Me.EditConfig_8.CView = "CView"
-        Me.EditConfig_8.CViewStyle = UserControl.EditConfig_.CVType.TextBox
+        Me.EditConfig_8.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_8.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_8.Location = New System.Drawing.Point(6, 3)
         Me.EditConfig_8.Margin = New System.Windows.Forms.Padding(0)
@@ -150,7 +150,7 @@ Partial Class Frm_Out
         Me.EditConfig_9.CUnit = "kPa"
         Me.EditConfig_9.CValue = CType(0, Long)
         Me.EditConfig_9.CView = "CView"
-        Me.EditConfig_9.CViewStyle = UserControl.EditConfig_.CVType.TextBox
+        Me.EditConfig_9.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_9.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_9.Location = New System.Drawing.Point(6, 32)
         Me.EditConfig_9.Margin = New System.Windows.Forms.Padding(0)
@@ -234,7 +234,7 @@ Partial Class Frm_Out
         Me.EditConfig_3.CUnit = "kPa"
         Me.EditConfig_3.CValue = CType(-9000, Long)
         Me.EditConfig_3.CView = "CView"
-        Me.EditConfig_3.CViewStyle = UserControl.EditConfig_.CVType.TextBox
+        Me.EditConfig_3.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_3.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_3.Location = New System.Drawing.Point(6, 3)
         Me.EditConfig_3.Margin = New System.Windows.Forms.Padding(0)
@@ -258,7 +258,7 @@ Partial Class Frm_Out
         Me.EditConfig_4.CUnit = "kPa"
         Me.EditConfig_4.CValue = CType(-9000, Long)
         Me.EditConfig_4.CView = "CView"
-        Me.EditConfig_4.CViewStyle = UserControl.EditConfig_.CVType.TextBox
+        Me.EditConfig_4.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_4.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_4.Location = New System.Drawing.Point(6, 32)
         Me.EditConfig_4.Margin = New System.Windows.Forms.Padding(0)
@@ -324,7 +324,7 @@ Partial Class Frm_Out
         Me.EditConfig_2.CUnit = "kPa"
         Me.EditConfig_2.CValue = CType(-9000, Long)
         Me.EditConfig_2.CView = "CView"
-        Me.EditConfig_2.CViewStyle = UserControl.EditConfig_.CVType.TextBox
+        Me.EditConfig_2.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_2.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_2.Location = New System.Drawing.Point(3, 123)
         Me.EditConfig_2.Margin = New System.Windows.Forms.Padding(0)
@@ -348,7 +348,7 @@ Partial Class Frm_Out
         Me.EditConfig_6.CUnit = ""
         Me.EditConfig_6.CValue = CType(1, Long)
         Me.EditConfig_6.CView = "CView"
-        Me.EditConfig_6.CViewStyle = UserControl.EditConfig_.CVType.TextBox
+        Me.EditConfig_6.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_6.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_6.Location = New System.Drawing.Point(3, 63)
         Me.EditConfig_6.Margin = New System.Windows.Forms.Padding(0)
@@ -372,7 +372,7 @@ Partial Class Frm_Out
         Me.EditConfig_1.CUnit = "kPa"
         Me.EditConfig_1.CValue = CType(0, Long)
         Me.EditConfig_1.CView = "CView"
-        Me.EditConfig_1.CViewStyle = UserControl.EditConfig_.CVType.TextBox
+        Me.EditConfig_1.CViewStyle = UserControl.EditConfig_.CVType.Number
         Me.EditConfig_1.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_1.Location = New System.Drawing.Point(3, 93)
         Me.EditConfig_1.Margin = New System.Windows.Forms.Padding(0)

@@ -66,7 +66,7 @@ Public Class Frm_PLC_CustomDis
         ' The checkbox caption comes from i + 1, not from the designer FunName. So the top row of
         ' tab 2 reads "Custom Display 11" whatever its control is called.
         For i As Integer = 0 To UC_Funs.Length - 1
-            If Common.Language = _Language.CHS Then
+            If Common.Language = _Language.SimplifiedChinese Then
                 ' The combo items are cleared and refilled for the current language before
                 ' ReadValue runs. A stored index therefore selects from the list in the operator's
                 ' language. Setting SelectedIndex on an empty combo would throw, so this loop has
@@ -75,7 +75,7 @@ Public Class Frm_PLC_CustomDis
                 UC_Funs(i).ComboBox1.Items.AddRange(PLC_Define.CustomDis_C)
                 UC_Funs(i).CheckBox1.Text = "自定义显示 " & (i + 1)
                 UC_Funs(i).Label1.Text = "数据类型"
-            ElseIf Common.Language = _Language.CHT Then
+            ElseIf Common.Language = _Language.TraditionalChinese Then
                 UC_Funs(i).ComboBox1.Items.Clear()
                 UC_Funs(i).ComboBox1.Items.AddRange(PLC_Define.CustomDis_TW)
                 UC_Funs(i).CheckBox1.Text = "自定義顯示 " & (i + 1)
@@ -89,7 +89,7 @@ Public Class Frm_PLC_CustomDis
         Next
         ' These texts replace the English designer defaults. Any language other than CHS or CHT
         ' falls through to English.
-        If Common.Language = _Language.CHS Then
+        If Common.Language = _Language.SimplifiedChinese Then
             Me.Text = "自定义显示"
             Me.TabPage1.Text = "自定义显示1-10"
             Me.TabPage2.Text = "自定义显示11-20"
@@ -97,7 +97,7 @@ Public Class Frm_PLC_CustomDis
             Me.TabPage4.Text = "自定义显示31-40"
             Me.Button1.Text = "确定"
             Me.Button2.Text = "取消"
-        ElseIf Common.Language = _Language.CHT Then
+        ElseIf Common.Language = _Language.TraditionalChinese Then
             Me.Text = "自定義顯示"
             Me.TabPage1.Text = "自定義顯示1-10"
             Me.TabPage2.Text = "自定義顯示11-20"

@@ -61,9 +61,9 @@ Public Class Frm_Panel
             Panel2.Visible = True
             ' Any language other than the two Chinese variants falls back to the English state
             ' table.
-            If DALDARA.Common.Language = DALDARA.Common._Language.Chinese_S Then
+            If DALDARA.Common.Language = DALDARA.Common._Language.SimplifiedChinese Then
                 LblV_71.Text = ParaSet_APC715N.GensState_C(Define_APC715N.RealTimeData(142))
-            ElseIf DALDARA.Common.Language = DALDARA.Common._Language.Chinese_T Then
+            ElseIf DALDARA.Common.Language = DALDARA.Common._Language.TraditionalChinese Then
                 LblV_71.Text = ParaSet_APC715N.GensState_TW(Define_APC715N.RealTimeData(142))
             Else
                 LblV_71.Text = ParaSet_APC715N.GensState_E(Define_APC715N.RealTimeData(142))
@@ -89,9 +89,9 @@ Public Class Frm_Panel
             End Select
 
 
-            If DALDARA.Common.Language = DALDARA.Common._Language.Chinese_S Then
+            If DALDARA.Common.Language = DALDARA.Common._Language.SimplifiedChinese Then
                 LblV_72.Text = ParaSet_APC715N.RemoteStartState_C(Define_APC715N.RealTimeData(144))
-            ElseIf DALDARA.Common.Language = DALDARA.Common._Language.Chinese_T Then
+            ElseIf DALDARA.Common.Language = DALDARA.Common._Language.TraditionalChinese Then
                 LblV_72.Text = ParaSet_APC715N.RemoteStartState_TW(Define_APC715N.RealTimeData(144))
             Else
                 LblV_72.Text = ParaSet_APC715N.RemoteStartState_E(Define_APC715N.RealTimeData(144))
@@ -171,12 +171,12 @@ Public Class Frm_Panel
     End Sub
 
     Private Sub Linguister()
-        If DALDARA.Common.Language = DALDARA.Common._Language.Chinese_S Then
+        If DALDARA.Common.Language = DALDARA.Common._Language.SimplifiedChinese Then
             Me.LblC_71.Text = "发动机状态"
             Me.LblC_72.Text = "远程开机状态"
             Me.LblC_73.Text = "延时"
             Me.LblC_74.Text = "延时"
-        ElseIf DALDARA.Common.Language = DALDARA.Common._Language.Chinese_T Then
+        ElseIf DALDARA.Common.Language = DALDARA.Common._Language.TraditionalChinese Then
             Me.LblC_71.Text = "發動機狀態"
             Me.LblC_72.Text = "遠程開機狀態"
             Me.LblC_73.Text = "延時"

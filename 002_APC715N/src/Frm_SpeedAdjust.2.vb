@@ -190,9 +190,9 @@ Partial Public Class Frm_SpeedAdjust
                     ' The sensor channel text comes from the table for the current language. Any
                     ' language other than C and TW uses the _E table, and the stored ModValue is
                     ' used directly as the index.
-                    If Language = _Language.C Then
+                    If Language = _Language.SimplifiedChinese Then
                         Label7.Text = AdjustSensorSelect_C(BigConfig_2400.ConfigList(32).ModValue)
-                    ElseIf Language = _Language.TW Then
+                    ElseIf Language = _Language.TraditionalChinese Then
                         Label7.Text = AdjustSensorSelect_TW(BigConfig_2400.ConfigList(32).ModValue)
                     Else
                         Label7.Text = AdjustSensorSelect_E(BigConfig_2400.ConfigList(32).ModValue)
@@ -323,7 +323,7 @@ Partial Public Class Frm_SpeedAdjust
     ''' other two.
     ''' </summary>
     Private Sub Linguister()
-        If Language = _Language.C Then
+        If Language = _Language.SimplifiedChinese Then
             GroupBox1.Text = "调速器类型"
             GroupBox3.Text = "调速控制(继电器)"
             CheckBox1.Text = "GOV反向输出"
@@ -415,7 +415,7 @@ Partial Public Class Frm_SpeedAdjust
             GroupBox11.Text = "EDC16转速系数"
             EditConfig_30.CName = "系数"
 
-        ElseIf Language = _Language.TW Then
+        ElseIf Language = _Language.TraditionalChinese Then
             GroupBox1.Text = "調速器類型"
             GroupBox3.Text = "調速控制(繼電器)"
             CheckBox1.Text = "GOV反向輸出"

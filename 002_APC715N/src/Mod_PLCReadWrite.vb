@@ -246,9 +246,9 @@ Module Mod_PLCReadWrite
         Select Case tempPLCData(i, 4) '条件结点类型
             Case 0
                 tempNode.Source = tempPLCData(i, 6) * 256 + tempPLCData(i, 5)
-                If Common.Language = Common._Language.Ch Then
+                If Common.Language = Common._Language.SimplifiedChinese Then
                     tempNode.LblTop.Text = (ParaSet_APC715N.Output_C(tempNode.Source))
-                ElseIf Common.Language = Common._Language.TW Then
+                ElseIf Common.Language = Common._Language.TraditionalChinese Then
                     tempNode.LblTop.Text = (ParaSet_APC715N.Output_TW(tempNode.Source))
                 Else
                     tempNode.LblTop.Text = (ParaSet_APC715N.Output_E(tempNode.Source))
@@ -774,9 +774,9 @@ DataErr:
         Dim tempStr As String = ""
 
         Dim tempValueStr() As String
-        If Common.Language = Common._Language.Ch Then
+        If Common.Language = Common._Language.SimplifiedChinese Then
             If value = 0 Then Return "未使用" Else tempValueStr = Str_C
-        ElseIf Common.Language = Common._Language.TW Then
+        ElseIf Common.Language = Common._Language.TraditionalChinese Then
             If value = 0 Then Return "未使用" Else tempValueStr = Str_TW
         Else
             If value = 0 Then Return "No Used" Else tempValueStr = Str_E
@@ -795,9 +795,9 @@ DataErr:
     ''' The argument order is Chinese, English, Traditional Chinese.
     ''' </summary>
     Private Function GetLanStr(ByVal Str_C As String, ByVal Str_E As String, ByVal Str_TW As String) As String
-        If Common.Language = Common._Language.Ch Then
+        If Common.Language = Common._Language.SimplifiedChinese Then
             Return Str_C
-        ElseIf Common.Language = Common._Language.TW Then
+        ElseIf Common.Language = Common._Language.TraditionalChinese Then
             Return Str_TW
         Else
             Return Str_E

@@ -1,5 +1,5 @@
 Imports APC.Common
-Imports APC.PicDefine
+Imports DALDARA.PicDefine
 
 ''' <summary>
 ''' Converts labels between text and the controller's byte codes, and moves fonts, code tables, menu
