@@ -211,7 +211,7 @@ WriteFalse:
             Debug.Print(tem.Millisecond & "-------------715")
             ' A zero from WriteReport ends the call as a failure straight away, without using the
             ' retry budget.
-            If USB_HID_APC1700.WriteReport(BufferWR) = 0 Then GoTo ErrorHand1
+            If USB_HID_APC715N.WriteReport(BufferWR) = 0 Then GoTo ErrorHand1
         ElseIf ComStyle = 2 Then
 ' Nothing is sent here for TCP. The request goes out below through WriteAsyncData, after the reply
 ' timer has been armed.
@@ -247,7 +247,7 @@ CONTINUEVALUE:
             ' DoEvents keeps the form responsive while waiting, and Com_Hold stays True meanwhile.
             ' On timeout BufferWR keeps whatever it held, and the CRC check below decides.
             While Not Tmr_Rxd_Flag
-                If (USB_HID_APC1700.ReadReport(BufferWR)) Then Exit While
+                If (USB_HID_APC715N.ReadReport(BufferWR)) Then Exit While
                 Application.DoEvents()
             End While
             Tmr_Rxd.Enabled = False
