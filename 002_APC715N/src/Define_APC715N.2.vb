@@ -1,14 +1,14 @@
 Imports APC.CAN
 Imports APC.CAN.Analysis
-Module Define_APC715N
-    ''' <summary>
-    ''' Created when the module is first accessed. WithEvents binds Handles clauses in this module
-    ''' to this form, and assigning another form to fr moves those handlers to it.
-    ''' </summary>
-    Public WithEvents fr As New Form                     '主界面
-
-    Public ProgressBar As ToolStripProgressBar         '通讯进度
+Partial Module Define_APC715N
     Public ContrConfig As APC715NController     '显示
+    ''' <summary>
+    ''' Each block is saved as an element named after its Name property. On load it is found
+    ''' again with the XPath "//" &amp; Name, which returns the first element of that name
+    ''' anywhere in the file. Names must therefore be unique, and must not equal other element
+    ''' names in the file such as Info, CustomString, Timer, Counter, Fun, CycleTimer, CommRT,
+    ''' Amount or Data. Declaration order here only decides the order of elements in the file.
+    ''' </summary>
     Public BigConfig_1000 As APC715NRWConfig        '表1000
     Public BigConfig_1100 As APC715NRWConfig
     Public BigConfig_1200 As APC715NRWConfig
@@ -58,11 +58,6 @@ Module Define_APC715N
     Public PressureUnit As Pressure_Unit = Pressure_Unit.kPa '显示页面页面参数(0:Kpa--die1,1:bar--die10,2:Psi--die6)
     Public FlowUnit As Integer
     Public ConfigFlowUnit As Integer
-    ''' <summary>
-    ''' _Config_string is a structure, so assigning Config_string copies every field, and edits to a
-    ''' copy do not reach this module field. All fields start as Nothing.
-    ''' </summary>
-    Public Config_string As _Config_string
     Public Monitor_string As _Monitor_string
     ''' <summary>
     ''' &amp;H14 is 20.
@@ -88,6 +83,10 @@ Module Define_APC715N
     Public Click_OnLineUpdate As Boolean = False '监控窗体---联机升级
     Public FirstConnect As Boolean '首次连接
     Public ReadModdataCount As Integer  '串口读取计数
+    ''' <summary>
+    ''' Saved as "1" or "0" in the Info element. On load only the numeric value 1 gives True;
+    ''' anything else, including text, gives False.
+    ''' </summary>
     Public IFWriteContrPassword As Boolean  '写配置时是否写密码
     ''' <summary>
     ''' Holds 318 until reassigned.
@@ -228,117 +227,6 @@ Module Define_APC715N
         '存储节点对应窗体的配置文件，为了对应报表出现，实时查询
         Public configName As String
     End Structure
-    Public Structure _Config_string
-        Public 控制器描述1 As String
-        Public 传感器1字符串 As String
-        Public 传感器2字符串 As String
-        Public 传感器3字符串 As String
-        Public 传感器4字符串 As String
-        Public 传感器5字符串 As String
-        Public 传感器6字符串 As String
-        Public 传感器7字符串 As String
-        Public 传感器8字符串 As String
-        Public 传感器9字符串 As String
-        Public 传感器10字符串 As String
-        Public 开关量输入口1显示字符串 As String
-        Public 开关量输入口2显示字符串 As String
-        Public 开关量输入口3显示字符串 As String
-        Public 开关量输入口4显示字符串 As String
-        Public 开关量输入口5显示字符串 As String
-        Public 开关量输入口6显示字符串 As String
-        Public 开关量输入口7显示字符串 As String
-        Public 开关量输入口8显示字符串 As String
-        Public 开关量输入口9显示字符串 As String
-        Public 扩展输入口1显示字符串 As String
-        Public 扩展输入口2显示字符串 As String
-        Public 扩展输入口3显示字符串 As String
-        Public 扩展输入口4显示字符串 As String
-        Public 扩展输入口5显示字符串 As String
-        Public 扩展输入口6显示字符串 As String
-        Public 扩展输入口7显示字符串 As String
-        Public 扩展输入口8显示字符串 As String
-        Public 扩展输入口9显示字符串 As String
-        Public 扩展输入口10显示字符串 As String
-        Public 扩展输入口11显示字符串 As String
-        Public 扩展输入口12显示字符串 As String
-        Public 扩展输入口13显示字符串 As String
-        Public 扩展输入口14显示字符串 As String
-        Public 扩展输入口15显示字符串 As String
-        Public 扩展输入口16显示字符串 As String
-        Public 维护1标签 As String
-        Public 维护2标签 As String
-        Public 维护3标签 As String
-        Public 维护4标签 As String
-        Public 维护5标签 As String
-        Public AIN8传感器1字符串 As String
-        Public AIN8传感器2字符串 As String
-        Public AIN8传感器3字符串 As String
-        Public AIN8传感器4字符串 As String
-        Public AIN8传感器5字符串 As String
-        Public AIN8传感器6字符串 As String
-        Public AIN8传感器7字符串 As String
-        Public AIN8传感器8字符串 As String
-        Public 函数1显示字符串 As String
-        Public 函数2显示字符串 As String
-        Public 函数3显示字符串 As String
-        Public 函数4显示字符串 As String
-        Public 函数5显示字符串 As String
-        Public 函数6显示字符串 As String
-        Public 函数7显示字符串 As String
-        Public 函数8显示字符串 As String
-        Public 函数9显示字符串 As String
-        Public 函数10显示字符串 As String
-        Public 函数11显示字符串 As String
-        Public 函数12显示字符串 As String
-        Public 函数13显示字符串 As String
-        Public 函数14显示字符串 As String
-        Public 函数15显示字符串 As String
-        Public 函数16显示字符串 As String
-        Public 函数17显示字符串 As String
-        Public 函数18显示字符串 As String
-        Public 函数19显示字符串 As String
-        Public 函数20显示字符串 As String
-        Public PLC_Custom1 As String
-        Public PLC_Custom2 As String
-        Public PLC_Custom3 As String
-        Public PLC_Custom4 As String
-        Public PLC_Custom5 As String
-        Public PLC_Custom6 As String
-        Public PLC_Custom7 As String
-        Public PLC_Custom8 As String
-        Public PLC_Custom9 As String
-        Public PLC_Custom10 As String
-        Public PLC_Custom11 As String
-        Public PLC_Custom12 As String
-        Public PLC_Custom13 As String
-        Public PLC_Custom14 As String
-        Public PLC_Custom15 As String
-        Public PLC_Custom16 As String
-        Public PLC_Custom17 As String
-        Public PLC_Custom18 As String
-        Public PLC_Custom19 As String
-        Public PLC_Custom20 As String
-        Public PLC_Custom21 As String
-        Public PLC_Custom22 As String
-        Public PLC_Custom23 As String
-        Public PLC_Custom24 As String
-        Public PLC_Custom25 As String
-        Public PLC_Custom26 As String
-        Public PLC_Custom27 As String
-        Public PLC_Custom28 As String
-        Public PLC_Custom29 As String
-        Public PLC_Custom30 As String
-        Public PLC_Custom31 As String
-        Public PLC_Custom32 As String
-        Public PLC_Custom33 As String
-        Public PLC_Custom34 As String
-        Public PLC_Custom35 As String
-        Public PLC_Custom36 As String
-        Public PLC_Custom37 As String
-        Public PLC_Custom38 As String
-        Public PLC_Custom39 As String
-        Public PLC_Custom40 As String
-    End Structure
     Public Structure _EventRecord
         Public EventType As String   '事件类型
         Public EventItem As String   '事件项目
@@ -346,9 +234,10 @@ Module Define_APC715N
         Public EventTime As String   '事件时间
         Public EventSPN As String   '事件SPN
         Public EventFMI As String   '事件FMI
+        Public EventVal As String   '事件数值
     End Structure
     ''' <summary>
-    ''' Holds the same 49 label fields as _Config_string in the same order, without the function and
+    ''' Holds the same 49 label fields as Sturct_Config_String in the same order, without the function and
     ''' PLC_Custom entries.
     ''' </summary>
     Public Structure _Monitor_string

@@ -5,7 +5,7 @@ Option Explicit On
 ''' APC715N instance, every settings page, SaveFile and LoadFile all read and write the same
 ''' values.
 ''' </summary>
-Public Module Define_APC715N
+Partial Public Module Define_APC715N
 
 
     ''' <summary>自定义配置选项大小</summary>
@@ -221,30 +221,4 @@ Public Module Define_APC715N
     ''' shared labels unchanged.
     ''' </summary>
     Public Config_string As Sturct_Config_String
-    ''' <summary>
-    ''' Each block is saved as an element named after its Name property. On load it is found
-    ''' again with the XPath "//" &amp; Name, which returns the first element of that name
-    ''' anywhere in the file. Names must therefore be unique, and must not equal other element
-    ''' names in the file such as Info, CustomString, Timer, Counter, Fun, CycleTimer, CommRT,
-    ''' Amount or Data. Declaration order here only decides the order of elements in the file.
-    ''' </summary>
-    Public BigConfig_1000 As APC715NRWConfig
-    Public BigConfig_1100 As APC715NRWConfig
-    Public BigConfig_1200 As APC715NRWConfig
-    Public BigConfig_1300 As APC715NRWConfig
-    Public BigConfig_1400 As APC715NRWConfig
-    Public BigConfig_2000 As APC715NRWConfig
-    Public BigConfig_2200 As APC715NRWConfig
-    Public BigConfig_2400 As APC715NRWConfig
-    Public BigConfig_2500 As APC715NRWConfig
-    Public BigConfig_2600 As APC715NRWConfig
-    Public BigConfig_2800 As APC715NRWConfig
-    Public BigConfig_5000 As APC715NRWConfig
-    Public BigConfig_6000 As APC715NRWConfig
-    Public BigConfig_7000 As APC715NRWConfig
-    ''' <summary>
-    ''' Saved as "1" or "0" in the Info element. On load only the numeric value 1 gives True;
-    ''' anything else, including text, gives False.
-    ''' </summary>
-    Public IFWriteContrPassword As Boolean
 End Module

@@ -124,6 +124,12 @@ Module Mod_PLCReadWrite
             End If
 
             DelayTime(100)
+            If ReadWriteDataPLC(0, 10, PLC_Addr_CustomDis, PLC_CustomDis_Data.Length, PLC_CustomDis_Data, 55, 70) = False Then
+                WorkNum = 0
+                Exit Function
+            End If
+
+            DelayTime(100)
             ' With no rows the logic write is skipped. Otherwise only the first PLC_Count rows
             ' are sent, e.g. 3 rows give 48 bytes.
             If PLC_Count > 0 Then
@@ -176,8 +182,9 @@ Module Mod_PLCReadWrite
             ProcessEndValue = 100
         End If
 
-        ' The length is the block sizes summed, PLC_Count × 16 + 2880; 5 rows give 2960.
-        If ReadWriteDataPLC(Common.ModAddr, 3, PLC_Addr_ReadDataV12 + 1, PLC_Count * 16 + 40 + 40 + 600 + 80 + 440 + 1680, Nothing, ProcessStartValue, ProcessEndValue) = False Then
+        ' The block sizes summed are PLC_Count × 16 + 2880 bytes; function 3 counts registers of
+        ' two bytes, so 5 rows give 1480 registers.
+        If ReadWriteDataPLC(Common.ModAddr, 3, PLC_Addr_ReadDataV12 + 1, (PLC_Count * 16 + 40 + 40 + 600 + 80 + 440 + 1680) \ 2, Nothing, ProcessStartValue, ProcessEndValue) = False Then
             WorkNum = 0
             Exit Function
         End If
@@ -268,7 +275,7 @@ Module Mod_PLCReadWrite
                 ' gets them. Bytes 8 to 11 of 0x10, 0, 0, 0 give 16.
                 tempNode.Operator_Value1 = SharedFun.Cint32(tempPLCData(i, 11) * 2 ^ 24 + tempPLCData(i, 10) * 2 ^ 16 + tempPLCData(i, 9) * 2 ^ 8 + tempPLCData(i, 8))
                 tempNode.Operator_Value2 = SharedFun.Cint32(tempPLCData(i, 15) * 2 ^ 24 + tempPLCData(i, 14) * 2 ^ 16 + tempPLCData(i, 13) * 2 ^ 8 + tempPLCData(i, 12))
-                tempNode.LblTop.Text = GetLanString(tempNode.Instrument,
+                tempNode.LblTop.Text = APC715NFunction.GetLanString(tempNode.Instrument,
                                                     PLC_Define.Str_Instrument_HGM9420N_C,
                                                     PLC_Define.Str_Instrument_HGM9420N_TW,
                                                     PLC_Define.Str_Instrument_HGM9420N_E)

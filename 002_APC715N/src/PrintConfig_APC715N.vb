@@ -35,7 +35,7 @@ Module PrintConfig_APC715N
         streamToPrint.Close()
         If ev.PrintAction = Drawing.Printing.PrintAction.PrintToPrinter Then
             If ev.Cancel = False Then
-                MsgBox(Common_APC715N.Info(info_Text.打印完毕), MsgBoxStyle.Information, Common_APC715N.Info(info_Text.提示))
+                MsgBox(APC715NFunction.Info_615(info_Text.打印完毕), MsgBoxStyle.Information, APC715NFunction.Info_615(info_Text.提示))
             End If
         End If
     End Sub

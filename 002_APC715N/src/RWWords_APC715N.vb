@@ -654,25 +654,25 @@ Module RWWords_APC715N
                 ' stops a transfer. With ComCmd.WritePackage set, the bar steps by one and wraps
                 ' from 99 to 3.
                 If ComCmd.WritePackage = True Then
-                    If ProgressBar.Value < 99 Then
-                        ProgressBar.Value = ProgressBar.Value + 1
+                    If Common.ProgressBar.Value < 99 Then
+                        Common.ProgressBar.Value = Common.ProgressBar.Value + 1
                     Else
-                        ProgressBar.Value = 3
+                        Common.ProgressBar.Value = 3
 
                     End If
                 Else
 
-                    If ProgressBar.Value < 95 Then
+                    If Common.ProgressBar.Value < 95 Then
                         If ComCmd.WriteLangString = True Then
-                            ProgressBar.Value = ProgressBar.Value + 3
+                            Common.ProgressBar.Value = Common.ProgressBar.Value + 3
                         Else
-                            ProgressBar.Value = ProgressBar.Value + 5
+                            Common.ProgressBar.Value = Common.ProgressBar.Value + 5
                         End If
 
                     Else
-                        If ProgressBar.Value >= 95 Then
+                        If Common.ProgressBar.Value >= 95 Then
 
-                            ProgressBar.Value = 0
+                            Common.ProgressBar.Value = 0
                         End If
                     End If
                 End If
@@ -1177,7 +1177,7 @@ OutHere:
             ' turns this off. Example: start 20, end 60 and 240 of 480 bytes sent give 40.
             If BarValueStart >= 0 And BarValueEnd <= 100 Then
                 BarValue = (BarValueEnd - BarValueStart) * BarLastValue / TmpByteLen + BarValueStart
-                ProgressBar.Value = BarValue
+                Common.ProgressBar.Value = BarValue
             End If
 
             Do
@@ -1251,7 +1251,7 @@ OutHere:
                     ' sent, replacing the value above. Example: 1000 bytes with 760 left gives 24.
                     If SendLength <> 0 And SendLength <> ByteLen Then
                         DataOffset = 100 - ((ByteLen * 100) / SendLength)
-                        ProgressBar.Value = DataOffset
+                        Common.ProgressBar.Value = DataOffset
                     End If
 
                     If ComStyle = 0 Then '是HID通信
@@ -1842,7 +1842,7 @@ OutHere:
                     End If
                 End If
             Next
-            ProgressBar.Value = 5
+            Common.ProgressBar.Value = 5
 
             If ReadWriteZiKu(0, 9, &H803F800, 0) = False Then
                 WorkNum = 0
@@ -1856,9 +1856,9 @@ OutHere:
                 Exit Sub
             End If
             If ZK.WritingLang = True Then
-                ProgressBar.Value = 10
+                Common.ProgressBar.Value = 10
             Else
-                ProgressBar.Value = 15
+                Common.ProgressBar.Value = 15
 
 
             End If
@@ -1930,7 +1930,7 @@ OutHere:
                 ' ZK.ByteNum must already hold the hex for the &H803F800 page, because this branch
                 ' does not rebuild it.
                 If ReadWriteZiKu(0, 10, &H803F800, Len(ZK.ByteNum), ZK.ByteNum) = False Then
-                    MsgBox(Info(info_Text.写入数据失败))
+                    MsgBox(APC715NFunction.Info_615(info_Text.写入数据失败))
                     WorkNum = 0
 
                     Exit Sub
@@ -1986,7 +1986,7 @@ OutHere:
                 End If
             Next
             If ReadWriteZiKu(0, 10, &H803C000, Len(ZK.StrWordUcode) / 2, ZK.StrWordUcode) = False Then
-                MsgBox(Info(info_Text.写入数据失败))
+                MsgBox(APC715NFunction.Info_615(info_Text.写入数据失败))
                 WorkNum = 0
 
                 Exit Sub
@@ -2010,7 +2010,7 @@ OutHere:
 
         Dim K As UInt16
         Dim ByteSize As Integer
-        ProgressBar.Visible = True
+        Common.ProgressBar.Visible = True
         ByteSize = (Len(ZK.ByteNum) / 2 / 2048)
 
 
@@ -2029,25 +2029,25 @@ OutHere:
 
             Exit Sub
         End If
-        ProgressBar.Value = 50
+        Common.ProgressBar.Value = 50
 
         If ReadWriteZiKu(ModAddr, 10, &H8037000, Len(ZK.ByteNum), ZK.ByteNum) = False Then
 
-            MsgBox(Info(info_Text.写入数据失败))
+            MsgBox(APC715NFunction.Info_615(info_Text.写入数据失败))
             WorkNum = 0
 
             Exit Sub
         Else
-            ProgressBar.Value = 100
+            Common.ProgressBar.Value = 100
 
-            ProgressBar.Visible = False
+            Common.ProgressBar.Visible = False
             If ComCmd.WConfig = False Then
 
             End If
 
 
             If ZK.WritingLang = True Then
-                ProgressBar.Value = 100
+                Common.ProgressBar.Value = 100
                 If ComCmd.WConfig = False Then
 
                 End If
@@ -2089,7 +2089,7 @@ OutHere:
                 If ByteSize > 0 Then
                     ' The bar moves up from 50 by five per page, spread over ByteSize pages.
                     ' Example: ByteSize 2 and page 4 give 60.
-                    ProgressBar.Value = 50 + ((I * 5) / ByteSize) '大约读取次数
+                    Common.ProgressBar.Value = 50 + ((I * 5) / ByteSize) '大约读取次数
                 End If
             Next
         Else
@@ -2106,23 +2106,23 @@ OutHere:
                     Exit Sub
                 End If
                 If ByteSize > 0 Then
-                    ProgressBar.Value = 50 + ((N * 5) / ByteSize) '大约读取次数
+                    Common.ProgressBar.Value = 50 + ((N * 5) / ByteSize) '大约读取次数
                 End If
             Next
         End If
         ' ComCmd.WritePackage makes ReadWriteZiKu step the bar by one and wrap from 99 to 3 during
         ' the long write.
         ComCmd.WritePackage = True
-        ProgressBar.Value = 0
+        Common.ProgressBar.Value = 0
         If ReadWriteZiKu(0, 10, &H8037000, Len(ZK.MenuString), ZK.MenuString) = False Then
-            MsgBox(Info(info_Text.写入数据失败))
+            MsgBox(APC715NFunction.Info_615(info_Text.写入数据失败))
             WorkNum = 0
 
 
         Else
 
             If ZK.WritingLang = True Then
-                ProgressBar.Value = 100
+                Common.ProgressBar.Value = 100
                 If ComCmd.WConfig = False Then
 
                 End If
@@ -2181,7 +2181,7 @@ OutHere:
                     Return "000000000000000000000000000000000000000000000000"
                 End If
             Else
-                MsgBox(Info(info_Text.缺少字库文件_请与厂家联系))
+                MsgBox(APC715NFunction.Info_615(info_Text.缺少字库文件_请与厂家联系))
                 Return "000000000000000000000000000000000000000000000000"
             End If
             Dim vbuffer(23) As Byte
