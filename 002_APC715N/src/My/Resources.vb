@@ -4,7 +4,7 @@
 Namespace My.Resources
     Friend Module Resources
         Private Function Image(ByVal Name As String) As Bitmap
-            Return New Bitmap(GetType(Resources).Assembly.GetManifestResourceStream("APC715N.Resources." & Name & ".png"))
+            Return New Bitmap(GetType(Resources).Assembly.GetManifestResourceStream(Name & ".png"))
         End Function
 
         Friend ReadOnly Property Green_Ulight As Bitmap = Image("Green_Ulight")
