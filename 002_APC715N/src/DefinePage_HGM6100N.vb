@@ -360,7 +360,7 @@ Public Class DefinePage_HGM6100N
         Dim result As MsgBoxResult
 
         ' Only Cancel keeps the page; any other result deletes it.
-        result = MsgBox(Common_APC715N.Info(ParaSet_APC715N.info_Text.确定删除吗), vbOKCancel + vbInformation, Common_APC715N.Info(ParaSet_APC715N.info_Text.警告))
+        result = MsgBox(APC715NFunction.Info_615(ParaSet_APC715N.info_Text.确定删除吗), vbOKCancel + vbInformation, APC715NFunction.Info_615(ParaSet_APC715N.info_Text.警告))
 
         If result = MsgBoxResult.Cancel Then
         Else
@@ -500,6 +500,12 @@ Public Class DefinePage_HGM6100N
                 End If
             End Try
         End If
+    End Sub
+
+    Private Sub PictureBox2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ' Arms the drag: it starts once the pointer leaves this box with the button held.
+        Dim dragSize As Size = SystemInformation.DragSize
+        dragBoxFromMouseDown = New Rectangle(New Point(e.X - dragSize.Width \ 2, e.Y - dragSize.Height \ 2), dragSize)
     End Sub
 
     Private Sub PictureBox2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox2.MouseUp

@@ -70,4 +70,30 @@ Partial Class Frm_Calibrate_APC715
     Friend WithEvents LblC_32 As System.Windows.Forms.Label
     Friend WithEvents LblC_31 As System.Windows.Forms.Label
     Friend WithEvents Cbo_31 As System.Windows.Forms.ComboBox
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents Dtp_31 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblC_41 As System.Windows.Forms.Label
+    Friend WithEvents LblC_42 As System.Windows.Forms.Label
+    Friend WithEvents LblV_31 As System.Windows.Forms.Label
+    Friend WithEvents LblV_41 As System.Windows.Forms.Label
+    Friend WithEvents LblV_42 As System.Windows.Forms.Label
+    Friend WithEvents LblV_43 As System.Windows.Forms.Label
+    Friend WithEvents LblV_44 As System.Windows.Forms.Label
+    Friend WithEvents LblV_45 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton25 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton27 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton28 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton30 As System.Windows.Forms.RadioButton
 End Class

@@ -532,7 +532,7 @@ Partial Public Class Frm_Calibrate_APC715
             ' Clearing WriteJZData keeps the guard above from refusing every later click after a
             ' failure.
             ComCmd.WriteJZData = 0
-            MsgBox(Info(info_Text.误差太大_不能写入), MsgBoxStyle.Information, Info(info_Text.提示))
+            MsgBox(APC715NFunction.Info_615(info_Text.误差太大_不能写入), MsgBoxStyle.Information, APC715NFunction.Info_615(info_Text.提示))
         End Try
     End Sub
 

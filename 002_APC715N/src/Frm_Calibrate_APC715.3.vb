@@ -21,7 +21,7 @@ Partial Public Class Frm_Calibrate_APC715
             ' The ratio times 100 must stay within 700 to 1300. For example, entered 5,
             ' coefficient 1000 and reading 500 give 1000.
             If JZDataBuf(JZDataBufnum) < 700 Or JZDataBuf(JZDataBufnum) > 1300 Then
-                MsgBox(Info(ParaSet_APC715N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, Info(ParaSet_APC715N.info_Text.提示))
+                MsgBox(APC715NFunction.Info_615(ParaSet_APC715N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, APC715NFunction.Info_615(ParaSet_APC715N.info_Text.提示))
                 Exit Sub
             End If
             ' Each sensor kind writes to its own address block, offset by channel.
@@ -31,7 +31,7 @@ Partial Public Class Frm_Calibrate_APC715
             '当操作相斥或误差太大时不能保存校正数据。
             JZDataBuf(JZDataBufnum) = CUShort(NumericUpDownValue * 100 * RXishu.Sensor(num) / RValue.Sensor(num))
             If JZDataBuf(JZDataBufnum) < 700 Or JZDataBuf(JZDataBufnum) > 1300 Then
-                MsgBox(Info(ParaSet_APC715N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, Info(ParaSet_APC715N.info_Text.提示))
+                MsgBox(APC715NFunction.Info_615(ParaSet_APC715N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, APC715NFunction.Info_615(ParaSet_APC715N.info_Text.提示))
                 Exit Sub
             End If
             ComCmd.WriteJZData = 19 + CompanyJZAddr + num
@@ -39,7 +39,7 @@ Partial Public Class Frm_Calibrate_APC715
             JZDataBuf(JZDataBufnum) = Cuint16(Cint16(NumericUpDownValue * 10) - Cint16(RValue.Sensor(num)) + Cint16(RXishu.Sensor(num)))
             ' The offset is checked as a signed value within plus or minus 200.
             If Cint16(JZDataBuf(JZDataBufnum)) > 200 Or Cint16(JZDataBuf(JZDataBufnum)) < -200 Then
-                MsgBox(Info(ParaSet_APC715N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, Info(ParaSet_APC715N.info_Text.提示))
+                MsgBox(APC715NFunction.Info_615(ParaSet_APC715N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, APC715NFunction.Info_615(ParaSet_APC715N.info_Text.提示))
                 Exit Sub
             End If
             ComCmd.WriteJZData = 35 + CompanyJZAddr + num

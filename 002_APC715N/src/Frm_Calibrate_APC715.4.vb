@@ -64,14 +64,14 @@ Partial Public Class Frm_Calibrate_APC715
             ' 700 to 1300 is 1000 ± 300, where 1000 is the factor Btn_Init_2 writes as the
             ' default. Outside that range nothing is written and WriteJZData is left as it was.
             If (JZDataBuf(0) < 700) Or (JZDataBuf(0) > 1300) Then
-                MsgBox(Info(ParaSet_APC715N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, Info(ParaSet_APC715N.info_Text.提示))
+                MsgBox(APC715NFunction.Info_615(ParaSet_APC715N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, APC715NFunction.Info_615(ParaSet_APC715N.info_Text.提示))
                 Exit Sub
             End If
         Catch ex
             ' This check is reached when the conversion threw. JZDataBuf(0) still holds what ReDim
             ' left, which fails the check, so an overflowing result is never sent.
             If (JZDataBuf(0) < 700) Or (JZDataBuf(0) > 1300) Then
-                MsgBox(Info(ParaSet_APC715N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, Info(ParaSet_APC715N.info_Text.提示))
+                MsgBox(APC715NFunction.Info_615(ParaSet_APC715N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, APC715NFunction.Info_615(ParaSet_APC715N.info_Text.提示))
                 Exit Sub
             End If
         End Try
@@ -93,12 +93,12 @@ Partial Public Class Frm_Calibrate_APC715
 
             JZDataBuf(0) = Convert.ToUInt16(NumericUpDown22.Value * 10 * RXishu.Battery(1) / (Math.Abs(RValue.Battery(1) - 1) + 1))
             If (JZDataBuf(0) < 700) Or (JZDataBuf(0) > 1300) Then
-                MsgBox(Info(ParaSet_APC715N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, Info(ParaSet_APC715N.info_Text.提示))
+                MsgBox(APC715NFunction.Info_615(ParaSet_APC715N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, APC715NFunction.Info_615(ParaSet_APC715N.info_Text.提示))
                 Exit Sub
             End If
         Catch ex
             If (JZDataBuf(0) < 700) Or (JZDataBuf(0) > 1300) Then
-                MsgBox(Info(ParaSet_APC715N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, Info(ParaSet_APC715N.info_Text.提示))
+                MsgBox(APC715NFunction.Info_615(ParaSet_APC715N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, APC715NFunction.Info_615(ParaSet_APC715N.info_Text.提示))
                 Exit Sub
             End If
         End Try
@@ -118,12 +118,12 @@ Partial Public Class Frm_Calibrate_APC715
         Try
             JZDataBuf(0) = Convert.ToUInt16(NumericUpDown23.Value * 10 * RXishu.Battery(2) / (Math.Abs(RValue.Battery(2) - 1) + 1))
             If (JZDataBuf(0) < 700) Or (JZDataBuf(0) > 1300) Then
-                MsgBox(Info(ParaSet_APC715N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, Info(ParaSet_APC715N.info_Text.提示))
+                MsgBox(APC715NFunction.Info_615(ParaSet_APC715N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, APC715NFunction.Info_615(ParaSet_APC715N.info_Text.提示))
                 Exit Sub
             End If
         Catch ex
             If (JZDataBuf(0) < 700) Or (JZDataBuf(0) > 1300) Then
-                MsgBox(Info(ParaSet_APC715N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, Info(ParaSet_APC715N.info_Text.提示))
+                MsgBox(APC715NFunction.Info_615(ParaSet_APC715N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, APC715NFunction.Info_615(ParaSet_APC715N.info_Text.提示))
                 Exit Sub
             End If
         End Try
@@ -179,17 +179,17 @@ Partial Public Class Frm_Calibrate_APC715
             If (JZDataBuf(0) < 700) Or (JZDataBuf(0) > 1300) Then
                 JZDataBuf(0) = 65535
                 ErrorProvider1.SetIconAlignment(NumericUpDown21, ErrorIconAlignment.MiddleLeft)
-                ErrorProvider1.SetError(NumericUpDown21, Info(ParaSet_APC715N.info_Text.误差太大_不能写入))
+                ErrorProvider1.SetError(NumericUpDown21, APC715NFunction.Info_615(ParaSet_APC715N.info_Text.误差太大_不能写入))
             End If
             If (JZDataBuf(1) < 700) Or (JZDataBuf(1) > 1300) Then
                 JZDataBuf(1) = 65535
                 ErrorProvider1.SetIconAlignment(NumericUpDown23, ErrorIconAlignment.MiddleLeft)
-                ErrorProvider1.SetError(NumericUpDown23, Info(ParaSet_APC715N.info_Text.误差太大_不能写入))
+                ErrorProvider1.SetError(NumericUpDown23, APC715NFunction.Info_615(ParaSet_APC715N.info_Text.误差太大_不能写入))
             End If
             If (JZDataBuf(17) < 700) Or (JZDataBuf(17) > 1300) Then
                 JZDataBuf(17) = 65535
                 ErrorProvider1.SetIconAlignment(NumericUpDown22, ErrorIconAlignment.MiddleLeft)
-                ErrorProvider1.SetError(NumericUpDown22, Info(ParaSet_APC715N.info_Text.误差太大_不能写入))
+                ErrorProvider1.SetError(NumericUpDown22, APC715NFunction.Info_615(ParaSet_APC715N.info_Text.误差太大_不能写入))
             End If
             ' The write is requested even when all three readings were rejected. In that case all
             ' 18 words are 65535.

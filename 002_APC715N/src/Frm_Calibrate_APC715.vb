@@ -44,13 +44,17 @@ Partial Public Class Frm_Calibrate_APC715
     Friend WithEvents Button9 As System.Windows.Forms.Button
     Friend WithEvents Button8 As System.Windows.Forms.Button
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     Dim RSensorType As ReadSensorType
     Dim RCurrentSensorType As ReadCurrentSensorType
 
     ''' <summary>
     ''' Clearing ReadJZData here is what stops the live calibration reads once the screen closes.
     ''' </summary>
-    Private Sub Frm_Calibrate_APC715_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Frm_Calibrate_APC715_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ReadJZData = False
     End Sub
 
@@ -59,7 +63,7 @@ Partial Public Class Frm_Calibrate_APC715
     ''' and each channel's sensor selection is applied before Timer1 starts, so the first tick
     ''' always sees an initialised form.
     ''' </summary>
-    Private Sub Frm_Calibrate_APC715_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Frm_Calibrate_APC715_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Linguister()
 
         ' ReDim to upper bound 9 gives ten entries, indices 0 to 9, one per channel. This has to

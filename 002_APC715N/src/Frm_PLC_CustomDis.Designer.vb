@@ -25,49 +25,49 @@ Partial Class Frm_PLC_CustomDis
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Frm_PLC_CustomDis))
         Me.TabControl1 = New System.Windows.Forms.TabControl()
         Me.TabPage1 = New System.Windows.Forms.TabPage()
-        Me.UC_PLC_CustomDis10 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis9 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis8 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis7 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis6 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis5 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis4 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis3 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis2 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis1 = New APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis10 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis9 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis8 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis7 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis6 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis5 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis4 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis3 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis2 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis1 = New Global.APC715N.UC_PLC_CustomDis()
         Me.TabPage2 = New System.Windows.Forms.TabPage()
-        Me.UC_PLC_CustomDis11 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis12 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis13 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis14 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis15 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis16 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis17 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis18 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis19 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis20 = New APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis11 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis12 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis13 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis14 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis15 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis16 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis17 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis18 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis19 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis20 = New Global.APC715N.UC_PLC_CustomDis()
         Me.TabPage3 = New System.Windows.Forms.TabPage()
-        Me.UC_PLC_CustomDis21 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis22 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis23 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis24 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis25 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis26 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis27 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis28 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis29 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis30 = New APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis21 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis22 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis23 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis24 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis25 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis26 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis27 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis28 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis29 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis30 = New Global.APC715N.UC_PLC_CustomDis()
         Me.TabPage4 = New System.Windows.Forms.TabPage()
-        Me.UC_PLC_CustomDis31 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis32 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis33 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis34 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis35 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis36 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis37 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis38 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis39 = New APC715N.UC_PLC_CustomDis()
-        Me.UC_PLC_CustomDis40 = New APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis31 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis32 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis33 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis34 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis35 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis36 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis37 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis38 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis39 = New Global.APC715N.UC_PLC_CustomDis()
+        Me.UC_PLC_CustomDis40 = New Global.APC715N.UC_PLC_CustomDis()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.TabControl1.SuspendLayout()
@@ -539,44 +539,44 @@ Partial Class Frm_PLC_CustomDis
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
-    Friend WithEvents UC_PLC_CustomDis21 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis22 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis23 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis24 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis25 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis26 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis27 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis28 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis29 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis30 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis31 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis32 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis33 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis34 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis35 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis36 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis37 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis38 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis39 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis40 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis10 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis9 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis8 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis7 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis6 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis5 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis4 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis3 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis2 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis1 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis11 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis12 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis13 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis14 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis15 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis16 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis17 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis18 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis19 As APC715N.UC_PLC_CustomDis
-    Friend WithEvents UC_PLC_CustomDis20 As APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis21 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis22 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis23 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis24 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis25 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis26 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis27 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis28 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis29 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis30 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis31 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis32 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis33 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis34 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis35 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis36 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis37 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis38 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis39 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis40 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis10 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis9 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis8 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis7 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis6 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis5 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis4 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis3 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis2 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis1 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis11 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis12 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis13 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis14 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis15 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis16 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis17 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis18 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis19 As Global.APC715N.UC_PLC_CustomDis
+    Friend WithEvents UC_PLC_CustomDis20 As Global.APC715N.UC_PLC_CustomDis
 End Class

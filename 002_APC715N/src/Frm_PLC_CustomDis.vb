@@ -143,12 +143,12 @@ Public Class Frm_PLC_CustomDis
             ' Reads 7 characters starting 3 bytes into the record, which ends just before the
             ' ComboBox2 byte at +10.
             theString = stringFromConfig_PLC(index * 42 + 3, PLC_CustomDis_Data, 7)
-            ' A blank or whitespace-only unit shows the grey placeholder Info(info_Text.单位)
+            ' A blank or whitespace-only unit shows the grey placeholder APC715NFunction.Info_615(info_Text.单位)
             ' instead. WriteValue recognises that placeholder text and stores an empty string for
             ' it. A unit the operator actually types that equals the placeholder is therefore
             ' saved as empty too.
             If Len(Trim(theString)) = 0 Then
-                UC_Funs(index).TextBox1.Text = Info(info_Text.单位)
+                UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.单位)
                 UC_Funs(index).TextBox1.ForeColor = Color.FromArgb(124, 124, 124)
             Else
                 ' The displayed value is trimmed, so leading and trailing spaces held in the
@@ -159,10 +159,10 @@ Public Class Frm_PLC_CustomDis
 
             ' The text field takes the rest of the record: 31 characters from +11 up to byte 41.
             theString = stringFromConfig_PLC(index * 42 + 11, PLC_CustomDis_Data, 31)
-            ' The same placeholder rule as the unit, using Info(info_Text.输入显示内容) as the grey
+            ' The same placeholder rule as the unit, using APC715NFunction.Info_615(info_Text.输入显示内容) as the grey
             ' hint.
             If Len(Trim(theString)) = 0 Then
-                UC_Funs(index).TextBox2.Text = Info(info_Text.输入显示内容)
+                UC_Funs(index).TextBox2.Text = APC715NFunction.Info_615(info_Text.输入显示内容)
                 UC_Funs(index).TextBox2.ForeColor = Color.FromArgb(124, 124, 124)
             Else
                 UC_Funs(index).TextBox2.Text = Trim(theString)
@@ -277,14 +277,14 @@ Public Class Frm_PLC_CustomDis
             PLC_CustomDis_Data(index * 42 + 10) = UC_Funs(index).ComboBox2.SelectedIndex
             ' The placeholder is detected by its text alone, not by its grey colour. Either an
             ' empty box or the exact placeholder string stores an empty unit.
-            If UC_Funs(index).TextBox1.Text = "" Or UC_Funs(index).TextBox1.Text = Info(info_Text.单位) Then
+            If UC_Funs(index).TextBox1.Text = "" Or UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.单位) Then
                 string2Config_PLC("", index * 42 + 3, PLC_CustomDis_Data, 7)
             Else
                 string2Config_PLC(UC_Funs(index).TextBox1.Text, index * 42 + 3, PLC_CustomDis_Data, 7)
             End If
 
             ' The same rule for the display text, checked against the display-text placeholder.
-            If UC_Funs(index).TextBox2.Text = "" Or UC_Funs(index).TextBox2.Text = Info(info_Text.输入显示内容) Then
+            If UC_Funs(index).TextBox2.Text = "" Or UC_Funs(index).TextBox2.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                 string2Config_PLC("", index * 42 + 11, PLC_CustomDis_Data, 31)
             Else
                 string2Config_PLC(UC_Funs(index).TextBox2.Text, index * 42 + 11, PLC_CustomDis_Data, 31)
@@ -295,241 +295,241 @@ Public Class Frm_PLC_CustomDis
     Private Sub SetStr(ByVal index As Integer)
         Select Case index
             Case 0
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom1 = ""
                 Else
                     Config_string.PLC_Custom1 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 1
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom2 = ""
                 Else
                     Config_string.PLC_Custom2 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 2
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom3 = ""
                 Else
                     Config_string.PLC_Custom3 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 3
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom4 = ""
                 Else
                     Config_string.PLC_Custom4 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 4
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom5 = ""
                 Else
                     Config_string.PLC_Custom5 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 5
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom6 = ""
                 Else
                     Config_string.PLC_Custom6 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 6
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom7 = ""
                 Else
                     Config_string.PLC_Custom7 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 7
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom8 = ""
                 Else
                     Config_string.PLC_Custom8 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 8
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom9 = ""
                 Else
                     Config_string.PLC_Custom9 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 9
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom10 = ""
                 Else
                     Config_string.PLC_Custom10 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 10
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom11 = ""
                 Else
                     Config_string.PLC_Custom11 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 11
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom12 = ""
                 Else
                     Config_string.PLC_Custom12 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 12
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom13 = ""
                 Else
                     Config_string.PLC_Custom13 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 13
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom14 = ""
                 Else
                     Config_string.PLC_Custom14 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 14
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom15 = ""
                 Else
                     Config_string.PLC_Custom15 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 15
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom16 = ""
                 Else
                     Config_string.PLC_Custom16 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 16
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom17 = ""
                 Else
                     Config_string.PLC_Custom17 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 17
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom18 = ""
                 Else
                     Config_string.PLC_Custom18 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 18
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom19 = ""
                 Else
                     Config_string.PLC_Custom19 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 19
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom20 = ""
                 Else
                     Config_string.PLC_Custom20 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 20
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom21 = ""
                 Else
                     Config_string.PLC_Custom21 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 21
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom22 = ""
                 Else
                     Config_string.PLC_Custom22 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 22
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom23 = ""
                 Else
                     Config_string.PLC_Custom23 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 23
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom24 = ""
                 Else
                     Config_string.PLC_Custom24 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 24
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom25 = ""
                 Else
                     Config_string.PLC_Custom25 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 25
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom26 = ""
                 Else
                     Config_string.PLC_Custom26 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 26
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom27 = ""
                 Else
                     Config_string.PLC_Custom27 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 27
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom28 = ""
                 Else
                     Config_string.PLC_Custom28 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 28
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom29 = ""
                 Else
                     Config_string.PLC_Custom29 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 29
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom30 = ""
                 Else
                     Config_string.PLC_Custom30 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 30
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom31 = ""
                 Else
                     Config_string.PLC_Custom31 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 31
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom32 = ""
                 Else
                     Config_string.PLC_Custom32 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 32
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom33 = ""
                 Else
                     Config_string.PLC_Custom33 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 33
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom34 = ""
                 Else
                     Config_string.PLC_Custom34 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 34
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom35 = ""
                 Else
                     Config_string.PLC_Custom35 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 35
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom36 = ""
                 Else
                     Config_string.PLC_Custom36 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 36
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom37 = ""
                 Else
                     Config_string.PLC_Custom37 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 37
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom38 = ""
                 Else
                     Config_string.PLC_Custom38 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 38
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom39 = ""
                 Else
                     Config_string.PLC_Custom39 = Me.UC_Funs(index).TextBox1.Text
                 End If
             Case 39
-                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = Info(info_Text.输入显示内容) Then
+                If Me.UC_Funs(index).TextBox1.Text = "" Or Me.UC_Funs(index).TextBox1.Text = APC715NFunction.Info_615(info_Text.输入显示内容) Then
                     Config_string.PLC_Custom40 = ""
                 Else
                     Config_string.PLC_Custom40 = Me.UC_Funs(index).TextBox1.Text

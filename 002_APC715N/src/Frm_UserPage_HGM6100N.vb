@@ -374,6 +374,13 @@ Public Class Frm_UserPage_HGM6100N
 
     End Sub
 
+    Private Sub TreeView1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ' Arms the drag of the node under the pointer; ItemDrag then starts it.
+        dragNode = TreeView1.GetNodeAt(e.X, e.Y)
+        Dim dragSize As Size = SystemInformation.DragSize
+        dragBoxFromMouseDown = New Rectangle(New Point(e.X - dragSize.Width \ 2, e.Y - dragSize.Height \ 2), dragSize)
+    End Sub
+
     Private Sub TreeView1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TreeView1.MouseUp
         dragBoxFromMouseDown = Rectangle.Empty
     End Sub
@@ -611,7 +618,7 @@ Public Class Frm_UserPage_HGM6100N
                 End If
             End With
         Catch ex As Exception
-            MsgBox(Info(ParaSet_APC715N.info_Text.打开文件时出错), MsgBoxStyle.Exclamation, Info(ParaSet_APC715N.info_Text.保存))
+            MsgBox(APC715NFunction.Info_615(ParaSet_APC715N.info_Text.打开文件时出错), MsgBoxStyle.Exclamation, APC715NFunction.Info_615(ParaSet_APC715N.info_Text.保存))
         Finally
             ' This runs on both success and error. If the dialog was cancelled, fn is still 0.
             FileClose(fn)
@@ -655,9 +662,9 @@ Public Class Frm_UserPage_HGM6100N
                         ' Input.
                         Print(fn, CStr(UserPageDefine_HGM6100N.UserPageData(i)) & vbCrLf)
                     Next
-                    MsgBox(Info(ParaSet_APC715N.info_Text.文件保存成功), MsgBoxStyle.Exclamation, Info(ParaSet_APC715N.info_Text.保存))
+                    MsgBox(APC715NFunction.Info_615(ParaSet_APC715N.info_Text.文件保存成功), MsgBoxStyle.Exclamation, APC715NFunction.Info_615(ParaSet_APC715N.info_Text.保存))
                 Catch ex As Exception
-                    MsgBox(Info(ParaSet_APC715N.info_Text.错误))
+                    MsgBox(APC715NFunction.Info_615(ParaSet_APC715N.info_Text.错误))
                 Finally
                     ' This also runs when the Exit Sub lines above leave the Try block.
                     FileClose(fn) '   文件关闭动作
