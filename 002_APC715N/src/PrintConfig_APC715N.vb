@@ -11,7 +11,15 @@ Module PrintConfig_APC715N
     Private PageNum As Integer
 
 
+    ''' <summary>Shows the print preview of StartupPath\PrintConfigTemp.hgm, two columns a page.</summary>
     Public Sub PrintConfig()
+        printFont = New Font("Arial", 9)
+        Dim pd As New PrintDocument
+        AddHandler pd.BeginPrint, AddressOf pd_BeginPrint
+        AddHandler pd.PrintPage, AddressOf pd_PrintPage
+        AddHandler pd.EndPrint, AddressOf pd_EndPrint
+        PrintPreviewDialog1.Document = pd
+        PrintPreviewDialog1.ShowDialog()
     End Sub
     ''' <summary>
     ''' Runs before each print or preview pass, so the page count and the file restart each time.
