@@ -433,8 +433,7 @@ ErrorHand1:
 
         If ReadWriteData(ModAddr, &H3, 10002, 5 * EL) = False Then Return False
 
-        ' The shutdown tables are rebuilt before parsing, so sensor and custom names match the
-        ' configuration held at this moment.
+        ' Shutdown texts take the user's labels of the inputs and sensors (UserConfiguredStr).
         RP = 0
         ' Each entry is 5 words, each split into low and high byte. Word 0: high byte is the kind,
         ' low byte the text index. Words 1 to 3: year, month, day, hour, minute, second, low byte
