@@ -219,9 +219,8 @@ Public Class APC715N
                 TV.Nodes("Config").Nodes("Engine").Nodes.Add("EngineBat", "发动机电池电压")
                 TV.Nodes("Config").Nodes("Engine").Nodes.Add("EngineSpend", "发动机转速设置")
 
-                ' All ten flexible sensor keys open the same Frm_Sensor_Config type.
-                ' TreeViewEvents hands the form no index, only the node text through TopLable
-                ' and the form caption.
+                ' All ten flexible sensor keys open the same Frm_Sensor_Config type;
+                ' TreeViewEvents hands it the zero-based sensor index in Tag.
                 TV.Nodes("Config").Nodes("Sensor").Nodes.Add("Flexible Sensor 1", "可编程传感器1")
                 TV.Nodes("Config").Nodes("Sensor").Nodes.Add("Flexible Sensor 2", "可编程传感器2")
                 TV.Nodes("Config").Nodes("Sensor").Nodes.Add("Flexible Sensor 3", "可编程传感器3")
@@ -277,6 +276,7 @@ Public Class APC715N
                 TV.Nodes("Monitor").Nodes.Add("InAndOut Status", "扩展输入输出")
                 TV.Nodes("Monitor").Nodes.Add("AIN8 Status", "扩展AIN8")
                 TV.Nodes("Monitor").Nodes.Add("Event Log and Module Info", "历史记录及模块信息")
+                TV.Nodes("Monitor").Nodes.Add("Remote Control", "远程控制")
 
                 TV.Nodes.Add("Adjust", "数据校准")
                 TV.Nodes("Adjust").Nodes.Add("TimeAdjust", "日期/时间及累计数据")
@@ -363,6 +363,7 @@ Public Class APC715N
                 TV.Nodes("Monitor").Nodes.Add("InAndOut Status", "擴展輸入輸出")
                 TV.Nodes("Monitor").Nodes.Add("AIN8 Status", "擴展AIN8")
                 TV.Nodes("Monitor").Nodes.Add("Event Log and Module Info", "歷史記錄及模塊信息")
+                TV.Nodes("Monitor").Nodes.Add("Remote Control", "遠程控制")
 
                 TV.Nodes.Add("Adjust", "數據校準")
                 TV.Nodes("Adjust").Nodes.Add("TimeAdjust", "日期/時間及累計數據")
@@ -450,6 +451,7 @@ Public Class APC715N
                 TV.Nodes("Monitor").Nodes.Add("InAndOut Status", "Expansion Input/OutPut")
                 TV.Nodes("Monitor").Nodes.Add("AIN8 Status", "Expansion AIN8")
                 TV.Nodes("Monitor").Nodes.Add("Event Log and Module Info", "Event Log and Module Info")
+                TV.Nodes("Monitor").Nodes.Add("Remote Control", "Remote Control")
 
                 TV.Nodes.Add("Adjust", "Module Calibrate")
                 TV.Nodes("Adjust").Nodes.Add("TimeAdjust", "Date/Time and Accumulation")
@@ -498,26 +500,38 @@ Public Class APC715N
                 fr = New Frm_Sensor_Oil
             Case "LevelSensor"
                 fr = New Frm_Sensor_Level
+            ' Flexible sensor, AIN8 sensor, custom period and combined output pages take a
+            ' zero-based index in Tag.
             Case "Flexible Sensor 1"
                 fr = New Frm_Sensor_Config
+                fr.Tag = 0
             Case "Flexible Sensor 2"
                 fr = New Frm_Sensor_Config
+                fr.Tag = 1
             Case "Flexible Sensor 3"
                 fr = New Frm_Sensor_Config
+                fr.Tag = 2
             Case "Flexible Sensor 4"
                 fr = New Frm_Sensor_Config
+                fr.Tag = 3
             Case "Flexible Sensor 5"
                 fr = New Frm_Sensor_Config
+                fr.Tag = 4
             Case "Flexible Sensor 6"
                 fr = New Frm_Sensor_Config
+                fr.Tag = 5
             Case "Flexible Sensor 7"
                 fr = New Frm_Sensor_Config
+                fr.Tag = 6
             Case "Flexible Sensor 8"
                 fr = New Frm_Sensor_Config
+                fr.Tag = 7
             Case "Flexible Sensor 9"
                 fr = New Frm_Sensor_Config
+                fr.Tag = 8
             Case "Flexible Sensor 10"
                 fr = New Frm_Sensor_Config
+                fr.Tag = 9
 
             Case "Engine Temp"
                 fr = New Frm_Temp
@@ -540,22 +554,31 @@ Public Class APC715N
                 fr = New Frm_Out_Relay
             Case "Custom Period 1"
                 fr = New Frm_Out_Delay_User
+                fr.Tag = 0
             Case "Custom Period 2"
                 fr = New Frm_Out_Delay_User
+                fr.Tag = 1
             Case "Custom Period 3"
                 fr = New Frm_Out_Delay_User
+                fr.Tag = 2
             Case "Custom Period 4"
                 fr = New Frm_Out_Delay_User
+                fr.Tag = 3
             Case "Custom Period 5"
                 fr = New Frm_Out_Delay_User
+                fr.Tag = 4
             Case "Custom Period 6"
                 fr = New Frm_Out_Delay_User
+                fr.Tag = 5
             Case "Custom Combined 1-2"
                 fr = New Frm_Out_Relay_Com
+                fr.Tag = 0
             Case "Custom Combined 3-4"
                 fr = New Frm_Out_Relay_Com
+                fr.Tag = 1
             Case "Custom Combined 5-6"
                 fr = New Frm_Out_Relay_Com
+                fr.Tag = 2
             Case "Scheduled Run"
                 fr = New Frm_Start
             Case "Scheduled Not Run"
@@ -578,20 +601,28 @@ Public Class APC715N
                 fr = New Frm_AIN8_Basic
             Case "AIN8Flexible Sensor 1"
                 fr = New Frm_Sensor_Config_AIN8
+                fr.Tag = 0
             Case "AIN8Flexible Sensor 2"
                 fr = New Frm_Sensor_Config_AIN8
+                fr.Tag = 1
             Case "AIN8Flexible Sensor 3"
                 fr = New Frm_Sensor_Config_AIN8
+                fr.Tag = 2
             Case "AIN8Flexible Sensor 4"
                 fr = New Frm_Sensor_Config_AIN8
+                fr.Tag = 3
             Case "AIN8Flexible Sensor 5"
                 fr = New Frm_Sensor_Config_AIN8
+                fr.Tag = 4
             Case "AIN8Flexible Sensor 6"
                 fr = New Frm_Sensor_Config_AIN8
+                fr.Tag = 5
             Case "AIN8Flexible Sensor 7"
                 fr = New Frm_Sensor_Config_AIN8
+                fr.Tag = 6
             Case "AIN8Flexible Sensor 8"
                 fr = New Frm_Sensor_Config_AIN8
+                fr.Tag = 7
             Case "Remote Control"
                 fr = New Frm_Panel
             Case "Monitor", "Engine Status"
@@ -981,7 +1012,7 @@ Public Class APC715N
             xmlw.WriteEndElement()
 
 
-            ' PLC data. Timer, Counter, CycleTimer, CommRT and Data children are numbered from
+            ' PLC data. Timer, Counter, CycleTimer, CommRT, CustomDis and Data children are numbered from
             ' N0000, while Fun starts at N0001. The loader reads all of them by position, so
             ' the numbering does not affect reading.
             xmlw.WriteStartElement("PLC")
@@ -1021,6 +1052,14 @@ Public Class APC715N
             For i = 0 To PLC_CommRT_Data.Length - 1
                 xmlw.WriteStartElement("N" & Format(i, "0000"))
                 xmlw.WriteAttributeString("Value", PLC_CommRT_Data(i))
+                xmlw.WriteEndElement()
+            Next
+            xmlw.WriteEndElement()
+
+            xmlw.WriteStartElement("CustomDis")
+            For i = 0 To PLC_CustomDis_Data.Length - 1
+                xmlw.WriteStartElement("N" & Format(i, "0000"))
+                xmlw.WriteAttributeString("Value", PLC_CustomDis_Data(i))
                 xmlw.WriteEndElement()
             Next
             xmlw.WriteEndElement()
@@ -1315,6 +1354,15 @@ Public Class APC715N
         If Not xmlNodeFunSet Is Nothing Then
             For Each PLC_CommRT In xmlNodeFunSet.ChildNodes
                 PLC_CommRT_Data(TotalCount) = Val(PLC_CommRT.Attributes("Value").Value)
+                TotalCount = TotalCount + 1
+            Next
+        End If
+
+        TotalCount = 0
+        xmlNodeFunSet = xmlDoc.SelectSingleNode("//CustomDis")
+        If Not xmlNodeFunSet Is Nothing Then
+            For Each PLC_Custom As System.Xml.XmlNode In xmlNodeFunSet.ChildNodes
+                PLC_CustomDis_Data(TotalCount) = Val(PLC_Custom.Attributes("Value").Value)
                 TotalCount = TotalCount + 1
             Next
         End If

@@ -7,7 +7,7 @@ Partial Public Class Frm_GensState
     Inherits Form
 
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
         ' The timer stays off while this handler runs, so a slow refresh cannot overlap the next
         ' tick. Finally turns it back on along every path, including after an exception.

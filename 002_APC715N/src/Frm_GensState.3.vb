@@ -392,7 +392,7 @@ Partial Public Class Frm_GensState
     ''' Linguister runs first so the captions captured below are already in the current language.
     ''' InitView restores exactly these texts.
     ''' </summary>
-    Private Sub Frm_GensState_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Frm_GensState_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call Linguister()
         Timer1.Enabled = True
         ConfigSensorStr(0) = Me.LblC_S1.Text
@@ -445,7 +445,7 @@ Partial Public Class Frm_GensState
 
 
     End Sub
-    Private Sub Btn_11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Btn_11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_11.Click, Btn_12.Click, Btn_21.Click, Btn_22.Click, Btn_31.Click, Btn_32.Click, Btn_41.Click, Btn_42.Click, Btn_51.Click, Btn_52.Click, Btn_61.Click, Btn_62.Click, Btn_71.Click, Btn_72.Click, Btn_81.Click, Btn_82.Click, Btn_91.Click, Btn_92.Click, Btn_101.Click, Btn_102.Click
         Try
             ' DirectCast throws if the sender is not a Button, and the Catch below reports that in
             ' a message box.
@@ -525,7 +525,7 @@ Partial Public Class Frm_GensState
         End Try
     End Sub
 
-    Private Sub LblC_41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LblC_41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblC_41.Click
 
     End Sub
 

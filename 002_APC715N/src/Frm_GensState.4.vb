@@ -520,7 +520,7 @@ Partial Public Class Frm_GensState
     ''' PictureBox2 is the button captioned Stop in PictureBox2_MouseEnter. Keep each handler's code
     ''' and that button's caption in step when buttons are moved or copied.
     ''' </summary>
-    Private Sub PictureBox2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PictureBox2_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox2.Click
         DALDARA.Common.ComCmd.RemoteControl = 2
     End Sub
 
@@ -528,21 +528,21 @@ Partial Public Class Frm_GensState
     ''' Auto button, per its tooltip. The codes do not follow the PictureBox numbering, so check
     ''' each against its caption before reusing a handler.
     ''' </summary>
-    Private Sub PictureBox1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PictureBox1_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox1.Click
         DALDARA.Common.ComCmd.RemoteControl = 4
     End Sub
 
     ''' <summary>
     ''' Manual button, per its tooltip.
     ''' </summary>
-    Private Sub PictureBox4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PictureBox4_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox4.Click
         DALDARA.Common.ComCmd.RemoteControl = 5
     End Sub
 
     ''' <summary>
     ''' Adjust (speed mode) button, per its tooltip.
     ''' </summary>
-    Private Sub PictureBox3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PictureBox3_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox3.Click
         DALDARA.Common.ComCmd.RemoteControl = 6
     End Sub
 
@@ -550,14 +550,14 @@ Partial Public Class Frm_GensState
     ''' Start button, per its tooltip. It takes the lowest code even though it is handled after the
     ''' mode buttons.
     ''' </summary>
-    Private Sub PictureBox5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PictureBox5_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox5.Click
         DALDARA.Common.ComCmd.RemoteControl = 1
     End Sub
 
     ''' <summary>
     ''' Alarm reset button, per its tooltip.
     ''' </summary>
-    Private Sub PictureBox9_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PictureBox9_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox9.Click
         DALDARA.Common.ComCmd.RemoteControl = 7
     End Sub
 
@@ -568,7 +568,7 @@ Partial Public Class Frm_GensState
     ''' PictureBox makes CType throw InvalidCastException. A PictureBox missing from this list gets
     ''' no tooltip from here.
     ''' </summary>
-    Private Sub PictureBox2_MouseEnter(sender As System.Object, e As System.EventArgs)
+    Private Sub PictureBox2_MouseEnter(sender As System.Object, e As System.EventArgs) Handles PictureBox2.MouseEnter, PictureBox1.MouseEnter, PictureBox4.MouseEnter, PictureBox3.MouseEnter, PictureBox5.MouseEnter, PictureBox9.MouseEnter, PictureBox14.MouseEnter, PictureBox13.MouseEnter
         Dim pic As PictureBox
         pic = CType(sender, PictureBox)
         Select Case pic.Name
@@ -615,7 +615,7 @@ Partial Public Class Frm_GensState
     ''' Speed raise button, per its tooltip. Raise and drop use 14 and 15, outside the 1 to 7 range
     ''' used by the other buttons.
     ''' </summary>
-    Private Sub PictureBox14_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PictureBox14_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox14.Click
         DALDARA.Common.ComCmd.RemoteControl = 14
     End Sub
 
@@ -623,7 +623,7 @@ Partial Public Class Frm_GensState
     ''' Speed drop button, per its tooltip. It is paired with PictureBox14_Click; the two codes must
     ''' stay distinct or the buttons become indistinguishable.
     ''' </summary>
-    Private Sub PictureBox13_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PictureBox13_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox13.Click
         DALDARA.Common.ComCmd.RemoteControl = 15
     End Sub
 End Class

@@ -19,6 +19,10 @@ Partial Public Class Frm_GensState
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     ''' <summary>
     ''' Friend lets any code in this assembly reach these controls. WithEvents means that assigning
     ''' a new control to one of these fields unhooks every Handles-bound handler from the old
