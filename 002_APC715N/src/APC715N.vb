@@ -647,10 +647,10 @@ Public Class APC715N
         End Select
         If fr Is Nothing Then Exit Sub
         fr.Text = e.Node.Text
-        ' These layout settings override whatever the form's designer set. Every page sizes to
-        ' its content and scrolls when it does not fit.
+        ' These layout settings override whatever the form's designer set. A maximized page
+        ' scrolls rather than sizing itself to its contents: under Mono a maximized MDI child
+        ' that also sizes itself is resized without end.
         fr.AutoScroll = True
-        fr.AutoSize = True
         fr.AutoSizeMode = Windows.Forms.AutoSizeMode.GrowAndShrink
 
         ' MdiParent must be set before Show for the page to open inside Frm_MDI. With the

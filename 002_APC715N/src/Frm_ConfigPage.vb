@@ -102,7 +102,7 @@ Public Class Frm_ConfigPage
 
     Private Sub ShowWatches()
         For Each w In Watches
-            w.Key.Text = w.Key.Tag & ": " & w.Value()
+            w.Key.Text = w.Key.Tag & ": " & w.Value.Invoke()
         Next
     End Sub
 

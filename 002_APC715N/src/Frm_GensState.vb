@@ -302,18 +302,18 @@ Partial Public Class Frm_GensState
     Public Alarms5Str As String()
     ''' <summary>
     ''' Private, so only code in this class can fill these arrays, including its other partial
-    ''' parts. Like the alarm arrays, each stays Nothing until assigned, and any loop over one needs
-    ''' it set first.
+    ''' parts. Load keeps the designer captions in them: ten sensors, inputs and outputs, five
+    ''' maintenance and alarm labels.
     ''' </summary>
-    Private ConfigSensorStr As String()
+    Private ConfigSensorStr(9) As String
     ''' <summary>
-    ''' "InputStr() As String" declares the same one-dimensional String array type as "As String()"
+    ''' "InputStr(9) As String" declares the same one-dimensional String array type as the one
     ''' above. The different placement of the parentheses changes nothing.
     ''' </summary>
-    Private InputStr() As String
-    Private OutputStr() As String
-    Private WHStr() As String
-    Private AlarmLbl() As String
+    Private InputStr(9) As String
+    Private OutputStr(9) As String
+    Private WHStr(4) As String
+    Private AlarmLbl(4) As String
 
 
 End Class
