@@ -15,7 +15,7 @@ Public Class StandIn
         Port = CType(l.LocalEndpoint, Net.IPEndPoint).Port
         l.Stop()
         Dim exe As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ControllerStandIn.exe")
-        Proc = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & Port) With {.UseShellExecute = False})
+        Proc = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & Port) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         For i = 1 To 200
             Try
                 Using c As New Net.Sockets.TcpClient("127.0.0.1", Port)
