@@ -49,6 +49,16 @@ Public Class APC715NSupportTests
     End Sub
 
     <Fact>
+    Public Sub MainWorkPollsTheMonitorBlock()
+        Using New StandIn()
+            WorkNum = 1
+            MainWork_APC715N()
+            Assert.Equal(1500US, RealTimeData(0))
+            Assert.Equal(CUShort(NewFontVer), RealTimeData(171))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PLCImageWrittenIsReadBack()
         Using New StandIn()
             RealTimeData(171) = NewFontVer
