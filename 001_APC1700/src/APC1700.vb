@@ -313,22 +313,33 @@ Public Class APC1700
                 fr = New Frm_Output()
             Case "Custom Period 1"
                 fr = New Frm_Out_Delay_User()
+                ' Custom period and combined pages take a zero-based index in Tag, as the flexible
+                ' sensor pages do.
+                fr.Tag = 0
             Case "Custom Period 2"
                 fr = New Frm_Out_Delay_User()
+                fr.Tag = 1
             Case "Custom Period 3"
                 fr = New Frm_Out_Delay_User()
+                fr.Tag = 2
             Case "Custom Period 4"
                 fr = New Frm_Out_Delay_User()
+                fr.Tag = 3
             Case "Custom Period 5"
                 fr = New Frm_Out_Delay_User()
+                fr.Tag = 4
             Case "Custom Period 6"
                 fr = New Frm_Out_Delay_User()
+                fr.Tag = 5
             Case "Custom Combined 1-2"
                 fr = New Frm_Out_Relay_Com()
+                fr.Tag = 0
             Case "Custom Combined 3-4"
                 fr = New Frm_Out_Relay_Com()
+                fr.Tag = 1
             Case "Custom Combined 5-6"
                 fr = New Frm_Out_Relay_Com()
+                fr.Tag = 2
             Case "Scheduled Run"
                 fr = New Frm_Start()
             Case "Scheduled Not Run"

@@ -118,7 +118,7 @@ Public Class Frm_Maintain
         Dim tmp As TextBox = CType(sender, TextBox)
         ' The placeholder is exempt from the 18 limit check.
         If Not tmp.Text = Info(ParaSet_APC1700.info_Text.输入维护标签) Then
-            DALDARA.SharedFun.ChkTxtMaxByte(tmp, 18)
+            Common_APC1700.ChkTxtMaxByte(tmp, 18)
         End If
 
     End Sub

@@ -1,5 +1,170 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Frm_Monitor
     Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox14 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents ListBox5 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents Lbl_Alarm4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Alarm5 As System.Windows.Forms.Label
+    Friend WithEvents ListBox4 As System.Windows.Forms.ListBox
+    Friend WithEvents Lbl_Alarm1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblV_55 As System.Windows.Forms.Label
+    Friend WithEvents LblC_55 As System.Windows.Forms.Label
+    Friend WithEvents LblV_54 As System.Windows.Forms.Label
+    Friend WithEvents LblC_54 As System.Windows.Forms.Label
+    Friend WithEvents LblC_53 As System.Windows.Forms.Label
+    Friend WithEvents LblC_51 As System.Windows.Forms.Label
+    Friend WithEvents LblC_52 As System.Windows.Forms.Label
+    Friend WithEvents LblV_53 As System.Windows.Forms.Label
+    Friend WithEvents LblV_51 As System.Windows.Forms.Label
+    Friend WithEvents LblV_52 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblC_102 As System.Windows.Forms.Label
+    Friend WithEvents LblV_102 As System.Windows.Forms.Label
+    Friend WithEvents LblC_101 As System.Windows.Forms.Label
+    Friend WithEvents LblV_101 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents Btn_42 As System.Windows.Forms.Button
+    Friend WithEvents Btn_32 As System.Windows.Forms.Button
+    Friend WithEvents Btn_22 As System.Windows.Forms.Button
+    Friend WithEvents LblC_Start As System.Windows.Forms.Label
+    Friend WithEvents Btn_12 As System.Windows.Forms.Button
+    Friend WithEvents Pic_Start As System.Windows.Forms.PictureBox
+    Friend WithEvents Btn_41 As System.Windows.Forms.Button
+    Friend WithEvents Btn_31 As System.Windows.Forms.Button
+    Friend WithEvents Btn_21 As System.Windows.Forms.Button
+    Friend WithEvents Btn_11 As System.Windows.Forms.Button
+    Friend WithEvents Panel_Output As System.Windows.Forms.Panel
+    Friend WithEvents Pic_Output1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic_Output2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic_Output3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic_Output4 As System.Windows.Forms.PictureBox
+    Friend WithEvents LblC_84 As System.Windows.Forms.Label
+    Friend WithEvents LblC_83 As System.Windows.Forms.Label
+    Friend WithEvents LblC_81 As System.Windows.Forms.Label
+    Friend WithEvents LblC_82 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Pic_Stop As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel_Input As System.Windows.Forms.Panel
+    Friend WithEvents Pic_Input1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic_Input2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic_Input3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic_Input4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic_Input5 As System.Windows.Forms.PictureBox
+    Friend WithEvents LblC_45 As System.Windows.Forms.Label
+    Friend WithEvents LblC_44 As System.Windows.Forms.Label
+    Friend WithEvents LblC_43 As System.Windows.Forms.Label
+    Friend WithEvents LblC_41 As System.Windows.Forms.Label
+    Friend WithEvents LblC_42 As System.Windows.Forms.Label
+    Friend WithEvents LblC_411 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblC_1203 As System.Windows.Forms.Label
+    Friend WithEvents LblV_1210 As System.Windows.Forms.Label
+    Friend WithEvents LblV_1209 As System.Windows.Forms.Label
+    Friend WithEvents LblV_1208 As System.Windows.Forms.Label
+    Friend WithEvents LblV_1207 As System.Windows.Forms.Label
+    Friend WithEvents LblV_1206 As System.Windows.Forms.Label
+    Friend WithEvents LblV_1205 As System.Windows.Forms.Label
+    Friend WithEvents LblV_1204 As System.Windows.Forms.Label
+    Friend WithEvents LblV_1201 As System.Windows.Forms.Label
+    Friend WithEvents LblC_1202 As System.Windows.Forms.Label
+    Friend WithEvents LblC_1210 As System.Windows.Forms.Label
+    Friend WithEvents LblC_1209 As System.Windows.Forms.Label
+    Friend WithEvents LblC_1208 As System.Windows.Forms.Label
+    Friend WithEvents LblC_1207 As System.Windows.Forms.Label
+    Friend WithEvents LblC_1206 As System.Windows.Forms.Label
+    Friend WithEvents LblC_1205 As System.Windows.Forms.Label
+    Friend WithEvents LblC_1204 As System.Windows.Forms.Label
+    Friend WithEvents LblC_1201 As System.Windows.Forms.Label
+    Friend WithEvents LblV_1202 As System.Windows.Forms.Label
+    Friend WithEvents LblV_1203 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblV_113 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents LblC_112 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents LblC_111 As System.Windows.Forms.Label
+    Friend WithEvents LblV_112 As System.Windows.Forms.Label
+    Friend WithEvents LblV_111 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents LblV_26 As System.Windows.Forms.Label
+    Friend WithEvents LblC_26 As System.Windows.Forms.Label
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents LblV_25 As System.Windows.Forms.Label
+    Friend WithEvents LblC_25 As System.Windows.Forms.Label
+    Friend WithEvents PanelLblC_24 As System.Windows.Forms.Panel
+    Friend WithEvents LblV_24 As System.Windows.Forms.Label
+    Friend WithEvents LblC_24 As System.Windows.Forms.Label
+    Friend WithEvents PanelLblC_23 As System.Windows.Forms.Panel
+    Friend WithEvents LblC_23 As System.Windows.Forms.Label
+    Friend WithEvents LblV_23 As System.Windows.Forms.Label
+    Friend WithEvents PanelLblC_22 As System.Windows.Forms.Panel
+    Friend WithEvents LblC_22 As System.Windows.Forms.Label
+    Friend WithEvents LblV_22 As System.Windows.Forms.Label
+    Friend WithEvents PanelLblC_21 As System.Windows.Forms.Panel
+    Friend WithEvents LblC_21 As System.Windows.Forms.Label
+    Friend WithEvents LblV_21 As System.Windows.Forms.Label
+    Friend WithEvents PanelLblC_20 As System.Windows.Forms.Panel
+    Friend WithEvents LblC_20 As System.Windows.Forms.Label
+    Friend WithEvents LblV_20 As System.Windows.Forms.Label
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents LblC_64 As System.Windows.Forms.Label
+    Friend WithEvents LblV_64 As System.Windows.Forms.Label
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents LblC_63 As System.Windows.Forms.Label
+    Friend WithEvents LblV_63 As System.Windows.Forms.Label
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents LblC_62 As System.Windows.Forms.Label
+    Friend WithEvents LblV_62 As System.Windows.Forms.Label
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents LblC_61 As System.Windows.Forms.Label
+    Friend WithEvents LblV_61 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents LblC_60 As System.Windows.Forms.Label
+    Friend WithEvents LblV_60 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblV_13 As System.Windows.Forms.Label
+    Friend WithEvents LblV_11 As System.Windows.Forms.Label
+    Friend WithEvents LblC_12 As System.Windows.Forms.Label
+    Friend WithEvents LblC_13 As System.Windows.Forms.Label
+    Friend WithEvents LblC_11 As System.Windows.Forms.Label
+    Friend WithEvents LblV_12 As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  

@@ -5,7 +5,7 @@ Partial Public Class Frm_Monitor
 
 #Region "定时刷新监控"
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim AlarmCount As Byte = 0, WarnCount As Byte = 0
         ' The timer is stopped while a tick runs, so a slow read cannot start a second overlapping
         ' refresh. The Finally block turns it back on, including after the early Exit Sub and
@@ -601,6 +601,171 @@ Partial Public Class Frm_Monitor
         End Try
     End Sub
 
+#End Region
+
+#Region "界面初始化"
+    ''' <summary>Tank capacity (Config_1300 place 334), for the fuel level in litres.</summary>
+    Private Capacity As UShort
+    ''' <summary>
+    ''' Captions as the designer sets them, caught at Load: the text a sensor, input, output or
+    ''' maintenance row falls back to when the controller gives it none, and the alarm captions.
+    ''' </summary>
+    Private ConfigSensorStr(4) As String
+    Private InputStr(4) As String
+    Private OutputStr(3) As String
+    Private WHStr(9) As String
+    Private AlarmLbl(4) As String
+    ''' <summary>The shutdown and warning lists last shown; a tick rebuilds a list only when it differs.</summary>
+    Private Alarms1Str(20) As String
+    Private Alarms4Str(20) As String
+
+    Private Sub Frm_Monitor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim Sensors() As Label = {LblC_60, LblC_61, LblC_62, LblC_63, LblC_64}
+        Dim Inputs() As Label = {LblC_41, LblC_42, LblC_43, LblC_44, LblC_45}
+        Dim Outputs() As Label = {LblC_81, LblC_82, LblC_83, LblC_84}
+        Dim Maintains() As Label = {LblC_1201, LblC_1202, LblC_1203, LblC_1204, LblC_1205, LblC_1206, LblC_1207, LblC_1208, LblC_1209, LblC_1210}
+        For i As Integer = 0 To 4
+            ConfigSensorStr(i) = Sensors(i).Text
+            InputStr(i) = Inputs(i).Text
+        Next
+        For i As Integer = 0 To 3
+            OutputStr(i) = Outputs(i).Text
+        Next
+        For i As Integer = 0 To 9
+            WHStr(i) = Maintains(i).Text
+        Next
+        AlarmLbl(0) = Lbl_Alarm1.Text
+        AlarmLbl(3) = Lbl_Alarm4.Text
+        AlarmLbl(4) = Lbl_Alarm5.Text
+        Timer1.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Puts every value back to its placeholder while the link is down: "- - -" for each value
+    ''' label, XX for date and time, open contacts and dark lamps, the captions caught at Load, and
+    ''' the alarm lists hidden.
+    ''' </summary>
+    Private Sub InitView()
+        ClearValues(Me)
+        LblV_101.Text = "XX-XX-XX"
+        LblV_102.Text = "XX:XX:XX"
+        For Each PicBox As PictureBox In Panel_Input.Controls
+            PicBox.Image = My.Resources.开关_断
+        Next
+        Pic_Stop.Image = My.Resources.急停_断
+        For Each PicBox As PictureBox In Panel_Output.Controls
+            PicBox.Image = My.Resources.Green_Ulight
+        Next
+        Pic_Start.Image = My.Resources.Green_Ulight
+        LblC_41.Text = InputStr(0)
+        LblC_42.Text = InputStr(1)
+        LblC_43.Text = InputStr(2)
+        LblC_44.Text = InputStr(3)
+        LblC_45.Text = InputStr(4)
+        LblC_81.Text = OutputStr(0)
+        LblC_82.Text = OutputStr(1)
+        LblC_83.Text = OutputStr(2)
+        LblC_84.Text = OutputStr(3)
+        ListBox1.Visible = False
+        ListBox4.Visible = False
+        ListBox5.Visible = False
+        Lbl_Alarm1.Visible = False
+        Lbl_Alarm4.Visible = False
+        Lbl_Alarm5.Visible = False
+    End Sub
+
+    Private Sub ClearValues(ByVal Parent As Control)
+        For Each c As Control In Parent.Controls
+            If TypeOf c Is Label AndAlso c.Name.StartsWith("LblV") Then c.Text = "- - -"
+            ClearValues(c)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Input text for the function set at place Index of Config_1700: the table text without its
+    ''' "NN:" number, after the input number. Function 0 is user configured and shows the
+    ''' controller's label when it has one.
+    ''' </summary>
+    Private Function GetInputString(ByVal Index As Mod_Enum_APC1700.Config_Input, ByVal MonitorStr As String, ByVal ID As Byte) As String
+        Dim tempstr As String = Common_APC1700.GetLanString(Define_APC1700.BigConfig_1700.ConfigList(Index).ModValue, ParaSet_APC1700.Input_C, ParaSet_APC1700.Input_TW, ParaSet_APC1700.Input_E)
+        tempstr = ID & "  " & Strings.Mid(tempstr, 4, tempstr.Length - 3)
+        If Define_APC1700.BigConfig_1700.ConfigList(Index).ModValue = 0 Then
+            Return IIf(Trim(MonitorStr) = "", tempstr, ID & "  " & MonitorStr)
+        Else
+            Return tempstr
+        End If
+    End Function
+
+    ''' <summary>Output text for the function set at place Index of Config_1900, without its "NNN " number.</summary>
+    Private Function GetOutputString(ByVal Index As Mod_Enum_APC1700.Config_Output, ByVal ID As Byte) As String
+        Dim tempstr As String = Common_APC1700.GetLanString(Define_APC1700.BigConfig_1900.ConfigList(Index).ModValue, ParaSet_APC1700.Output_C, ParaSet_APC1700.Output_TW, ParaSet_APC1700.Output_E)
+        Return ID & "  " & Strings.Mid(tempstr, 5, tempstr.Length - 4)
+    End Function
+
+    ''' <summary>Shows an output's close and open buttons only while it is set to 024 remote control.</summary>
+    Private Sub RemoteOutput(ByVal Index As Mod_Enum_APC1700.Config_Output, ByVal btn1 As Button, ByVal btn2 As Button)
+        Dim Remote As Boolean = (Define_APC1700.BigConfig_1900.ConfigList(Index).ModValue = 24)
+        btn1.Visible = Remote : btn2.Visible = Remote
+    End Sub
+
+    ''' <summary>
+    ''' The remote buttons of outputs 1 to 4 send codes 21 to 24; the second button of a pair clears
+    ''' RemoteContorlFlag, so the two differ only by that flag.
+    ''' </summary>
+    Private Sub Btn_11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_11.Click, Btn_12.Click, Btn_21.Click, Btn_22.Click, Btn_31.Click, Btn_32.Click, Btn_41.Click, Btn_42.Click
+        Dim Pairs() As Button = {Btn_11, Btn_12, Btn_21, Btn_22, Btn_31, Btn_32, Btn_41, Btn_42}
+        Dim n As Integer = Array.IndexOf(Pairs, sender)
+        Define_APC1700.RemoteContorlFlag = IIf(n Mod 2 = 0, 1, 0)
+        If Not Define_APC1700.WorkNum = 4 Then Define_APC1700.WorkNum = 3
+        Common.ComCmd.RemoteControl = 21 + n \ 2
+    End Sub
+
+    ''' <summary>
+    ''' Shows a flexible sensor's reading by its type (Config_1300 place SensorType: 1 temperature,
+    ''' 2 pressure, 3 level, where display unit 0 is percent and any other litres). With the sensor
+    ''' or its curve off both labels are disabled and the value shows "- - -". 32767 and 32766 are
+    ''' markers, shown as "++++" and "####". DoublePoint shows the reading in hundredths.
+    ''' </summary>
+    Private Sub ReadConfigSensor(ByVal SensorType As Mod_Enum_APC1700.Config_Sensor, ByVal CurveType As Mod_Enum_APC1700.Config_Sensor,
+                                 ByVal Unit As Mod_Enum_APC1700.Config_Sensor, ByVal SensorValue As Mod_Enum_APC1700.JianKong,
+                                 ByVal LblC As Label, ByVal LblV As Label, ByVal DoublePoint As Boolean)
+        If (Define_APC1700.BigConfig_1300.ConfigList(CurveType).ModValue = 0) Or (Define_APC1700.BigConfig_1300.ConfigList(SensorType).ModValue = 0) Then
+            LblC.Enabled = False : LblV.Enabled = False : LblV.Text = "- - -"
+            Exit Sub
+        End If
+        LblC.Enabled = True : LblV.Enabled = True
+        Dim Raw As UShort = Define_APC1700.RealTimeData(SensorValue)
+        Dim v As Double = Common_APC1700.Cint16(Raw)
+        If DoublePoint Then v /= 100
+        Dim Units() As String
+        Select Case Define_APC1700.BigConfig_1300.ConfigList(SensorType).ModValue
+            Case 1
+                Units = {"°C", "°F"}
+            Case 2
+                Units = {"kPa", "Bar", "Psi"}
+            Case 3
+                Units = {IIf(Define_APC1700.BigConfig_1300.ConfigList(Unit).ModValue = 0, "%", "L")}
+            Case Else
+                Units = {""}
+        End Select
+        Dim Text As String = ""
+        For Each u As String In Units
+            If Raw = 32767 Then
+                Text &= "++++" & u & ","
+            ElseIf Raw = 32766 Then
+                Text &= "####" & u & ","
+            ElseIf u = "°F" Then
+                Text &= Format(32 + v * 1.8, "###") & u & ","
+            ElseIf u = "Bar" Then
+                Text &= Format(v / 100, "0.00") & u & ","
+            ElseIf u = "Psi" Then
+                Text &= Format(v * 0.145, "0.00") & u & ","
+            Else
+                Text &= v & u & ","
+            End If
+        Next
+        LblV.Text = Text.TrimEnd(","c)
+    End Sub
 #End Region
 
 End Class

@@ -62,7 +62,7 @@ Public Class Frm_Stop
                 Case 1  '每周
                     ' The weekday is stored as the list index itself, with no offset.
                     ComboBox3.SelectedIndex = Define_APC1700.BigConfig_2300.ConfigList(211).IndataValue
-                Case 3
+                Case 2  '一次
                     Panel5.Top = ComboBox3.Top - 5
             End Select
             ' Hour and minute are stored as the list index, so they must be 0-23 and 0-59.
