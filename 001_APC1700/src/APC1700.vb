@@ -20,6 +20,7 @@ Public Class APC1700
     Sub New(ByVal _Name As String, Optional ByVal ifSetContrName As Boolean = True, Optional ByVal ifSetInitvalue As Boolean = True)
         If ifSetContrName Then ContrConfigName = _Name
         ContrMonitorName = _Name
+        Define_APC1700.ContrConfig = New APC1700Controller(_Name, "APC1700")
         If ifSetInitvalue Then
             InitValue_APC1700.SetInitvalue()
             Clear_Config_String()

@@ -696,11 +696,11 @@ ErrorHand1:
                     EventRecord(RP).EventType = Info(ParaSet_APC1700.info_Text.开停机事件)
                     ' The text index is not range-checked, so an index beyond the table raises an
                     ' exception out of this function.
-                    Mdata = APC1700Function.GetLanString(InData(i) Mod 256, ParaSet_APC1700.StartEvent_C, ParaSet_APC1700.StartEvent_TW, ParaSet_APC1700.StartEvent_E)
+                    Mdata = Common_APC1700.GetLanString(InData(i) Mod 256, ParaSet_APC1700.StartEvent_C, ParaSet_APC1700.StartEvent_TW, ParaSet_APC1700.StartEvent_E)
                     EventRecord(RP).EventVal = " "
                 Case &H1
                     EventRecord(RP).EventType = Info(ParaSet_APC1700.info_Text.停机报警事件)
-                    Mdata = APC1700Function.GetLanString(InData(i) Mod 256, ParaSet_APC1700.ShutDown_C_real, ParaSet_APC1700.ShutDown_TW_real, ParaSet_APC1700.ShutDown_E_real)
+                    Mdata = Common_APC1700.GetLanString(InData(i) Mod 256, ParaSet_APC1700.ShutDown_C_real, ParaSet_APC1700.ShutDown_TW_real, ParaSet_APC1700.ShutDown_E_real)
                     If InData(i) Mod 256 = 1 Or InData(i) Mod 256 = 2 Then
                         ' The value word is stored with its bytes swapped: &HF401 reads as 1 × 256
                         ' + &HF4 = 500. Items 1–2 show rpm, 17–18 ℃ and 21–22 kPa; other items

@@ -6,9 +6,13 @@ Imports System.Windows.Forms
 ''' by one form is seen by every other form.
 ''' </summary>
 Module Define_APC1700
-    Public WithEvents fr As New Form
     Public CancelFlag As Boolean = False     '是否响应鼠标右键
-    Public ProgressBar As ToolStripProgressBar    '进度条
+    ''' <summary>The main window's progress bar, DALDARA.Common.ProgressBar.</summary>
+    Public ReadOnly Property ProgressBar As ToolStripProgressBar    '进度条
+        Get
+            Return DALDARA.Common.ProgressBar
+        End Get
+    End Property
     Public ContrConfig As APC1700Controller           '控制器实体类
     Public BigConfig_1000 As APC1700RWConfig
     Public BigConfig_1100 As APC1700RWConfig
@@ -49,7 +53,6 @@ Module Define_APC1700
     Public Config_string As _Config_string
     Public Monitor_string As _Monitor_string
     Public NewFontVer As UShort = 0
-    Public WStrWordUcodeFlag As Boolean
     Public WriteModemFlag As Boolean
     ''' <summary>
     ''' &amp;H2710 is 10000 in decimal.
@@ -192,10 +195,6 @@ Module Define_APC1700
         Const ChineseUcodeWrite_Addr As ULong = 134463488 '小文字
         Const FixCount_Addr As ULong = 15000
         Public Shared ByteNum As String = ""
-        ''' <summary>
-        ''' This is a different flag from the module-level WStrWordUcodeFlag. Setting one leaves the
-        ''' other unchanged.
-        ''' </summary>
         Public Shared WStrWordUcodeFlag As Boolean
         Public Shared WriteChinese As Boolean
         Public Shared WriteOther As Boolean

@@ -877,7 +877,7 @@ Module MainFun_APC1700
                 ZK.NewZK_Num = 0
                 ZK.NewZK_Str = ""
                 ZK.NewZK_Unicode = ""
-                WStrWordUcodeFlag = True
+                ZK.WStrWordUcodeFlag = True
                 Return False
             Else
                 ZK.NewZK_Num = InData(1)
