@@ -1345,7 +1345,7 @@ OutP:
                 End If
             Next
             '----------------------------------------------------------------------
-            If ReadWriteZiKu(0, 10, IIf(ZK.StrDefaultNum >= 256, &H803E000UL, &H803C800UL), Len(ZK.ByteNum) / 2, ZK.ByteNum) = False Then
+            If ReadWriteZiKu(0, 10, IIf(ZK.StrDefaultNum >= 256, &H803E000UL, &H803C800UL), Len(ZK.ByteNum), ZK.ByteNum) = False Then
 
                 WorkNum = 0
                 Exit Sub
@@ -1362,7 +1362,6 @@ OutP:
                 End If
             Next
         ElseIf ZK.WriteOther Then
-            ' This path passes the full hex-digit length of ByteNum.
             If ReadWriteZiKu(0, 10, &H803F800, Len(ZK.ByteNum), ZK.ByteNum) = False Then
                 MsgBox(Info(info_Text.写入数据失败))
                 WorkNum = 0
@@ -1422,7 +1421,7 @@ OutP:
                 End If
             Next
 
-            If ReadWriteZiKu(0, 10, &H803C000, Len(ZK.StrWordUcode) / 2, ZK.StrWordUcode) = False Then
+            If ReadWriteZiKu(0, 10, &H803C000, Len(ZK.StrWordUcode), ZK.StrWordUcode) = False Then
                 MsgBox(Info(info_Text.写入数据失败))
                 WorkNum = 0
                 Exit Sub
@@ -1500,7 +1499,7 @@ OutP:
         ZK.ByteNum = ZK.MenuString
         '---MenuString超过4096字节的时候，需要分包数据来写----
 
-        Kp = Len(ZK.ByteNum) / 2 / 2048
+        Kp = Math.Ceiling(Len(ZK.ByteNum) / 2 / 2048)
 
         If ((Len(ZK.ByteNum) / 2) Mod 2048) = 0 Then
             If ReadWriteZiKu(0, 9, &H8037000, 0) = False Then
