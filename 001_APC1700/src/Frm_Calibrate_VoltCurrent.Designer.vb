@@ -1,5 +1,104 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Frm_Calibrate_VoltCurrent
     Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button_s4 As System.Windows.Forms.Button
+    Friend WithEvents RadioButton21 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton23 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton22 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button_spqyl As System.Windows.Forms.Button
+    Friend WithEvents RadioButton01 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton03 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton02 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button_s3 As System.Windows.Forms.Button
+    Friend WithEvents RadioButton11 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton13 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton12 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Dtp_31 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Cbo_31 As System.Windows.Forms.ComboBox
+    Friend WithEvents Btn_32 As System.Windows.Forms.Button
+    Friend WithEvents LblV_31 As System.Windows.Forms.Label
+    Friend WithEvents LblV_32 As System.Windows.Forms.Label
+    Friend WithEvents Btn_31 As System.Windows.Forms.Button
+    Friend WithEvents LblC_32 As System.Windows.Forms.Label
+    Friend WithEvents LblC_31 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents LblV_16 As System.Windows.Forms.Label
+    Friend WithEvents LblV_15 As System.Windows.Forms.Label
+    Friend WithEvents LblV_14 As System.Windows.Forms.Label
+    Friend WithEvents LblV_13 As System.Windows.Forms.Label
+    Friend WithEvents LblV_12 As System.Windows.Forms.Label
+    Friend WithEvents LblV_11 As System.Windows.Forms.Label
+    Friend WithEvents Btn_Init_1 As System.Windows.Forms.Button
+    Friend WithEvents Btn_All_1 As System.Windows.Forms.Button
+    Friend WithEvents NumericUpDown16 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown15 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown14 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown13 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Btn_16 As System.Windows.Forms.Button
+    Friend WithEvents Btn_15 As System.Windows.Forms.Button
+    Friend WithEvents Btn_14 As System.Windows.Forms.Button
+    Friend WithEvents Btn_13 As System.Windows.Forms.Button
+    Friend WithEvents LblC_16 As System.Windows.Forms.Label
+    Friend WithEvents LblC_15 As System.Windows.Forms.Label
+    Friend WithEvents LblC_14 As System.Windows.Forms.Label
+    Friend WithEvents LblC_13 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown12 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Btn_12 As System.Windows.Forms.Button
+    Friend WithEvents LblC_12 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown11 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Btn_11 As System.Windows.Forms.Button
+    Friend WithEvents LblC_11 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Btn_Init_2 As System.Windows.Forms.Button
+    Friend WithEvents Btn_All_2 As System.Windows.Forms.Button
+    Friend WithEvents NumericUpDown23 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Btn_23 As System.Windows.Forms.Button
+    Friend WithEvents LblV_23 As System.Windows.Forms.Label
+    Friend WithEvents LblC_23 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown21 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Btn_21 As System.Windows.Forms.Button
+    Friend WithEvents LblV_21 As System.Windows.Forms.Label
+    Friend WithEvents LblC_21 As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  

@@ -1,7 +1,12 @@
 Module MainFun_APC1700
     'write config and realtimedata
     Dim APC615InPW As New InPW
-    Dim APC615Frm_Event As New Frm_Event
+    ''' <summary>The event log page on screen, or a hidden one while another page is open.</summary>
+    Private ReadOnly Property APC615Frm_Event As Frm_Event
+        Get
+            Return If(TryCast(DALDARA.Common.fr, Frm_Event), New Frm_Event)
+        End Get
+    End Property
     Public Sub MainWork_APC715N()
         WorkNum += 1
         ' This check runs after the increment, so while WriteJZData is nonzero every pass runs

@@ -10,11 +10,12 @@ Imports APC1700.USB_HID_APC1700
 
 Module RWWords_APC1700
 
-    ''' <summary>
-    ''' A module-level instance created here; enabling Button2 in WriteFlashString affects only this
-    ''' instance.
-    ''' </summary>
-    Dim APC615Frm_Translate As New Frm_Translate
+    ''' <summary>The language pack page on screen, or a hidden one while another page is open.</summary>
+    Private ReadOnly Property APC615Frm_Translate As Frm_Translate
+        Get
+            Return If(TryCast(DALDARA.Common.fr, Frm_Translate), New Frm_Translate)
+        End Get
+    End Property
 
     ''' <summary>
     ''' Offsets must match Set_Config_string_Position. Each string spans 10 registers, so sensor
@@ -1489,7 +1490,7 @@ OutP:
 
     ''' <summary>
     ''' Same target as WriteFlashStringNew, but sends 9/1 for each 2048-byte block first. Failures
-    ''' re-enable Button2 on this module's own Frm_Translate instance.
+    ''' re-enable Button2 of the language pack page.
     ''' </summary>
     Sub WriteFlashString()
 
