@@ -392,8 +392,9 @@ Public Class APC1700
         If fr Is Nothing Then
         Else
             fr.Text = e.Node.Text
+            ' A maximized page scrolls rather than sizing itself to its contents: under Mono a
+            ' maximized MDI child that also sizes itself is resized without end.
             fr.AutoScroll = True
-            fr.AutoSize = True
             fr.AutoSizeMode = AutoSizeMode.GrowAndShrink
             ' The page becomes a maximized MDI child without a control box, so it is replaced only
             ' by selecting another node.

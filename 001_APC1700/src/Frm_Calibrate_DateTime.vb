@@ -8,7 +8,7 @@
 Public Class Frm_Calibrate_DateTime
     Inherits Form
 
-    Private ReadOnly Rows As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .AutoScroll = True}
+    Private ReadOnly Rows As New FlowLayoutPanel With {.FlowDirection = FlowDirection.TopDown, .WrapContents = False, .AutoSize = True}
     Private ReadOnly Groups As New Dictionary(Of Button, UserControl.EditConfig_())
 
     Public Sub New()

@@ -9,14 +9,15 @@ Partial Public Class Frm_Event
     Inherits Form
     Friend WithEvents Button1 As New Button With {.AutoSize = True}
     Friend WithEvents Button2 As New Button With {.AutoSize = True}
-    Friend ListView1 As New ListView With {.Dock = DockStyle.Fill, .View = View.Details, .FullRowSelect = True}
+    Friend ListView1 As New ListView With {.Size = New Size(760, 400), .View = View.Details, .FullRowSelect = True}
     Friend Label1 As New Label With {.AutoSize = True}
 
     Public Sub New()
-        Dim Bar As New FlowLayoutPanel With {.Dock = DockStyle.Top, .AutoSize = True}
+        Dim Bar As New FlowLayoutPanel With {.AutoSize = True}
         Bar.Controls.AddRange(New Control() {Button1, Button2, Label1})
-        Controls.Add(ListView1)
-        Controls.Add(Bar)
+        Dim Page As New FlowLayoutPanel With {.FlowDirection = FlowDirection.TopDown, .WrapContents = False, .AutoSize = True}
+        Page.Controls.AddRange(New Control() {Bar, ListView1})
+        Controls.Add(Page)
     End Sub
 
     Private Sub Frm_Event_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load

@@ -9,7 +9,7 @@
 Public Class Frm_RegisterPage
     Inherits Form
 
-    Private ReadOnly Rows As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .AutoScroll = True}
+    Private ReadOnly Rows As New FlowLayoutPanel With {.FlowDirection = FlowDirection.TopDown, .WrapContents = False, .AutoSize = True}
     Private ReadOnly Edits As New List(Of KeyValuePair(Of APC1700Config, UserControl.EditConfig_))
     Private ReadOnly Labels As New List(Of KeyValuePair(Of String, TextBox))
 
@@ -79,8 +79,9 @@ Public Class Frm_RegisterPage
         For Each Edit In Edits
             Edit.Key.IndataValue = Edit.Value.CValue
         Next
-        ' Config_string is a structure: the field is set on a boxed copy that then replaces it.
-        Dim Strings As Object = Config_string
+        ' Config_string is a structure: the field is set on a boxed copy that then replaces it. The
+        ' box is typed ValueType, since VB would pass a copy of one held As Object.
+        Dim Strings As ValueType = Config_string
         For Each Lbl In Labels
             GetType(_Config_string).GetField(Lbl.Key).SetValue(Strings, Lbl.Value.Text)
         Next

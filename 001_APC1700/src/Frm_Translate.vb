@@ -6,12 +6,13 @@
 ''' </summary>
 Partial Public Class Frm_Translate
     Inherits Form
-    Friend WithEvents Button2 As New Button With {.Dock = DockStyle.Top}
-    Friend TextBox1 As New TextBox With {.Dock = DockStyle.Fill, .Multiline = True, .ScrollBars = ScrollBars.Vertical}
+    Friend WithEvents Button2 As New Button With {.AutoSize = True}
+    Friend TextBox1 As New TextBox With {.Size = New Size(400, 300), .Multiline = True, .ScrollBars = ScrollBars.Vertical}
 
     Public Sub New()
-        Controls.Add(TextBox1)
-        Controls.Add(Button2)
+        Dim Page As New FlowLayoutPanel With {.FlowDirection = FlowDirection.TopDown, .WrapContents = False, .AutoSize = True}
+        Page.Controls.AddRange(New Control() {Button2, TextBox1})
+        Controls.Add(Page)
         Button2.Text = IIf(Language = _Language.English, "Write Language Pack", IIf(Language = _Language.TraditionalChinese, "寫入語言包", "写入语言包"))
     End Sub
 

@@ -1,0 +1,81 @@
+Imports APC1700
+Imports DALDARA
+
+Public Class APC1700PagesTests
+    ''' <summary>The controller, its tree, and a shown MDI parent as the main window sets them.</summary>
+    Private Shared Function Shell(ByRef Tree As TreeView) As APC1700.APC1700
+        Dim Ctrl As New APC1700.APC1700("APC1700")
+        Common.Frm_MDI = New Form With {.IsMdiContainer = True}
+        Common.Frm_MDI.Show()
+        Common.TopLable = New Label
+        Common.ProgressBar = New ToolStripProgressBar
+        Common.fr = Nothing
+        Tree = New TreeView
+        Ctrl.LoadTree(Tree)
+        Return Ctrl
+    End Function
+
+    Private Shared Function Open(ByVal Ctrl As APC1700.APC1700, ByVal Tree As TreeView, ByVal Key As String) As Form
+        Ctrl.TreeViewEvents(New TreeViewEventArgs(Tree.Nodes.Find(Key, True)(0)))
+        Application.DoEvents()
+        Return Common.fr
+    End Function
+
+    <Fact>
+    Public Sub EveryTreeNodeOpensItsPageInTheMdiParent()
+        Dim Tree As TreeView = Nothing
+        Dim Ctrl = Shell(Tree)
+        Dim Nodes As New List(Of TreeNode)
+        Dim Walk As Action(Of TreeNodeCollection) = Sub(c)
+                                                        For Each n As TreeNode In c
+                                                            Nodes.Add(n)
+                                                            Walk(n.Nodes)
+                                                        Next
+                                                    End Sub
+        Walk(Tree.Nodes)
+        Assert.Equal(47, Nodes.Count)
+        For Each n In Nodes
+            Dim Page = Open(Ctrl, Tree, n.Name)
+            Assert.True(Page.Visible, n.Name)
+            Assert.Same(Common.Frm_MDI, Page.MdiParent)
+            Assert.Equal(n.Text, Common.TopLable.Text)
+        Next
+        Dim Monitor = CType(Open(Ctrl, Tree, "Engine Status"), Frm_Monitor)
+        Assert.True(Monitor.Timer1.Enabled)
+        Common.fr.Close()
+        Common.Frm_MDI.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PageEditsLandInTheirBlockAtTheIndexTheNodeGives()
+        Dim Tree As TreeView = Nothing
+        Dim Ctrl = Shell(Tree)
+        Dim Page = Open(Ctrl, Tree, "Custom Period 2")
+        Dim Row = Page.Controls(0).Controls.OfType(Of UserControl.EditConfig_)().First
+        Row.CValue = 321
+        Page = Open(Ctrl, Tree, "Flexible Sensor 3")
+        Page.Controls(0).Controls.OfType(Of TextBox)().First.Text = "Tank"
+        Page.Close()
+        Assert.Equal(321, CInt(BigConfig_1900.ConfigList(18).IndataValue))
+        Assert.Equal("Tank", Config_string.传感器3字符串)
+        Common.Frm_MDI.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SavedHgmFileLoadsBackValuesAndLabelsAndOtherNamesAreRefused()
+        Dim Ctrl As New APC1700.APC1700("APC1700")
+        Common.fr = New Form
+        Dim Name As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        BigConfig_2300.ConfigList(5).IndataValue = 77
+        Config_string.维护5标签 = "Filter"
+        Assert.False(Ctrl.SaveFile(Name & ".txt"))
+        Assert.False(IO.File.Exists(Name & ".txt"))
+        Assert.True(Ctrl.SaveFile(Name & ".hgm"))
+        BigConfig_2300.ConfigList(5).IndataValue = 0
+        Config_string.维护5标签 = ""
+        Assert.True(Ctrl.LoadFile(Name & ".hgm"))
+        Assert.Equal(77, CInt(BigConfig_2300.ConfigList(5).IndataValue))
+        Assert.Equal("Filter", Config_string.维护5标签)
+        IO.File.Delete(Name & ".hgm")
+    End Sub
+End Class
