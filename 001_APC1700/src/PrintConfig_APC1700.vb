@@ -19,7 +19,18 @@ Module PrintConfig_APC1700
     Dim PageNum As Integer
     Dim PrintPreviewDialog1 As New PrintPreviewDialog
 
+    ''' <summary>
+    ''' Shows the print preview of PrintConfigTemp.hgm in the startup folder, which the caller
+    ''' writes first (the current controller's SaveFile).
+    ''' </summary>
     Sub PrintConfig()
+        Dim pd As New PrintDocument
+        printFont = New Font("Arial", 10)
+        AddHandler pd.BeginPrint, AddressOf pd_BeginPrint
+        AddHandler pd.EndPrint, AddressOf pd_EndPrint
+        AddHandler pd.PrintPage, AddressOf pd_PrintPage
+        PrintPreviewDialog1.Document = pd
+        PrintPreviewDialog1.ShowDialog()
     End Sub
 
     Private Sub pd_BeginPrint(ByVal sender As Object, ByVal ev As PrintEventArgs)
