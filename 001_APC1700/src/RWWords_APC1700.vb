@@ -757,7 +757,9 @@ Module RWWords_APC1700
                             ' Over TCP the request is only sent here. The wait ends on ReadSuccess
                             ' or on Tmr_Rxd_Flag, with the timer interval set to 5000 ms.
                             Common.TCPClient.WriteAsyncData(StartAddr + PageCode2, PageCode0, FunNum, AllBuff)
+                            Tmr_Rxd_Flag = False
                             Tmr_Rxd.Interval = 5000
+                            Tmr_Rxd.Enabled = True
 
                             While Not Tmr_Rxd_Flag
                                 Application.DoEvents()
@@ -881,7 +883,9 @@ Module RWWords_APC1700
                         If Common.TCPClient IsNot Nothing Then
                             Threading.Thread.Sleep(20) '暂停20mm 一下，否则有时可能会出现WriteAsyncData调用在调用TCPClient.WriteSuccess=True
                             Common.TCPClient.WriteAsyncData(StartAddr + PageCode2, PageCode0, FunNum, AllBuff)
+                            Tmr_Rxd_Flag = False
                             Tmr_Rxd.Interval = 5000
+                            Tmr_Rxd.Enabled = True
 
                             While Not Tmr_Rxd_Flag
                                 If Common.TCPClient IsNot Nothing AndAlso Common.TCPClient.ReadSuccess Then
@@ -1150,7 +1154,9 @@ OutP:
                         Threading.Thread.Sleep(20)
                         Common.TCPClient.WriteAsyncData(StartAddr + Step_Count, PageCode0, FunNum, AllBuff)
 
+                        Tmr_Rxd_Flag = False
                         Tmr_Rxd.Interval = 5000
+                        Tmr_Rxd.Enabled = True
                         While Not Tmr_Rxd_Flag
                             If Common.TCPClient IsNot Nothing AndAlso Common.TCPClient.ReadSuccess Then
                                 Buf_WR = Common.TCPClient.ReadData
