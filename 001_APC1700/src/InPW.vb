@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class InPW
     Private Sub InPW_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
-        If Language <> _Language.English Then Label1.Text = "密码" Else Label1.Text = "Password"
+        Label1.Text = GetLanString(0, {"密码"}, {"密碼"}, {"Password"})
     End Sub
 
     Private Sub Btn_OK_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_OK.Click
