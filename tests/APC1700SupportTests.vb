@@ -1,6 +1,3 @@
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Threading
 Imports APC1700
 Imports DALDARA
 
@@ -27,35 +24,22 @@ Public Class APC1700SupportTests
 
     <Fact>
     Public Sub WriteConfigWritesOnlyChangedRegistersAndThePasswordOnlyWhenAsked()
-        Dim listener As New TcpListener(IPAddress.Loopback, 0)
-        listener.Start()
-        Dim written As New List(Of Integer)
-        Dim t As New Thread(Sub()
-                                Using c = listener.AcceptTcpClient(), s = c.GetStream()
-                                    Dim f(7) As Byte
-                                    While s.Read(f, 0, 8) = 8
-                                        written.Add(f(2) * 256 + f(3))
-                                        s.Write(f, 0, 8)
-                                    End While
-                                End Using
-                            End Sub)
-        t.IsBackground = True
-        t.Start()
-        Common.ComStyle = 2
-        Common.ResetLink()
-        Common.TCPClient = New TCPLink("127.0.0.1", CType(listener.LocalEndpoint, IPEndPoint).Port)
-        Common.ProgressBar = New ToolStripProgressBar
-        InitValue_APC1700.SetInitvalue()
-        BigConfig_1200.ConfigList(3).IndataValue = 999
-        BigConfig_1200.ConfigList(5).IndataValue = 7
-        IFWriteContrPassword = False
-        Assert.True(BigConfig_1200.WriteConfig(0, 10))
-        IFWriteContrPassword = True
-        Assert.True(BigConfig_1200.WriteConfig(0, 10))
-        Common.TCPClient.Close()
-        Common.TCPClient = Nothing
-        listener.Stop()
-        Assert.Equal({1205, 1203, 1205}, written)
+        Using New StandIn()
+            Common.ProgressBar = New ToolStripProgressBar
+            InitValue_APC1700.SetInitvalue()
+            ' Entry 4 holds its default 1 on both sides, so the device keeps its 0.
+            BigConfig_1200.ConfigList(3).IndataValue = 999
+            BigConfig_1200.ConfigList(5).IndataValue = 7
+            IFWriteContrPassword = False
+            Assert.True(BigConfig_1200.WriteConfig(0, 10))
+            Assert.True(Common_APC1700.ReadWriteData(Common.ModAddr, 3, 1203, 3))
+            Assert.Equal(New UShort() {0, 0, 7}, InData)
+            IFWriteContrPassword = True
+            Assert.True(BigConfig_1200.WriteConfig(0, 10))
+            Assert.True(Common_APC1700.ReadWriteData(Common.ModAddr, 3, 1203, 1))
+            Assert.Equal(999US, InData(0))
+            IFWriteContrPassword = False
+        End Using
     End Sub
 
     <Fact>
@@ -74,5 +58,12 @@ Public Class APC1700SupportTests
         Assert.Equal({"m³/h", "L/s"}, ParaSet_APC1700.StrList.FlowUnit)
         Assert.Equal("星期六", ParaSet_APC1700.StrList.WeekList(6))
         Assert.Equal(ParaSet_APC1700.info_Text.总数, CType(ParaSet_APC1700.StrList.info_Text_C.Length, ParaSet_APC1700.info_Text))
+    End Sub
+
+    <Fact>
+    Public Sub ReadNameNamesTheModelFromRegister217()
+        Using New StandIn()
+            Assert.Equal("APC1700", New APC1700Controller().ReadName())
+        End Using
     End Sub
 End Class
