@@ -1,5 +1,6 @@
 ''' <summary>
-''' Module settings: the Config_1200 block. Its places 16 to 20 (modem and machine lock) are also on Frm_Lock.
+''' Module settings: the Config_1200 block. Its places 16 to 20 (modem and machine lock) are also on
+''' Frm_Lock.
 ''' </summary>
 Public Class Frm_Module
     Inherits Frm_RegisterPage

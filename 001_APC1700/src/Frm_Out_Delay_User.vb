@@ -1,5 +1,6 @@
 ''' <summary>
-''' Custom period output 1 to 6, by the zero-based index the tree puts in Tag: 10 places of Config_1900 each, after the relay outputs.
+''' Custom period output 1 to 6, by the zero-based index the tree puts in Tag: 10 places of
+''' Config_1900 each, after the relay outputs.
 ''' </summary>
 Public Class Frm_Out_Delay_User
     Inherits Frm_RegisterPage

@@ -1,5 +1,6 @@
 ''' <summary>
-''' Custom combined outputs 1-2, 3-4 or 5-6, by the zero-based index the tree puts in Tag: 6 places of Config_1900 each, after the six custom periods.
+''' Custom combined outputs 1-2, 3-4 or 5-6, by the zero-based index the tree puts in Tag: 6 places
+''' of Config_1900 each, after the six custom periods.
 ''' </summary>
 Public Class Frm_Out_Relay_Com
     Inherits Frm_RegisterPage

@@ -1,5 +1,6 @@
 ''' <summary>
-''' Flexible sensor 1 to 5, by the zero-based index the tree puts in Tag: its 50 places of Config_1300, the label (places 35 to 44) edited as text.
+''' Flexible sensor 1 to 5, by the zero-based index the tree puts in Tag: its 50 places of
+''' Config_1300, the label (places 35 to 44) edited as text.
 ''' </summary>
 Public Class Frm_Sensor_Config
     Inherits Frm_RegisterPage
