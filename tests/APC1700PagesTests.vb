@@ -62,6 +62,25 @@ Public Class APC1700PagesTests
     End Sub
 
     <Fact>
+    Public Sub EventPageListsTheRecordsTheLogReadGives()
+        Using New StandIn()
+            Dim Words() As Integer = {1, 0, 1, &H518, &H90F, &H1E0A, 0}
+            For i As Integer = 0 To Words.Length - 1
+                Assert.True(Common_APC1700.ReadWriteData(0, 6, 10000 + i, Words(i)))
+            Next
+            Dim Tree As TreeView = Nothing
+            Dim Ctrl = Shell(Tree)
+            Dim Page = CType(Open(Ctrl, Tree, "Event Log and Module Info"), Frm_Event)
+            Assert.True(Common_APC1700.ReadEventlogF())
+            Assert.Equal(1, Page.ListView1.Items.Count)
+            Assert.Equal({Info(ParaSet_APC1700.info_Text.开停机事件), "2024-05-15", "09:10:30"},
+                         {Page.ListView1.Items(0).SubItems(0).Text, Page.ListView1.Items(0).SubItems(2).Text, Page.ListView1.Items(0).SubItems(3).Text})
+            Page.Close()
+            Common.Frm_MDI.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SavedHgmFileLoadsBackValuesAndLabelsAndOtherNamesAreRefused()
         Dim Ctrl As New APC1700.APC1700("APC1700")
         Common.fr = New Form
