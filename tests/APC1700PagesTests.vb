@@ -81,6 +81,22 @@ Public Class APC1700PagesTests
     End Sub
 
     <Fact>
+    Public Sub ClockPageSendsItsGroupThroughTheCalibrationWrite()
+        Dim Tree As TreeView = Nothing
+        Dim Ctrl = Shell(Tree)
+        Dim Rows = Open(Ctrl, Tree, "TimeAdjust").Controls(0).Controls
+        Rows.OfType(Of UserControl.EditConfig_)().First.CValue = 24
+        Common.ComCmd.WriteJZData = 0
+        Rows.OfType(Of Button)().First.PerformClick()
+        Assert.Equal(CUInt(Mod_Enum_APC1700.JianKongAddr + 71), Common.ComCmd.WriteJZData)
+        Assert.Equal(7, JZDataBuf.Length)
+        Assert.Equal(24, CInt(JZDataBuf(0)))
+        Common.ComCmd.WriteJZData = 0
+        Common.fr.Close()
+        Common.Frm_MDI.Close()
+    End Sub
+
+    <Fact>
     Public Sub SavedHgmFileLoadsBackValuesAndLabelsAndOtherNamesAreRefused()
         Dim Ctrl As New APC1700.APC1700("APC1700")
         Common.fr = New Form
