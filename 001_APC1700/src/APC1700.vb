@@ -20,6 +20,7 @@ Public Class APC1700
     Sub New(ByVal _Name As String, Optional ByVal ifSetContrName As Boolean = True, Optional ByVal ifSetInitvalue As Boolean = True)
         If ifSetContrName Then ContrConfigName = _Name
         ContrMonitorName = _Name
+        Define_APC1700.ContrConfig = New APC1700Controller(_Name, "APC1700")
         If ifSetInitvalue Then
             InitValue_APC1700.SetInitvalue()
             Clear_Config_String()
@@ -313,22 +314,33 @@ Public Class APC1700
                 fr = New Frm_Output()
             Case "Custom Period 1"
                 fr = New Frm_Out_Delay_User()
+                ' Custom period and combined pages take a zero-based index in Tag, as the flexible
+                ' sensor pages do.
+                fr.Tag = 0
             Case "Custom Period 2"
                 fr = New Frm_Out_Delay_User()
+                fr.Tag = 1
             Case "Custom Period 3"
                 fr = New Frm_Out_Delay_User()
+                fr.Tag = 2
             Case "Custom Period 4"
                 fr = New Frm_Out_Delay_User()
+                fr.Tag = 3
             Case "Custom Period 5"
                 fr = New Frm_Out_Delay_User()
+                fr.Tag = 4
             Case "Custom Period 6"
                 fr = New Frm_Out_Delay_User()
+                fr.Tag = 5
             Case "Custom Combined 1-2"
                 fr = New Frm_Out_Relay_Com()
+                fr.Tag = 0
             Case "Custom Combined 3-4"
                 fr = New Frm_Out_Relay_Com()
+                fr.Tag = 1
             Case "Custom Combined 5-6"
                 fr = New Frm_Out_Relay_Com()
+                fr.Tag = 2
             Case "Scheduled Run"
                 fr = New Frm_Start()
             Case "Scheduled Not Run"
@@ -380,8 +392,9 @@ Public Class APC1700
         If fr Is Nothing Then
         Else
             fr.Text = e.Node.Text
+            ' A maximized page scrolls rather than sizing itself to its contents: under Mono a
+            ' maximized MDI child that also sizes itself is resized without end.
             fr.AutoScroll = True
-            fr.AutoSize = True
             fr.AutoSizeMode = AutoSizeMode.GrowAndShrink
             ' The page becomes a maximized MDI child without a control box, so it is replaced only
             ' by selecting another node.

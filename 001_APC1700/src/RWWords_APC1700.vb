@@ -10,11 +10,12 @@ Imports APC1700.USB_HID_APC1700
 
 Module RWWords_APC1700
 
-    ''' <summary>
-    ''' A module-level instance created here; enabling Button2 in WriteFlashString affects only this
-    ''' instance.
-    ''' </summary>
-    Dim APC615Frm_Translate As New Frm_Translate
+    ''' <summary>The language pack page on screen, or a hidden one while another page is open.</summary>
+    Private ReadOnly Property APC615Frm_Translate As Frm_Translate
+        Get
+            Return If(TryCast(DALDARA.Common.fr, Frm_Translate), New Frm_Translate)
+        End Get
+    End Property
 
     ''' <summary>
     ''' Offsets must match Set_Config_string_Position. Each string spans 10 registers, so sensor
@@ -757,7 +758,9 @@ Module RWWords_APC1700
                             ' Over TCP the request is only sent here. The wait ends on ReadSuccess
                             ' or on Tmr_Rxd_Flag, with the timer interval set to 5000 ms.
                             Common.TCPClient.WriteAsyncData(StartAddr + PageCode2, PageCode0, FunNum, AllBuff)
+                            Tmr_Rxd_Flag = False
                             Tmr_Rxd.Interval = 5000
+                            Tmr_Rxd.Enabled = True
 
                             While Not Tmr_Rxd_Flag
                                 Application.DoEvents()
@@ -881,7 +884,9 @@ Module RWWords_APC1700
                         If Common.TCPClient IsNot Nothing Then
                             Threading.Thread.Sleep(20) '暂停20mm 一下，否则有时可能会出现WriteAsyncData调用在调用TCPClient.WriteSuccess=True
                             Common.TCPClient.WriteAsyncData(StartAddr + PageCode2, PageCode0, FunNum, AllBuff)
+                            Tmr_Rxd_Flag = False
                             Tmr_Rxd.Interval = 5000
+                            Tmr_Rxd.Enabled = True
 
                             While Not Tmr_Rxd_Flag
                                 If Common.TCPClient IsNot Nothing AndAlso Common.TCPClient.ReadSuccess Then
@@ -1150,7 +1155,9 @@ OutP:
                         Threading.Thread.Sleep(20)
                         Common.TCPClient.WriteAsyncData(StartAddr + Step_Count, PageCode0, FunNum, AllBuff)
 
+                        Tmr_Rxd_Flag = False
                         Tmr_Rxd.Interval = 5000
+                        Tmr_Rxd.Enabled = True
                         While Not Tmr_Rxd_Flag
                             If Common.TCPClient IsNot Nothing AndAlso Common.TCPClient.ReadSuccess Then
                                 Buf_WR = Common.TCPClient.ReadData
@@ -1345,7 +1352,7 @@ OutP:
                 End If
             Next
             '----------------------------------------------------------------------
-            If ReadWriteZiKu(0, 10, IIf(ZK.StrDefaultNum >= 256, &H803E000UL, &H803C800UL), Len(ZK.ByteNum) / 2, ZK.ByteNum) = False Then
+            If ReadWriteZiKu(0, 10, IIf(ZK.StrDefaultNum >= 256, &H803E000UL, &H803C800UL), Len(ZK.ByteNum), ZK.ByteNum) = False Then
 
                 WorkNum = 0
                 Exit Sub
@@ -1362,7 +1369,6 @@ OutP:
                 End If
             Next
         ElseIf ZK.WriteOther Then
-            ' This path passes the full hex-digit length of ByteNum.
             If ReadWriteZiKu(0, 10, &H803F800, Len(ZK.ByteNum), ZK.ByteNum) = False Then
                 MsgBox(Info(info_Text.写入数据失败))
                 WorkNum = 0
@@ -1422,7 +1428,7 @@ OutP:
                 End If
             Next
 
-            If ReadWriteZiKu(0, 10, &H803C000, Len(ZK.StrWordUcode) / 2, ZK.StrWordUcode) = False Then
+            If ReadWriteZiKu(0, 10, &H803C000, Len(ZK.StrWordUcode), ZK.StrWordUcode) = False Then
                 MsgBox(Info(info_Text.写入数据失败))
                 WorkNum = 0
                 Exit Sub
@@ -1490,7 +1496,7 @@ OutP:
 
     ''' <summary>
     ''' Same target as WriteFlashStringNew, but sends 9/1 for each 2048-byte block first. Failures
-    ''' re-enable Button2 on this module's own Frm_Translate instance.
+    ''' re-enable Button2 of the language pack page.
     ''' </summary>
     Sub WriteFlashString()
 
@@ -1500,7 +1506,7 @@ OutP:
         ZK.ByteNum = ZK.MenuString
         '---MenuString超过4096字节的时候，需要分包数据来写----
 
-        Kp = Len(ZK.ByteNum) / 2 / 2048
+        Kp = Math.Ceiling(Len(ZK.ByteNum) / 2 / 2048)
 
         If ((Len(ZK.ByteNum) / 2) Mod 2048) = 0 Then
             If ReadWriteZiKu(0, 9, &H8037000, 0) = False Then
