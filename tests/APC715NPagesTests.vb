@@ -48,13 +48,14 @@ Public Class APC715NPagesTests
     End Sub
 
     <Fact>
-    Public Sub AnEditOnTheThirdSensorPageLandsInThatSensorsRegisters()
+    Public Sub EditsOnTheThirdSensorPageLandInThatSensorsRegisterAndLabel()
         Open(Tree.Nodes.Find("Flexible Sensor 3", True)(0))
         Dim row = Common.fr.Controls(0).Controls.OfType(Of UserControl.EditConfig_)().First()
         row.CValue = 3
+        Common.fr.Controls(0).Controls.OfType(Of TextBox)().First().Text = "Tank"
         Common.fr.Close()
         Assert.Equal(3, CInt(BigConfig_1400.ConfigList(Config_1400.传感器3类型).IndataValue))
-        Assert.Equal(Config_1400.传感器1类型 + 100, Config_1400.传感器3类型)
+        Assert.Equal("Tank", Config_string.传感器3字符串)
     End Sub
 
     <Fact>

@@ -4,7 +4,7 @@
 ''' Config_XXXX enum; like the other pages it reloads on EnabledChanged while ReadWriteFlag is
 ''' True, stores with False, and stores when closed. Where the tree hands an index in Tag (zero
 ''' based), the rows move by Tag * Stride, so sensor 3 of a block with 50 registers per sensor
-''' starts at 100. A page without a block shows watched values and refreshes them twice a second.
+''' starts at 100. Custom labels are edited in text boxes under the rows. A page without a block shows watched values and refreshes them twice a second.
 ''' </summary>
 Public Class Frm_ConfigPage
     Inherits System.Windows.Forms.Form
@@ -15,6 +15,8 @@ Public Class Frm_ConfigPage
     Private ReadOnly Indexes As New List(Of Integer)
     Private ReadOnly Rows As New List(Of UserControl.EditConfig_)
     Private ReadOnly Watches As New List(Of KeyValuePair(Of Label, Func(Of String)))
+    Private ReadOnly LabelFields As New List(Of String)
+    Private ReadOnly LabelBoxes As New List(Of TextBox)
     Private WithEvents Timer1 As New System.Windows.Forms.Timer With {.Interval = 500}
     ''' <summary>Holds the rows; pages may add their own controls to it.</summary>
     Protected ReadOnly Panel1 As New FlowLayoutPanel With {.FlowDirection = FlowDirection.TopDown, .WrapContents = False, .AutoSize = True}
@@ -46,6 +48,15 @@ Public Class Frm_ConfigPage
         Return r
     End Function
 
+    ''' <summary>
+    ''' Text boxes for custom labels: the Config_string fields of these names, where {0} stands for
+    ''' Tag + 1 (传感器{0}字符串 on the page of sensor 3 is 传感器3字符串). The label's registers are
+    ''' filled from Config_string when the settings are written.
+    ''' </summary>
+    Protected Sub AddLabels(ByVal ParamArray Fields() As String)
+        LabelFields.AddRange(Fields)
+    End Sub
+
     ''' <summary>Adds a watched value: a caption and the text shown after it.</summary>
     Protected Sub Watch(ByVal Caption As String, ByVal Value As Func(Of String))
         Dim lbl As New Label With {.AutoSize = True, .Tag = Caption}
@@ -65,6 +76,12 @@ Public Class Frm_ConfigPage
                 Dim row As New UserControl.EditConfig_ With {.CNumMin = 0, .CNumMax = UInt16.MaxValue, .CName = [Enum].GetName(Names, First + i)}
                 Rows.Add(row)
                 Panel1.Controls.Add(row)
+            Next
+            For Each f In LabelFields
+                Dim box As New TextBox With {.Width = 200, .Tag = String.Format(f, CInt(Val(Tag)) + 1)}
+                Panel1.Controls.Add(New Label With {.Text = CStr(box.Tag), .AutoSize = True})
+                Panel1.Controls.Add(box)
+                LabelBoxes.Add(box)
             Next
             ReadValue()
         Else
@@ -92,12 +109,22 @@ Public Class Frm_ConfigPage
         For r = 0 To Rows.Count - 1
             Rows(r).CValue = Block.ConfigList(First + Indexes(r)).IndataValue
         Next
+        For Each box In LabelBoxes
+            box.Text = GetType(Sturct_Config_String).GetField(box.Tag).GetValue(Config_string)
+        Next
     End Sub
 
     Private Sub WriteValue()
         For r = 0 To Rows.Count - 1
             Block.ConfigList(First + Indexes(r)).IndataValue = CUShort(Rows(r).CValue)
         Next
+        ' Config_string is a structure: the fields are set on a boxed copy that then replaces it.
+        ' The box is typed ValueType, since VB would pass a copy of one held As Object.
+        Dim strings As ValueType = Config_string
+        For Each box In LabelBoxes
+            GetType(Sturct_Config_String).GetField(box.Tag).SetValue(strings, box.Text)
+        Next
+        Config_string = strings
     End Sub
 
     Private Sub ShowWatches()

@@ -4,5 +4,6 @@ Public Class Frm_Module
 
     Public Sub New()
         MyBase.New(Define_APC715N.BigConfig_1200, GetType(Config_1200), 0, Span(0, Config_1200.控制器描述1))
+        AddLabels("控制器描述1")
     End Sub
 End Class
