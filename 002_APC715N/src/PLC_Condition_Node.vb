@@ -4,8 +4,8 @@
 ''' </summary>
 Partial Public Class PLC_Condition_Node
     Inherits System.Windows.Forms.UserControl
-    Friend WithEvents LblTop As New Label
-    Friend WithEvents LblBottom As New Label
+    Friend WithEvents LblTop As New Label With {.AutoSize = True, .Location = New Point(2, 2)}
+    Friend WithEvents LblBottom As New Label With {.AutoSize = True, .Location = New Point(2, 20)}
     Public NodeType As Enum_NodeType
     Public NodeConditionType As Byte
     Public Source, Counter, Timer, Instrument, InstrumentOperator_ID, VariableNum, VariableOperator_ID, Parameter_Address As Integer
@@ -13,4 +13,9 @@ Partial Public Class PLC_Condition_Node
     Public VariableValue1, VariableValue2 As Long
     Public StartTime, EndTime As Integer
     Public DayOfWeek, DayOfMonth, WeekInMonth, Month, Year, Buttons As UInt32
+
+    Public Sub New()
+        Controls.AddRange(New Control() {LblTop, LblBottom})
+        Size = New Size(120, 40)
+    End Sub
 End Class
