@@ -80,4 +80,22 @@ Public Class APC715NPagesTests
         Assert.Equal(9, CInt(PLC_CustomDis_Data(100)))
         IO.File.Delete(file)
     End Sub
+    <Fact>
+    Public Sub PlcPageListsTheRowsReadFromTheControllerAndEditsThem()
+        Using New StandIn()
+            ' One logic row; its first register (after the 1440 of the tables) holds bytes 01 02.
+            Assert.True(Common_APC715N.ReadWriteData(0, 6, 40000, 1))
+            Assert.True(Common_APC715N.ReadWriteData(0, 6, 40001 + 1440, &H201))
+            Open(Tree.Nodes.Find("PLC", True)(0))
+            Dim page = CType(Common.fr, Frm_PLC)
+            page.BtnRead.PerformClick()
+            Assert.Equal("001: 01 02" & String.Concat(Enumerable.Repeat(" 00", 14)), page.ListBox2.Items(0))
+            page.ListBox2.SelectedIndex = 0
+            page.TextBox1.Text = "07 08"
+            page.BtnSet.PerformClick()
+            page.BtnAdd.PerformClick()
+            Assert.Equal(2, PLC_Count)
+            Assert.Equal(8, CInt(PLC_Logic_Data(0, 1)))
+        End Using
+    End Sub
 End Class
