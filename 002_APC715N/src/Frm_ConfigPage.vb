@@ -4,7 +4,8 @@
 ''' Config_XXXX enum; like the other pages it reloads on EnabledChanged while ReadWriteFlag is
 ''' True, stores with False, and stores when closed. Where the tree hands an index in Tag (zero
 ''' based), the rows move by Tag * Stride, so sensor 3 of a block with 50 registers per sensor
-''' starts at 100. Custom labels are edited in text boxes under the rows. A page without a block shows watched values and refreshes them twice a second.
+''' starts at 100. Custom labels are edited in text boxes under the rows. A page without a
+''' block shows watched values and refreshes them twice a second.
 ''' </summary>
 Public Class Frm_ConfigPage
     Inherits System.Windows.Forms.Form
