@@ -36,7 +36,7 @@ Public Class StandIn
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        DALDARA.Common.TCPClient.Close()
+        DALDARA.Common.TCPClient?.Close()
         [Stop]()
     End Sub
 End Class

@@ -3,7 +3,7 @@ Imports System.Drawing.Printing
 ''' PageNum and the reader are shared by every handler here, so only one print or preview can run at
 ''' a time.
 ''' </summary>
-Module PrintConfig_APC715N
+Public Module PrintConfig_APC715N
     ' The PrintPreviewDialog used to display the file content.
     Private PrintPreviewDialog1 As New PrintPreviewDialog()
     Private printFont As Font

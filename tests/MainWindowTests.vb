@@ -1,0 +1,170 @@
+Imports APC1700
+Imports DALDARA
+
+''' <summary>
+''' The APC1700 jobs run from the main window against the stand-in: the window's work timer drives
+''' the main work while the test waits, and message boxes and dialogs that come up are closed.
+''' </summary>
+Public Class MainWindowTests
+    Implements IDisposable
+
+    Private ReadOnly Dev As New StandIn()
+    Private ReadOnly Window As New Form1()
+    Private WithEvents Closer As New Timer With {.Interval = 100}
+    Private Dialogs As Integer
+
+    Public Sub New()
+        Window.Show()
+        Frm_Link.TcpPort = Dev.Port
+        Define_APC1700.RealTimeData(0) = 0
+        Assert.True(Window.OpenLink())
+        Closer.Start()
+        ' The first pass after the link opens clears pending commands; the first monitor poll comes after it.
+        RunUntil(Function() Define_APC1700.RealTimeData(0) = 1500)
+    End Sub
+
+    Private Sub Closer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Closer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.Modal Then
+                Dialogs += 1
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    Private Shared Sub RunUntil(ByVal Done As Func(Of Boolean))
+        Dim Deadline As Date = Now.AddSeconds(60)
+        While Not Done() AndAlso Now < Deadline
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        End While
+        Assert.True(Done())
+    End Sub
+
+    ''' <summary>Reads or writes one register with the work timer held, so that no pass runs meanwhile.</summary>
+    Private Function Register(ByVal Addr As Integer, Optional ByVal Value As Integer = -1) As Integer
+        Window.Timer1.Stop()
+        If Value >= 0 Then
+            Assert.True(Common_APC1700.ReadWriteData(1, 6, Addr, Value))
+        Else
+            Assert.True(Common_APC1700.ReadWriteData(1, 3, Addr, 1))
+        End If
+        Window.Timer1.Start()
+        Return Define_APC1700.InData(0)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Closer.Stop()
+        Window.Close()
+        Dev.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub StartShowsTheApc1700TreeWithAPageOpen()
+        Assert.Equal("Config", Window.TreeView1.Nodes(0).Name)
+        Assert.Same(Window, Common.fr.MdiParent)
+        Assert.Equal(Window.TreeView1.SelectedNode.Text, Window.LblTop.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ReadSettingsBringsTheControllerValuesIntoTheBlocks()
+        Register(1201, 7)
+        Common.ComCmd.RConfig = True
+        RunUntil(Function() Not Common.ComCmd.RConfig AndAlso Common.ReadWriteFlag)
+        Assert.Equal(7, CInt(BigConfig_1200.ConfigList(1).IndataValue))
+    End Sub
+
+    <Fact>
+    Public Sub WriteSettingsSendsTheBlocksOnceThePasswordMatches()
+        Register(1203, Define_APC1700.ContrPassword)
+        BigConfig_1000.ConfigList(0).IndataValue = 42
+        Common.ComCmd.WConfig = True
+        RunUntil(Function() Not Common.ComCmd.WConfig)
+        Assert.Equal(42, Register(1000))
+    End Sub
+
+    <Fact>
+    Public Sub WriteSettingsIsDroppedWhenThePasswordDialogIsRefused()
+        Register(1203, 1)
+        BigConfig_1000.ConfigList(0).IndataValue = 43
+        Common.ComCmd.WConfig = True
+        RunUntil(Function() Not Common.ComCmd.WConfig)
+        Assert.True(Dialogs > 0)
+        Assert.NotEqual(43, Register(1000))
+    End Sub
+
+    <Fact>
+    Public Sub MonitorPollReadsLiveValuesAndTheAlarmLevel()
+        Register(0, 2)
+        Window.TreeView1.SelectedNode = Window.TreeView1.Nodes.Find("Engine Status", True)(0)
+        RunUntil(Function() Common.AlarmType = Common._AlarmType.Al1)
+        Assert.StartsWith("1500 r/min", CType(Common.fr, Frm_Monitor).LblV_11.Text)
+    End Sub
+
+    <Fact>
+    Public Sub RemoteCommandIsSentAndCleared()
+        Common.ComCmd.RemoteControl = 2
+        RunUntil(Function() Common.ComCmd.RemoteControl = 0)
+        Assert.False(Common.ComData_Err)
+    End Sub
+
+    <Fact>
+    Public Sub EventLogIsReadThenClearedBehindThePassword()
+        Register(1203, Define_APC1700.ContrPassword)
+        Register(10000, 1)
+        Common.ComCmd.ReadEventLog = True
+        RunUntil(Function() Not Common.ComCmd.ReadEventLog AndAlso Dialogs > 0)
+        Common.ComCmd.ClrEventLog = True
+        RunUntil(Function() Not Common.ComCmd.ClrEventLog)
+        Assert.Equal(0, Register(10000))
+    End Sub
+
+    <Fact>
+    Public Sub CalibrationDataIsWrittenFromItsFirstRegister()
+        Register(1203, Define_APC1700.ContrPassword)
+        Define_APC1700.JZDataBuf = New UShort() {11, 12, 13}
+        Common.ComCmd.WriteJZData = Mod_Enum_APC1700.CompanyJZAddr
+        RunUntil(Function() Common.ComCmd.WriteJZData = 0)
+        Assert.Equal({11, 12, 13}, {Register(9000), Register(9001), Register(9002)})
+    End Sub
+
+    <Fact>
+    Public Sub LanguagePackLandsInTheControllerFlash()
+        ZK.MenuString = "0102A0FF"
+        Common.ComCmd.WriteLangString = True
+        RunUntil(Function() Not Common.ComCmd.WriteLangString)
+        Window.Timer1.Stop()
+        Common_APC1700.readzkList.Clear()
+        Assert.True(RWWords_APC1700.ReadWriteZiKu(1, 11, &H8037000, 8))
+        Assert.Equal(New Byte() {1, 2, &HA0, &HFF}, Common_APC1700.readzkList.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub PrintWritesTheSettingsTextAndShowsItsPreview()
+        Dim Temp As String = Application.StartupPath & "\PrintConfigTemp.hgm"
+        If IO.File.Exists(Temp) Then IO.File.Delete(Temp)
+        Window.Menu_Print.PerformClick()
+        Assert.True(IO.File.Exists(Temp))
+        Assert.True(Dialogs > 0)
+    End Sub
+
+    <Fact>
+    Public Sub LanguageSwitchRelabelsTheTreeAndReopensThePage()
+        Dim Before As Form = Common.fr
+        Window.Menu_English.PerformClick()
+        Assert.Equal("Module", Window.TreeView1.Nodes(0).Text)
+        Assert.NotSame(Before, Common.fr)
+        Assert.Equal(Window.TreeView1.SelectedNode.Text, Common.fr.Text)
+        Window.Menu_SimplifiedChinese.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub SerialLinkWithoutADeviceFailsAndTheWindowStays()
+        Common.ComStyle = 1
+        Common.COM.PortName = "/dev/ttyNONE"
+        Assert.False(Window.OpenLink())
+        Assert.False(Window.Timer1.Enabled)
+        Assert.True(Window.Visible)
+        Common.ComStyle = 2
+    End Sub
+End Class
