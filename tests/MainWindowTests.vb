@@ -167,4 +167,23 @@ Public Class MainWindowTests
         Assert.True(Window.Visible)
         Common.ComStyle = 2
     End Sub
+
+    <Fact>
+    Public Sub BootPictureIsSentWithTheSettings()
+        Register(1203, Define_APC1700.ContrPassword)
+        Using Pic As New Bitmap(128, 64)
+            Using g = Graphics.FromImage(Pic)
+                g.Clear(Color.White)
+            End Using
+            Pic.SetPixel(0, 1, Color.Black)
+            PicDefine.LoadPicture(Pic, PicDefine.PicData1700)
+        End Using
+        Common.ComCmd.WritePicture = True
+        Common.ComCmd.WConfig = True
+        RunUntil(Function() Not Common.ComCmd.WConfig)
+        Window.Timer1.Stop()
+        Common_APC1700.readzkList.Clear()
+        Assert.True(RWWords_APC1700.ReadWriteZiKu(1, 11, &H803E800, 4))
+        Assert.Equal(New Byte() {2, 0}, Common_APC1700.readzkList.ToArray())
+    End Sub
 End Class

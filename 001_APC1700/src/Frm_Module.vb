@@ -7,5 +7,19 @@ Public Class Frm_Module
 
     Protected Overrides Sub DeclareRows()
         AddRows(BigConfig_1200, 0, 38)
+        Rows.Controls.Add(BtnPicture)
+    End Sub
+
+    Friend WithEvents BtnPicture As New Button With {.Text = "Boot picture...", .AutoSize = True}
+
+    ''' <summary>Loads the 128×64 boot picture; the next write of the settings sends it.</summary>
+    Private Sub BtnPicture_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnPicture.Click
+        Using Dlg As New OpenFileDialog With {.Filter = "*.bmp;*.png;*.jpg|*.bmp;*.png;*.jpg"}
+            If Dlg.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            Using Pic As Image = Image.FromFile(Dlg.FileName)
+                PicDefine.LoadPicture(Pic, PicDefine.PicData1700)
+            End Using
+            ComCmd.WritePicture = True
+        End Using
     End Sub
 End Class

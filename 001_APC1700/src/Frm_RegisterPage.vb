@@ -9,7 +9,7 @@
 Public Class Frm_RegisterPage
     Inherits Form
 
-    Private ReadOnly Rows As New FlowLayoutPanel With {.FlowDirection = FlowDirection.TopDown, .WrapContents = False, .AutoSize = True}
+    Protected ReadOnly Rows As New FlowLayoutPanel With {.FlowDirection = FlowDirection.TopDown, .WrapContents = False, .AutoSize = True}
     Private ReadOnly Edits As New List(Of KeyValuePair(Of APC1700Config, UserControl.EditConfig_))
     Private ReadOnly Labels As New List(Of KeyValuePair(Of String, TextBox))
 

@@ -29,4 +29,23 @@ Public Class PicDefine
     Public Const picHeight1700 As Integer = 64
 
     Public Shared userPagePic As Bitmap '用户页面示例图
+
+    ''' <summary>
+    ''' Takes Pic as the boot picture: scaled to the columns of Data and its pages of 8 rows, a dark
+    ''' pixel sets its bit, the top row of a page in bit 0.
+    ''' </summary>
+    Public Shared Sub LoadPicture(ByVal Pic As Image, ByVal Data(,) As Byte)
+        Dim Width As Integer = Data.GetLength(1)
+        selectPic = New Bitmap(Pic, Width, Data.GetLength(0) * 8)
+        For Page As Integer = 0 To Data.GetLength(0) - 1
+            For X As Integer = 0 To Width - 1
+                Dim Bits As Byte = 0
+                For Bit As Integer = 0 To 7
+                    If selectPic.GetPixel(X, Page * 8 + Bit).GetBrightness() < 0.5 Then Bits = Bits Or CByte(1 << Bit)
+                Next
+                Data(Page, X) = Bits
+            Next
+        Next
+        isLoadPicture = True
+    End Sub
 End Class

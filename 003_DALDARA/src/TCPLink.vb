@@ -3,7 +3,8 @@ Imports System.Threading
 
 ''' <summary>
 ''' The TCP link behind Common.TCPClient. Each request frame goes out as it is, CRC included; the
-''' reply is the bytes that arrive until the line falls quiet. ReadData gives each caller the part
+''' reply is complete once its last two bytes are the CRC of the bytes before them, or else when the
+''' line falls quiet. ReadData gives each caller the part
 ''' of the reply it reads, without the CRC: the register data for reads (functions 3 and 4), the
 ''' bytes after the address for function 9, and the whole frame for the other functions.
 ''' </summary>
@@ -73,6 +74,7 @@ Public Class TCPLink
                 Dim n As Integer = Stream.Read(buf, 0, buf.Length)
                 If n <= 0 Then Exit Do
                 reply.AddRange(buf.Take(n))
+                If reply.Count >= 5 AndAlso Crc(reply) = 0 Then Exit Do
             Loop
         Catch ex As Exception
             Exit Sub
@@ -88,6 +90,18 @@ Public Class TCPLink
         _ReadData = reply.Skip(skip).Take(reply.Count - 2 - skip).ToArray()
         _ReadSuccess = True
     End Sub
+
+    ''' <summary>Modbus CRC-16 of Bytes; 0 when Bytes ends with its own CRC, low byte first.</summary>
+    Private Shared Function Crc(ByVal Bytes As List(Of Byte)) As Integer
+        Dim Value As Integer = &HFFFF
+        For Each b As Byte In Bytes
+            Value = Value Xor b
+            For i As Integer = 1 To 8
+                Value = If((Value And 1) = 1, (Value >> 1) Xor &HA001, Value >> 1)
+            Next
+        Next
+        Return Value
+    End Function
 
     Public Sub Close()
         Try
