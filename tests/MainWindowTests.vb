@@ -186,4 +186,14 @@ Public Class MainWindowTests
         Assert.True(RWWords_APC1700.ReadWriteZiKu(1, 11, &H803E800, 4))
         Assert.Equal(New Byte() {2, 0}, Common_APC1700.readzkList.ToArray())
     End Sub
+
+    <Fact>
+    Public Sub CustomLabelGlyphsAreWrittenWithTheSettings()
+        Register(1203, Define_APC1700.ContrPassword)
+        Config_string.传感器1字符串 = "T中"
+        Common.ComCmd.WConfig = True
+        RunUntil(Function() Not Common.ComCmd.WConfig)
+        Assert.Equal(Asc("T"), Register(1335) And &HFF)
+        Assert.Equal({1, AscW("中")}, {Register(20001), Register(20004)})
+    End Sub
 End Class

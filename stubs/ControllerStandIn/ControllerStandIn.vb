@@ -15,6 +15,8 @@
 '''   11 read flash bytes   addr 0B A3..A0 n crc                 → addr 0B A3..A0 n data[n] crc
 ''' Registers 40000 to 48191 are the PLC image in flash at &amp;H08041000, two bytes each, low byte
 ''' first: the program writes that image as flash bytes and reads it back by register.
+''' Function 10 below the flash writes registers instead: byte address &amp;H4E20 + k is byte k of
+''' the registers from 20000 on, high byte first, where the program writes its glyph code list.
 ''' A frame with a bad CRC or an unknown function, or flash outside the range, gets no answer.
 ''' </summary>
 Module ControllerStandIn
@@ -25,6 +27,7 @@ Module ControllerStandIn
     Private Const PlcReg As Integer = 40000
     Private Const PlcRegs As Integer = 8192
     Private Const PlcFlash As Integer = &H41000
+    Private Const RegBytes As Integer = &H4E20
 
     Sub Main(ByVal args() As String)
         Dim seed As String = If(args.Length > 1, args(1), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "seed.txt"))
@@ -116,6 +119,15 @@ Module ControllerStandIn
                 Dim wipe As Boolean = f(1) = 9 AndAlso f(6) = 0 AndAlso f(7) = 1
                 Dim n As Integer = If(f(1) = 9, If(wipe, 2048, 0), f(6))
                 If f(1) = 9 Then fa = fa And Not &H7FFL
+                If f(1) = 10 AndAlso fa + FlashBase >= RegBytes AndAlso fa + FlashBase + n <= RegBytes + 2 * (65536 - RegBytes) Then
+                    For i As Integer = 0 To n - 1
+                        Dim k As Long = fa + FlashBase - RegBytes + i
+                        Dim reg As Integer = CInt(RegBytes + k \ 2)
+                        Regs(reg) = If(k Mod 2 = 0, (Regs(reg) And &HFF) Or CInt(f(7 + i)) << 8, (Regs(reg) And &HFF00) Or f(7 + i))
+                    Next
+                    fa = 0
+                    n = 0
+                End If
                 If fa < 0 OrElse fa + n > Flash.Length Then Return Nothing
                 If wipe Then
                     For i As Integer = 0 To 2047
