@@ -280,6 +280,7 @@ Public Class APC715N
 
                 TV.Nodes.Add("Adjust", "数据校准")
                 TV.Nodes("Adjust").Nodes.Add("TimeAdjust", "日期/时间及累计数据")
+                TV.Nodes("Adjust").Nodes.Add("DataAdjust", "数据校准")
 
             Case _Language.TraditionalChinese
                 TV.Nodes.Add("Config", "模塊配置")
@@ -367,6 +368,7 @@ Public Class APC715N
 
                 TV.Nodes.Add("Adjust", "數據校準")
                 TV.Nodes("Adjust").Nodes.Add("TimeAdjust", "日期/時間及累計數據")
+                TV.Nodes("Adjust").Nodes.Add("DataAdjust", "數據校準")
 
 
             Case _Language.English
@@ -455,6 +457,7 @@ Public Class APC715N
 
                 TV.Nodes.Add("Adjust", "Module Calibrate")
                 TV.Nodes("Adjust").Nodes.Add("TimeAdjust", "Date/Time and Accumulation")
+                TV.Nodes("Adjust").Nodes.Add("DataAdjust", "Module Calibrate")
 
         End Select
 

@@ -5,5 +5,19 @@ Public Class Frm_Module
     Public Sub New()
         MyBase.New(Define_APC715N.BigConfig_1200, GetType(Config_1200), 0, Span(0, Config_1200.控制器描述1))
         AddLabels("控制器描述1")
+        Panel1.Controls.Add(BtnPicture)
+    End Sub
+
+    Friend WithEvents BtnPicture As New Button With {.Text = "Boot picture...", .AutoSize = True}
+
+    ''' <summary>Loads the 240×128 boot picture; the next write of the settings sends it.</summary>
+    Private Sub BtnPicture_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnPicture.Click
+        Using Dlg As New OpenFileDialog With {.Filter = "*.bmp;*.png;*.jpg|*.bmp;*.png;*.jpg"}
+            If Dlg.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            Using Pic As Image = Image.FromFile(Dlg.FileName)
+                PicDefine.LoadPicture(Pic, PicDefine.PicData)
+            End Using
+            ComCmd.WritePicture = True
+        End Using
     End Sub
 End Class

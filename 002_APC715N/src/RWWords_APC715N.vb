@@ -858,7 +858,9 @@ TCP:
 
                                 TCPClient.WriteAsyncData(StartAddr + Offset, I_Last, FunNum, MyPacketInfo)
 
+                                Tmr_Rxd_Flag = False
                                 Tmr_Rxd.Interval = 5000
+                                Tmr_Rxd.Enabled = True
                                 ' The wait ends on a reply or when Tmr_Rxd_Flag becomes True. In
                                 ' the second case the frame is sent again, for up to three receive
                                 ' attempts in all.
@@ -1012,7 +1014,9 @@ TCP:
 
                                 TCPClient.WriteAsyncData(StartAddr + Offset, I_Last, FunNum, MyPacketInfo)
 
+                                Tmr_Rxd_Flag = False
                                 Tmr_Rxd.Interval = 5000
+                                Tmr_Rxd.Enabled = True
 
                                 Do Until Tmr_Rxd_Flag = True
 
@@ -1303,7 +1307,9 @@ TCP:
                                 Threading.Thread.Sleep(20)
 
                                 TCPClient.WriteAsyncData(StartAddr + Offset, I_Last, FunNum, MyPacketInfo)
+                                Tmr_Rxd_Flag = False
                                 Tmr_Rxd.Interval = 5000
+                                Tmr_Rxd.Enabled = True
                                 Do Until Tmr_Rxd_Flag = True
                                     If Not TCPClient Is Nothing Then
                                         If TCPClient.ReadSuccess = True Then

@@ -1,0 +1,252 @@
+Imports APC715N
+Imports DALDARA
+
+''' <summary>
+''' The APC715N jobs run from the main window against the stand-in, with the APC715N controller
+''' chosen from the window's menu; as in MainWindowTests the work timer drives the main work and
+''' the dialogs that come up are closed.
+''' </summary>
+Public Class MainWindow715NTests
+    Implements IDisposable
+
+    Private ReadOnly Dev As New StandIn()
+    Private ReadOnly Window As New APC1700.Form1()
+    Private WithEvents Closer As New Timer With {.Interval = 100}
+    Private Dialogs As Integer
+
+    Public Sub New()
+        Window.Show()
+        Window.Menu_APC715N.PerformClick()
+        APC1700.Frm_Link.TcpPort = Dev.Port
+        RealTimeData(0) = 0
+        Assert.True(Window.OpenLink())
+        Closer.Start()
+        RunUntil(Function() RealTimeData(0) = 1500 AndAlso Not Common.ComCmd.ReadUcode)
+    End Sub
+
+    Private Sub Closer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Closer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.Modal Then
+                Dialogs += 1
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    Private Shared Sub RunUntil(ByVal Done As Func(Of Boolean))
+        Dim Deadline As Date = Now.AddSeconds(60)
+        While Not Done() AndAlso Now < Deadline
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        End While
+        Assert.True(Done())
+    End Sub
+
+    ''' <summary>Reads or writes one register with the work timer held, so that no pass runs meanwhile.</summary>
+    Private Function Register(ByVal Addr As Integer, Optional ByVal Value As Integer = -1) As Integer
+        Window.Timer1.Stop()
+        If Value >= 0 Then
+            Assert.True(Common_APC715N.ReadWriteData(Common.ModAddr, 6, Addr, Value))
+        Else
+            Assert.True(Common_APC715N.ReadWriteData(Common.ModAddr, 3, Addr, 1))
+        End If
+        Window.Timer1.Start()
+        Return InData(0)
+    End Function
+
+    Private Function Page(ByVal Key As String) As Form
+        Window.TreeView1.SelectedNode = Window.TreeView1.Nodes.Find(Key, True)(0)
+        Application.DoEvents()
+        Return Common.fr
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Closer.Stop()
+        Window.Close()
+        Dev.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ReadSettingsBringsTheControllerValuesIntoTheBlocks()
+        Register(1201, 7)
+        Common.ComCmd.RConfig = True
+        RunUntil(Function() Not Common.ComCmd.RConfig AndAlso Common.ReadWriteFlag)
+        Assert.Equal(7, CInt(BigConfig_1200.ConfigList(1).IndataValue))
+    End Sub
+
+    <Fact>
+    Public Sub WriteSettingsSendsTheBlocksOnceThePasswordMatches()
+        Register(1203, ContrPassword)
+        BigConfig_2800.ConfigList(0).IndataValue = 42
+        Common.ComCmd.WConfig = True
+        RunUntil(Function() Not Common.ComCmd.WConfig)
+        Assert.Equal(42, Register(2800))
+    End Sub
+
+    <Fact>
+    Public Sub WriteSettingsIsDroppedWhenThePasswordDialogIsRefused()
+        Register(1203, 1)
+        BigConfig_2800.ConfigList(0).IndataValue = 43
+        Common.ComCmd.WConfig = True
+        RunUntil(Function() Not Common.ComCmd.WConfig)
+        Assert.True(Dialogs > 0)
+        Assert.NotEqual(43, Register(2800))
+    End Sub
+
+    <Fact>
+    Public Sub MonitorPageShowsLiveValuesAndTheAlarmLevel()
+        ' The stand-in's seed holds a fuel level where APC715N reports its run state.
+        Register(JianKongAddr + JianKong.发动机状态, 0)
+        Register(0, 2)
+        Dim f = CType(Page("Engine Status"), Frm_GensState)
+        RunUntil(Function() Common.AlarmType = Common._AlarmType.Al1 AndAlso f.LblV11.Text = GensState_C(0))
+    End Sub
+
+    <Fact>
+    Public Sub MonitorShowsTheOutputButtonsOfARemoteOutputAndSendsTheirCommand()
+        Register(JianKongAddr + JianKong.发动机状态, 0)
+        Register(2200 + Config_2200.开关量输出口1设置, 26)
+        Dim f = CType(Page("Engine Status"), Frm_GensState)
+        RunUntil(Function() f.Btn_11.Visible)
+        f.Btn_11.PerformClick()
+        Assert.Equal(21, Common.ComCmd.RemoteControl)
+        RunUntil(Function() Common.ComCmd.RemoteControl = 0)
+        Assert.False(Common.ComData_Err)
+    End Sub
+
+    <Fact>
+    Public Sub PanelKeySendsItsRemoteCommand()
+        Dim f = CType(Page("Remote Control"), Frm_Panel)
+        GetType(Frm_Panel).GetMethod("Label4_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.Label1, EventArgs.Empty})
+        Assert.Equal(2, Common.ComCmd.RemoteControl)
+        RunUntil(Function() Common.ComCmd.RemoteControl = 0)
+        Assert.False(Common.ComData_Err)
+    End Sub
+
+    <Fact>
+    Public Sub ExpansionAndAin8StatusPagesShowTheMonitorWords()
+        Register(JianKongBitData.扩展输入口1状态, 1)
+        Dim f = Page("InAndOut Status")
+        RunUntil(Function() f.Controls(0).Controls(0).Text = "扩展输入口1: 1")
+        Assert.True(Page("AIN8 Status").Visible)
+    End Sub
+
+    <Fact>
+    Public Sub EventLogIsReadThenClearedBehindThePassword()
+        Register(1203, ContrPassword)
+        Register(10000, 1)
+        Dim f = CType(Page("Event Log and Module Info"), Frm_Event)
+        f.Button1.PerformClick()
+        RunUntil(Function() Not Common.ComCmd.ReadEventLog AndAlso Dialogs > 0)
+        f.Button2.PerformClick()
+        RunUntil(Function() Not Common.ComCmd.ClrEventLog)
+        Assert.Equal(0, Register(10000))
+    End Sub
+
+    <Fact>
+    Public Sub CalibrationButtonWritesTheOffsetOfItsChannel()
+        Register(1203, ContrPassword)
+        Dim f = CType(Page("DataAdjust"), Frm_Calibrate_APC715)
+        RunUntil(Function() f.Btn_11.Enabled)
+        f.NumericUpDown11.Value = 5
+        f.Btn_11.PerformClick()
+        Assert.Equal(35 + CompanyJZAddr, Common.ComCmd.WriteJZData)
+        RunUntil(Function() Common.ComCmd.WriteJZData = 0)
+        Assert.Equal(50, Register(35 + CompanyJZAddr))
+    End Sub
+
+    <Fact>
+    Public Sub ClockPageShowsTheControllerTime()
+        Register(JianKongAddr + JianKong.控制器时间年, 26)
+        Dim f = Page("TimeAdjust")
+        RunUntil(Function() f.Controls(0).Controls(0).Text = "控制器时间年: 26")
+    End Sub
+
+    <Fact>
+    Public Sub SpeedPageCommandWritesItsRegister()
+        Register(1203, ContrPassword)
+        Dim f = CType(Page("AdjSpend"), Frm_SpeedAdjust)
+        f.ComboBox1.SelectedIndex = 4
+        f.EditConfig_19.CValue = 5
+        f.Button17.PerformClick()
+        RunUntil(Function() Common.ComCmd.WriteJZData = 0)
+        Assert.Equal(5, Register(BigConfig_2400.ConfigList(CV_BigConfig.同步跟踪脉冲).Address))
+    End Sub
+
+    <Fact>
+    Public Sub PlcPageWritesItsRowsWithTheSettingsAndReadsThemBack()
+        Register(1203, ContrPassword)
+        Dim f = CType(Page("PLC"), Frm_PLC)
+        InitPLC()
+        PLC_Count = 1
+        PLC_Logic_Data(0, 0) = 9
+        f.BtnWrite.PerformClick()
+        RunUntil(Function() Not Common.ComCmd.WConfig)
+        PLC_Logic_Data(0, 0) = 0
+        f.BtnRead.PerformClick()
+        Assert.StartsWith("001: 09", f.ListBox2.Items(0))
+    End Sub
+
+    <Fact>
+    Public Sub CustomDisplayRowIsKeptInThePlcImage()
+        PLC_CustomDis_Data(0) = 0
+        Using f As New Frm_PLC_CustomDis
+            f.Show()
+            f.UC_PLC_CustomDis1.CheckBox1.Checked = True
+            f.Button1.PerformClick()
+        End Using
+        Assert.Equal(1, CInt(PLC_CustomDis_Data(0)))
+    End Sub
+
+    <Fact>
+    Public Sub CustomLabelIsWrittenAndReadBack()
+        Register(1203, ContrPassword)
+        Config_string.传感器3字符串 = "Tank"
+        Common.ComCmd.WConfig = True
+        RunUntil(Function() Not Common.ComCmd.WConfig)
+        Config_string.传感器3字符串 = ""
+        Common.ComCmd.RConfig = True
+        RunUntil(Function() Not Common.ComCmd.RConfig)
+        Assert.Equal("Tank", Config_string.传感器3字符串)
+    End Sub
+
+    <Fact>
+    Public Sub LanguagePackLandsInTheControllerFlash()
+        ZK.MenuString = "0102A0FF"
+        Common.ComCmd.WriteLangString = True
+        RunUntil(Function() Not Common.ComCmd.WriteLangString)
+        Window.Timer1.Stop()
+        readzkList.Clear()
+        Assert.True(ReadWriteZiKu(0, 11, &H8037000, 8))
+        Assert.Equal(New Byte() {1, 2, &HA0, &HFF}, readzkList.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub BootPictureFromTheModulePageIsSentWithTheSettings()
+        Register(1203, ContrPassword)
+        Assert.True(CType(Page("Module"), Frm_Module).BtnPicture.Visible)
+        Using Pic As New Bitmap(240, 128)
+            Using g = Graphics.FromImage(Pic)
+                g.Clear(Color.White)
+            End Using
+            Pic.SetPixel(0, 1, Color.Black)
+            PicDefine.LoadPicture(Pic, PicDefine.PicData)
+        End Using
+        Common.ComCmd.WritePicture = True
+        Common.ComCmd.WConfig = True
+        RunUntil(Function() Not Common.ComCmd.WConfig)
+        Window.Timer1.Stop()
+        readzkList.Clear()
+        Assert.True(ReadWriteZiKu(0, 11, &H8040000, 4))
+        Assert.Equal(New Byte() {2, 0}, readzkList.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub PrintWritesTheSettingsTextAndShowsItsPreview()
+        Dim Temp As String = Application.StartupPath & "\PrintConfigTemp.hgm"
+        If IO.File.Exists(Temp) Then IO.File.Delete(Temp)
+        Window.Menu_Print.PerformClick()
+        Assert.True(IO.File.Exists(Temp))
+        Assert.True(Dialogs > 0)
+    End Sub
+End Class
