@@ -54,6 +54,16 @@ Public Class MainWindow715NTests
         Return InData(0)
     End Function
 
+''' <summary>Makes the settings match a fresh stand-in (all 0), so that a write sends only what the test changes.</summary>
+    Private Shared Sub Unchanged()
+        For Each b In {BigConfig_1000, BigConfig_1100, BigConfig_1200, BigConfig_1300, BigConfig_1400, BigConfig_2000, BigConfig_2200,
+                       BigConfig_2400, BigConfig_2500, BigConfig_2600, BigConfig_2800, BigConfig_5000, BigConfig_6000, BigConfig_7000}
+            For Each c In b.ConfigList
+                c.IndataValue = 0
+            Next
+        Next
+    End Sub
+
     Private Function Page(ByVal Key As String) As Form
         Window.TreeView1.SelectedNode = Window.TreeView1.Nodes.Find(Key, True)(0)
         Application.DoEvents()
@@ -180,6 +190,7 @@ Public Class MainWindow715NTests
         InitPLC()
         PLC_Count = 1
         PLC_Logic_Data(0, 0) = 9
+        Unchanged()
         f.BtnWrite.PerformClick()
         RunUntil(Function() Not Common.ComCmd.WConfig)
         PLC_Logic_Data(0, 0) = 0
@@ -202,6 +213,7 @@ Public Class MainWindow715NTests
     Public Sub CustomLabelIsWrittenAndReadBack()
         Register(1203, ContrPassword)
         Config_string.传感器3字符串 = "Tank"
+        Unchanged()
         Common.ComCmd.WConfig = True
         RunUntil(Function() Not Common.ComCmd.WConfig)
         Config_string.传感器3字符串 = ""
@@ -232,6 +244,7 @@ Public Class MainWindow715NTests
             Pic.SetPixel(0, 1, Color.Black)
             PicDefine.LoadPicture(Pic, PicDefine.PicData)
         End Using
+        Unchanged()
         Common.ComCmd.WritePicture = True
         Common.ComCmd.WConfig = True
         RunUntil(Function() Not Common.ComCmd.WConfig)
