@@ -129,17 +129,6 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub LanguagePackLandsInTheControllerFlash()
-        ZK.MenuString = "0102A0FF"
-        Common.ComCmd.WriteLangString = True
-        RunUntil(Function() Not Common.ComCmd.WriteLangString)
-        Window.Timer1.Stop()
-        Common_APC1700.readzkList.Clear()
-        Assert.True(RWWords_APC1700.ReadWriteZiKu(1, 11, &H8037000, 8))
-        Assert.Equal(New Byte() {1, 2, &HA0, &HFF}, Common_APC1700.readzkList.ToArray())
-    End Sub
-
-    <Fact>
     Public Sub PrintWritesTheSettingsTextAndShowsItsPreview()
         Dim Temp As String = Application.StartupPath & "\PrintConfigTemp.hgm"
         If IO.File.Exists(Temp) Then IO.File.Delete(Temp)
@@ -195,5 +184,18 @@ Public Class MainWindowTests
         RunUntil(Function() Not Common.ComCmd.WConfig)
         Assert.Equal(Asc("T"), Register(1335) And &HFF)
         Assert.Equal({1, AscW("中")}, {Register(20001), Register(20004)})
+    End Sub
+
+    <Fact>
+    Public Sub LanguagePackPageWritesItsTextsToTheFlash()
+        Window.Menu_Translate.PerformClick()
+        Dim Page = CType(Common.fr, Frm_Translate)
+        Page.TextBox1.Text = "AB"
+        Page.Button2.PerformClick()
+        RunUntil(Function() Not Common.ComCmd.WriteLangString)
+        Window.Timer1.Stop()
+        Common_APC1700.readzkList.Clear()
+        Assert.True(RWWords_APC1700.ReadWriteZiKu(1, 11, &H8037000, 4))
+        Assert.Equal(New Byte() {Asc("A"), Asc("B")}, Common_APC1700.readzkList.ToArray())
     End Sub
 End Class

@@ -34,6 +34,8 @@ Partial Class Form1
         Me.Menu_SimplifiedChinese = New System.Windows.Forms.ToolStripMenuItem()
         Me.Menu_English = New System.Windows.Forms.ToolStripMenuItem()
         Me.Menu_TraditionalChinese = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Menu_Sep3 = New System.Windows.Forms.ToolStripSeparator()
+        Me.Menu_Translate = New System.Windows.Forms.ToolStripMenuItem()
         Me.Menu_Link = New System.Windows.Forms.ToolStripMenuItem()
         Me.Menu_LinkSettings = New System.Windows.Forms.ToolStripMenuItem()
         Me.Menu_Connect = New System.Windows.Forms.ToolStripMenuItem()
@@ -88,7 +90,7 @@ Partial Class Form1
         '
         'Menu_Language
         '
-        Me.Menu_Language.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Menu_SimplifiedChinese, Me.Menu_English, Me.Menu_TraditionalChinese})
+        Me.Menu_Language.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Menu_SimplifiedChinese, Me.Menu_English, Me.Menu_TraditionalChinese, Me.Menu_Sep3, Me.Menu_Translate})
         Me.Menu_Language.Name = "Menu_Language"
         Me.Menu_Language.Text = "Language"
         Me.Menu_SimplifiedChinese.Name = "Menu_SimplifiedChinese"
@@ -97,6 +99,9 @@ Partial Class Form1
         Me.Menu_English.Text = "English"
         Me.Menu_TraditionalChinese.Name = "Menu_TraditionalChinese"
         Me.Menu_TraditionalChinese.Text = "繁體中文"
+        Me.Menu_Sep3.Name = "Menu_Sep3"
+        Me.Menu_Translate.Name = "Menu_Translate"
+        Me.Menu_Translate.Text = "Language pack"
         '
         'Menu_Link
         '
@@ -195,6 +200,8 @@ Partial Class Form1
     Friend WithEvents Menu_SimplifiedChinese As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Menu_English As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Menu_TraditionalChinese As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Menu_Sep3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Menu_Translate As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Menu_Link As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Menu_LinkSettings As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Menu_Connect As System.Windows.Forms.ToolStripMenuItem

@@ -138,6 +138,18 @@ Public Class Form1
         ShowTree(If(TreeView1.SelectedNode Is Nothing, "", TreeView1.SelectedNode.Name))
     End Sub
 
+    Private Sub Menu_Translate_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_Translate.Click
+        ' The language pack page is no node of the trees; it opens in their place, as their pages do.
+        If Common.fr IsNot Nothing Then Common.fr.Close()
+        Common.fr = If(TypeOf Controller Is APC1700, New Frm_Translate(), CType(New Global.APC715N.Frm_Translate(), Form))
+        Common.TopLable.Text = Menu_Translate.Text
+        Common.fr.Text = Menu_Translate.Text
+        Common.fr.MdiParent = Me
+        Common.fr.ControlBox = False
+        Common.fr.WindowState = FormWindowState.Maximized
+        Common.fr.Show()
+    End Sub
+
     Private Sub Menu_LinkSettings_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_LinkSettings.Click
         Using dlg As New Frm_Link
             dlg.ShowDialog(Me)

@@ -71,6 +71,15 @@ Partial Class Frm_Calibrate_APC715
     Friend WithEvents LblC_31 As System.Windows.Forms.Label
     Friend WithEvents Cbo_31 As System.Windows.Forms.ComboBox
     Private components As System.ComponentModel.IContainer
+
+    ''' <summary>Disposes the components too, so that the page's timer stops with the page.</summary>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then components.Dispose()
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
     Friend WithEvents Dtp_31 As System.Windows.Forms.DateTimePicker
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox

@@ -23,6 +23,15 @@ Partial Public Class Frm_GensState
         InitializeComponent()
     End Sub
 
+    ''' <summary>Disposes the components too, so that the page's timer stops with the page.</summary>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then components.Dispose()
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
     ''' <summary>
     ''' Friend lets any code in this assembly reach these controls. WithEvents means that assigning
     ''' a new control to one of these fields unhooks every Handles-bound handler from the old
