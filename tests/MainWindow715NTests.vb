@@ -7,39 +7,13 @@ Imports DALDARA
 ''' the dialogs that come up are closed.
 ''' </summary>
 Public Class MainWindow715NTests
-    Implements IDisposable
-
-    Private ReadOnly Dev As New StandIn()
-    Private ReadOnly Window As New APC1700.Form1()
-    Private WithEvents Closer As New Timer With {.Interval = 100}
-    Private Dialogs As Integer
+    Inherits WindowTest
 
     Public Sub New()
-        Window.Show()
         Window.Menu_APC715N.PerformClick()
-        APC1700.Frm_Link.TcpPort = Dev.Port
         RealTimeData(0) = 0
         Assert.True(Window.OpenLink())
-        Closer.Start()
         RunUntil(Function() RealTimeData(0) = 1500 AndAlso Not Common.ComCmd.ReadUcode)
-    End Sub
-
-    Private Sub Closer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Closer.Tick
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If f.Modal Then
-                Dialogs += 1
-                f.Close()
-            End If
-        Next
-    End Sub
-
-    Private Shared Sub RunUntil(ByVal Done As Func(Of Boolean))
-        Dim Deadline As Date = Now.AddSeconds(60)
-        While Not Done() AndAlso Now < Deadline
-            Application.DoEvents()
-            Threading.Thread.Sleep(5)
-        End While
-        Assert.True(Done())
     End Sub
 
     ''' <summary>Reads or writes one register with the work timer held, so that no pass runs meanwhile.</summary>
@@ -69,12 +43,6 @@ Public Class MainWindow715NTests
         Application.DoEvents()
         Return Common.fr
     End Function
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Closer.Stop()
-        Window.Close()
-        Dev.Dispose()
-    End Sub
 
     <Fact>
     Public Sub ReadSettingsBringsTheControllerValuesIntoTheBlocks()

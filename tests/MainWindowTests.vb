@@ -6,39 +6,13 @@ Imports DALDARA
 ''' the main work while the test waits, and message boxes and dialogs that come up are closed.
 ''' </summary>
 Public Class MainWindowTests
-    Implements IDisposable
-
-    Private ReadOnly Dev As New StandIn()
-    Private ReadOnly Window As New Form1()
-    Private WithEvents Closer As New Timer With {.Interval = 100}
-    Private Dialogs As Integer
+    Inherits WindowTest
 
     Public Sub New()
-        Window.Show()
-        Frm_Link.TcpPort = Dev.Port
         Define_APC1700.RealTimeData(0) = 0
         Assert.True(Window.OpenLink())
-        Closer.Start()
         ' The first pass after the link opens clears pending commands; the first monitor poll comes after it.
         RunUntil(Function() Define_APC1700.RealTimeData(0) = 1500)
-    End Sub
-
-    Private Sub Closer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Closer.Tick
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If f.Modal Then
-                Dialogs += 1
-                f.Close()
-            End If
-        Next
-    End Sub
-
-    Private Shared Sub RunUntil(ByVal Done As Func(Of Boolean))
-        Dim Deadline As Date = Now.AddSeconds(60)
-        While Not Done() AndAlso Now < Deadline
-            Application.DoEvents()
-            Threading.Thread.Sleep(5)
-        End While
-        Assert.True(Done())
     End Sub
 
     ''' <summary>Reads or writes one register with the work timer held, so that no pass runs meanwhile.</summary>
@@ -52,12 +26,6 @@ Public Class MainWindowTests
         Window.Timer1.Start()
         Return Define_APC1700.InData(0)
     End Function
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Closer.Stop()
-        Window.Close()
-        Dev.Dispose()
-    End Sub
 
     <Fact>
     Public Sub StartShowsTheApc1700TreeWithAPageOpen()

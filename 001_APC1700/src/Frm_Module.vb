@@ -14,12 +14,6 @@ Public Class Frm_Module
 
     ''' <summary>Loads the 128×64 boot picture; the next write of the settings sends it.</summary>
     Private Sub BtnPicture_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnPicture.Click
-        Using Dlg As New OpenFileDialog With {.Filter = "*.bmp;*.png;*.jpg|*.bmp;*.png;*.jpg"}
-            If Dlg.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
-            Using Pic As Image = Image.FromFile(Dlg.FileName)
-                PicDefine.LoadPicture(Pic, PicDefine.PicData1700)
-            End Using
-            ComCmd.WritePicture = True
-        End Using
+        If PicDefine.ChoosePicture(Me, PicDefine.PicData1700) Then ComCmd.WritePicture = True
     End Sub
 End Class

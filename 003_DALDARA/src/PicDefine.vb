@@ -48,4 +48,15 @@ Public Class PicDefine
         Next
         isLoadPicture = True
     End Sub
+
+    ''' <summary>Asks for a picture file and loads it into Data; False when none is chosen.</summary>
+    Public Shared Function ChoosePicture(ByVal Owner As Form, ByVal Data(,) As Byte) As Boolean
+        Using Dlg As New OpenFileDialog With {.Filter = "*.bmp;*.png;*.jpg|*.bmp;*.png;*.jpg"}
+            If Dlg.ShowDialog(Owner) <> DialogResult.OK Then Return False
+            Using Pic As Image = Image.FromFile(Dlg.FileName)
+                LoadPicture(Pic, Data)
+            End Using
+        End Using
+        Return True
+    End Function
 End Class
