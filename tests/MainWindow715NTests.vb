@@ -167,6 +167,23 @@ Public Class MainWindow715NTests
     End Sub
 
     <Fact>
+    Public Sub UserPageRowDeletedOnThePageIsWrittenWithTheSettings()
+        Register(1203, ContrPassword)
+        Dim Row1 As Integer = BigConfig_1200.ConfigList(14).Address
+        Register(Row1, &H600)
+        Register(Row1 + 1, &H700)
+        Dim f = CType(Page("UserPage"), Frm_UserPage_HGM6100N)
+        Common.ComCmd.RConfig = True
+        RunUntil(Function() Not Common.ComCmd.RConfig)
+        Dim Rows = CType(f.FlowLayoutPanel2.Controls(0), DefinePage_HGM6100N).TableLayoutPanel1
+        CType(Rows.GetControlFromPosition(0, 0), DefineRow_HGM6100N).DeleteMe()
+        Common.ComCmd.WConfig = True
+        RunUntil(Function() Not Common.ComCmd.WConfig)
+        Assert.Equal(0, Register(Row1))
+        Assert.Equal(&H700, Register(Row1 + 1))
+    End Sub
+
+    <Fact>
     Public Sub CustomDisplayRowIsKeptInThePlcImage()
         PLC_CustomDis_Data(0) = 0
         Using f As New Frm_PLC_CustomDis

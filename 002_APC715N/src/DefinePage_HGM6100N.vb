@@ -95,9 +95,6 @@ Public Class DefinePage_HGM6100N
 
         ' 在 InitializeComponent() 调用之后添加任何初始化。
         Me.PageType = _PageType
-        If PicNewPage.Visible = True Then
-            Call PicNewPage_Click(Nothing, Nothing)
-        End If
         AddHandler PictureBox2.MouseDown, AddressOf PictureBox2_MouseDown
     End Sub
 
