@@ -177,10 +177,25 @@ Public Class MainWindow715NTests
         RunUntil(Function() Not Common.ComCmd.RConfig)
         Dim Rows = CType(f.FlowLayoutPanel2.Controls(0), DefinePage_HGM6100N).TableLayoutPanel1
         CType(Rows.GetControlFromPosition(0, 0), DefineRow_HGM6100N).DeleteMe()
-        Common.ComCmd.WConfig = True
+        Answer = DialogResult.Yes
+        Window.Menu_WriteConfig.PerformClick()
         RunUntil(Function() Not Common.ComCmd.WConfig)
         Assert.Equal(0, Register(Row1))
         Assert.Equal(&H700, Register(Row1 + 1))
+    End Sub
+
+    <Fact>
+    Public Sub UserPageEditorLeftAndReopenedKeepsTheLayoutRead()
+        Dim Row1 As Integer = BigConfig_1200.ConfigList(14).Address
+        Register(Row1, &H600)
+        Register(Row1 + 1, &H700)
+        Register(Row1 + 2, &H800)
+        Page("UserPage")
+        Common.ComCmd.RConfig = True
+        RunUntil(Function() Not Common.ComCmd.RConfig)
+        Page("Module")
+        Page("UserPage")
+        Assert.Equal({&H600, &H700, &H800}, {CInt(BigConfig_1200.ConfigList(14).IndataValue), CInt(BigConfig_1200.ConfigList(15).IndataValue), CInt(BigConfig_1200.ConfigList(16).IndataValue)})
     End Sub
 
     <Fact>

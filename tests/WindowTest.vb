@@ -1,7 +1,7 @@
 ''' <summary>
 ''' The main window against the stand-in, for the tests of the jobs run from it: the window's work
 ''' timer drives the main work while a test waits in RunUntil, and the dialogs and message boxes
-''' that come up meanwhile are closed and counted.
+''' that come up meanwhile are closed and counted, or answered with Answer where a test sets it.
 ''' </summary>
 Public MustInherit Class WindowTest
     Implements IDisposable
@@ -10,6 +10,7 @@ Public MustInherit Class WindowTest
     Protected ReadOnly Window As New APC1700.Form1()
     Private WithEvents Closer As New Timer With {.Interval = 100}
     Protected Dialogs As Integer
+    Protected Answer As DialogResult = DialogResult.None
 
     Protected Sub New()
         Window.Show()
@@ -21,7 +22,7 @@ Public MustInherit Class WindowTest
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.Modal Then
                 Dialogs += 1
-                f.Close()
+                If Answer = DialogResult.None Then f.Close() Else f.DialogResult = Answer
             End If
         Next
     End Sub

@@ -171,6 +171,9 @@ Public Class Form1
     End Sub
 
     Private Sub Menu_WriteConfig_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_WriteConfig.Click
+        ' The page on screen stores its edits first: the confirm box disables and enables it, which
+        ' with ReadWriteFlag still True from a read would reload it over them.
+        Common.RefreshPage(False)
         If MsgBox(Info(info_Text.确认将配置写入模块_非专业人员请勿操作), MsgBoxStyle.YesNo, Info(info_Text.提示)) = MsgBoxResult.Yes Then
             Common.ComCmd.WConfig = True
         End If

@@ -43,7 +43,11 @@ Public Class Frm_UserPage_HGM6100N
             End If
         End If
     End Sub
-    Private Sub Frm_UserPage_HGM6100N_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    ''' <summary>
+    ''' Stores the layout while the pages are still in their panel: under Mono a closed MDI child
+    ''' is disposed, and its panels emptied, before FormClosed is raised.
+    ''' </summary>
+    Private Sub Frm_UserPage_HGM6100N_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         WriteValue()
     End Sub
     Private Sub Frm_UserPage_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load

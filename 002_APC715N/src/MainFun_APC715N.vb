@@ -24,14 +24,6 @@ Module MainFun_APC715N
         Tell(Text)
     End Sub
 
-    ''' <summary>Makes the open page store (ReadWriteFlag False) or reload (True) its values.</summary>
-    Private Sub RefreshPage(ByVal Load As Boolean)
-        Common.ReadWriteFlag = Load
-        If Common.fr Is Nothing Then Exit Sub
-        Common.fr.Enabled = False
-        Common.fr.Enabled = True
-    End Sub
-
     Private Function ReadJZ() As Boolean
         If Not ReadWriteData(Common.ModAddr, 3, CompanyJZAddr, CompanyJZ.总数, 0) Then Return False
         JZSJData = InData.Clone()
@@ -145,7 +137,7 @@ Module MainFun_APC715N
                 Common.ProgressBar.Value = 0
                 ComCmd.RConfig = False
                 Get_Config_string()
-                RefreshPage(True)
+                Common.RefreshPage(True)
                 Tell(ParaSet_APC715N.info_Text.读取配置完成)
 
             Case 7 ' write settings
@@ -161,7 +153,7 @@ Module MainFun_APC715N
                         Exit Sub
                 End Select
                 If ComCmd.RModeConfig Then Exit Select
-                RefreshPage(False)
+                Common.RefreshPage(False)
                 CancelFlag = False
                 If Common.Com_Hold Then Exit Select
                 If Common.WriteZKFlag Then

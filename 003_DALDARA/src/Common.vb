@@ -34,6 +34,14 @@ Public MustInherit Class Common
     Public Shared WriteZKFlag As Boolean
     Public Shared AlarmType As _AlarmType = _AlarmType.AlNone
 
+    ''' <summary>Makes the open page store (ReadWriteFlag False) or reload (True) its values.</summary>
+    Public Shared Sub RefreshPage(ByVal Load As Boolean)
+        ReadWriteFlag = Load
+        If fr Is Nothing Then Exit Sub
+        fr.Enabled = False
+        fr.Enabled = True
+    End Sub
+
     ''' <summary>0 USB, 1 serial port, 2 TCP.</summary>
     Public Shared ComStyle As Integer = 2
     Public Shared ModAddr As Byte = 1
