@@ -33,7 +33,7 @@ Public Class APC1700PagesTests
                                                         Next
                                                     End Sub
         Walk(Tree.Nodes)
-        Assert.Equal(47, Nodes.Count)
+        Assert.Equal(51, Nodes.Count)
         For Each n In Nodes
             Dim Page = Open(Ctrl, Tree, n.Name)
             Assert.True(Page.Visible, n.Name)

@@ -97,6 +97,19 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub LockPageSetButtonWritesItsThreeWords()
+        Register(1203, Define_APC1700.ContrPassword)
+        Window.TreeView1.SelectedNode = Window.TreeView1.Nodes.Find("LockCloud", True)(0)
+        Dim f = CType(Common.fr, Frm_Lock)
+        f.CheckBox2.Checked = True
+        f.EditConfig_6.CValue = 5
+        f.TextBox4.Text = "1234"
+        f.Btn1.PerformClick()
+        RunUntil(Function() Common.ComCmd.WriteJZData = 0)
+        Assert.Equal({1, 5, 1234}, {Register(1216), Register(1217), Register(1218)})
+    End Sub
+
+    <Fact>
     Public Sub PrintWritesTheSettingsTextAndShowsItsPreview()
         Dim Temp As String = Application.StartupPath & "\PrintConfigTemp.hgm"
         If IO.File.Exists(Temp) Then IO.File.Delete(Temp)

@@ -65,7 +65,10 @@ Public Class APC1700
                     .Add("Sensor", "Sensor")
                     .Add("Input", "Digital Inputs")
                     .Add("Output", "Relay Outputs")
+                    .Add("Scheduled Run", "Scheduled Run")
+                    .Add("Scheduled Not Run", "Scheduled Not Run")
                     .Add("Maintenance", "Maintenance")
+                    .Add("LockCloud", "Modem")
                 End With
                 With TV.Nodes("Config").Nodes("Engine").Nodes
                     .Add("EngineSet", "Engine Options")
@@ -121,6 +124,7 @@ Public Class APC1700
                 TV.Nodes.Add("Adjust", "Module Calibrate")
                 With TV.Nodes("Adjust").Nodes
                     .Add("TimeAdjust", "Accumulation")
+                    .Add("DataAdjust", "Module Calibrate")
                 End With
             Case _Language.TraditionalChinese
                 TV.Nodes.Add("Config", "模塊配置")
@@ -131,7 +135,10 @@ Public Class APC1700
                     .Add("Sensor", "傳感器設置")
                     .Add("Input", "開關量輸入口設置")
                     .Add("Output", "繼電器輸出口設置")
+                    .Add("Scheduled Run", "定時開機設置")
+                    .Add("Scheduled Not Run", "定時不開機設置")
                     .Add("Maintenance", "維護設置")
+                    .Add("LockCloud", "雲貓")
                 End With
                 With TV.Nodes("Config").Nodes("Engine").Nodes
                     .Add("EngineSet", "發動機選項")
@@ -185,6 +192,7 @@ Public Class APC1700
                 TV.Nodes.Add("Adjust", "數據校準")
                 With TV.Nodes("Adjust").Nodes
                     .Add("TimeAdjust", "累計數據")
+                    .Add("DataAdjust", "數據校準")
                 End With
             Case _Language.SimplifiedChinese
                 TV.Nodes.Add("Config", "模块配置")
@@ -195,7 +203,10 @@ Public Class APC1700
                     .Add("Sensor", "传感器设置")
                     .Add("Input", "开关量输入口设置")
                     .Add("Output", "继电器输出口设置")
+                    .Add("Scheduled Run", "定时开机设置")
+                    .Add("Scheduled Not Run", "定时不开机设置")
                     .Add("Maintenance", "维护设置")
+                    .Add("LockCloud", "云猫")
                 End With
                 With TV.Nodes("Config").Nodes("Engine").Nodes
                     .Add("EngineSet", "发动机选项")
@@ -249,6 +260,7 @@ Public Class APC1700
                 TV.Nodes.Add("Adjust", "数据校准")
                 With TV.Nodes("Adjust").Nodes
                     .Add("TimeAdjust", "累计数据")
+                    .Add("DataAdjust", "数据校准")
                 End With
         End Select
         ' Config is always the first root, so this expands and selects the settings branch.

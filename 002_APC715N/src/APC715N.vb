@@ -273,6 +273,7 @@ Public Class APC715N
 
                 TV.Nodes.Add("Monitor", "模块监控")
                 TV.Nodes("Monitor").Nodes.Add("Engine Status", "发动机状态")
+                TV.Nodes("Monitor").Nodes.Add("Pump Status", "水泵状态")
                 TV.Nodes("Monitor").Nodes.Add("InAndOut Status", "扩展输入输出")
                 TV.Nodes("Monitor").Nodes.Add("AIN8 Status", "扩展AIN8")
                 TV.Nodes("Monitor").Nodes.Add("Event Log and Module Info", "历史记录及模块信息")
@@ -361,6 +362,7 @@ Public Class APC715N
 
                 TV.Nodes.Add("Monitor", "模塊監控")
                 TV.Nodes("Monitor").Nodes.Add("Engine Status", "發動機狀態")
+                TV.Nodes("Monitor").Nodes.Add("Pump Status", "水泵狀態")
                 TV.Nodes("Monitor").Nodes.Add("InAndOut Status", "擴展輸入輸出")
                 TV.Nodes("Monitor").Nodes.Add("AIN8 Status", "擴展AIN8")
                 TV.Nodes("Monitor").Nodes.Add("Event Log and Module Info", "歷史記錄及模塊信息")
@@ -450,6 +452,7 @@ Public Class APC715N
 
                 TV.Nodes.Add("Monitor", "Module Monitoring")
                 TV.Nodes("Monitor").Nodes.Add("Engine Status", "Engine Status")
+                TV.Nodes("Monitor").Nodes.Add("Pump Status", "Pump Status")
                 TV.Nodes("Monitor").Nodes.Add("InAndOut Status", "Expansion Input/OutPut")
                 TV.Nodes("Monitor").Nodes.Add("AIN8 Status", "Expansion AIN8")
                 TV.Nodes("Monitor").Nodes.Add("Event Log and Module Info", "Event Log and Module Info")
