@@ -134,6 +134,31 @@ Public Class MainWindow715NTests
     End Sub
 
     <Fact>
+    Public Sub CalibrationSetAllWritesTheSensorWordsAndMarksTheOneOutOfRange()
+        Register(1203, ContrPassword)
+        ' Sensors 9 and 10 are ratio channels: a reading of 10.00 on coefficient 1000.
+        For Each n In {8, 9}
+            Register(JianKongAddr + 128 + 2 * (n - 8), 1000)
+            Register(CompanyJZAddr + 1 + n, 1000)
+        Next
+        Dim f = CType(Page("DataAdjust"), Frm_Calibrate_APC715)
+        RunUntil(Function() f.Btn_All_1.Enabled AndAlso f.LblV_110.Text = "10.00" AndAlso JZSJData(10) = 1000)
+        Dim Values = {f.NumericUpDown11, f.NumericUpDown12, f.NumericUpDown13, f.NumericUpDown14, f.NumericUpDown15, f.NumericUpDown16, f.NumericUpDown17, f.NumericUpDown18}
+        For n = 0 To 7
+            Values(n).Value = n + 1
+        Next
+        f.NumericUpDown13.Value = 30
+        f.Btn_All_1.PerformClick()
+        RunUntil(Function() Common.ComCmd.WriteJZData = 0)
+        Assert.Equal(65535, CInt(JZDataBuf(36)))
+        Dim Words = Enumerable.Range(CompanyJZAddr + 1, 44).Select(Function(a) Register(a)).ToArray()
+        Assert.Equal({1200, 1200}, Words.Skip(8).Take(2))
+        Assert.Equal({10, 20, 0, 40, 50, 60, 70, 80}, Words.Skip(34).Take(8))
+        Assert.NotEmpty(f.ErrorProvider1.GetError(f.NumericUpDown13))
+        Assert.Empty(f.ErrorProvider1.GetError(f.NumericUpDown14))
+    End Sub
+
+    <Fact>
     Public Sub ClockPageShowsTheControllerTime()
         Register(JianKongAddr + JianKong.控制器时间年, 26)
         Dim f = Page("TimeAdjust")

@@ -200,6 +200,58 @@ Partial Public Class Frm_Calibrate_APC715
     End Sub
 
     ''' <summary>
+    ''' Writes the ten sensor corrections in one request, over the 44-word block Btn_Init_1 lays
+    ''' out from CompanyJZAddr + 1: channel n's ratio at index n (type 1) or 18 + n (type 2), its
+    ''' offset at 34 + n (any other type), each computed and checked as ButtonNum_adjust does.
+    ''' Every other word is 65535.
+    ''' </summary>
+    Private Sub Btn_All_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_All_1.Click
+        Dim ex As Exception
+        If ComCmd.WriteJZData Then Exit Sub
+        Try
+            Dim Values() As NumericUpDown = {NumericUpDown11, NumericUpDown12, NumericUpDown13, NumericUpDown14, NumericUpDown15,
+                                             NumericUpDown16, NumericUpDown17, NumericUpDown18, NumericUpDown19, NumericUpDown110}
+            Dim j As Byte
+            Dim Slot As Byte
+            Dim Passed As Boolean
+            Dim ex1 As Exception
+            Dim Value As Double
+
+            ReDim JZDataBuf(43)
+            For j = 0 To 43
+                JZDataBuf(j) = 65535
+            Next
+            ErrorProvider1.Clear()
+            For j = 0 To 9
+                Value = Values(j).Value
+                Try
+                    If RSensorType.Sensor(j) = 1 Or RSensorType.Sensor(j) = 2 Then
+                        Slot = IIf(RSensorType.Sensor(j) = 1, j, 18 + j)
+                        JZDataBuf(Slot) = CUShort(Value * 100 * RXishu.Sensor(j) / RValue.Sensor(j))
+                        Passed = JZDataBuf(Slot) >= 700 And JZDataBuf(Slot) <= 1300
+                    Else
+                        Slot = 34 + j
+                        JZDataBuf(Slot) = Cuint16(Cint16(Value * 10) - Cint16(RValue.Sensor(j)) + Cint16(RXishu.Sensor(j)))
+                        Passed = Cint16(JZDataBuf(Slot)) <= 200 And Cint16(JZDataBuf(Slot)) >= -200
+                    End If
+                Catch ex1
+                    Passed = False
+                End Try
+                ' As in Btn_All_2, a failed channel is sent as 65535 and marked, and the others
+                ' are still written.
+                If Not Passed Then
+                    JZDataBuf(Slot) = 65535
+                    ErrorProvider1.SetIconAlignment(Values(j), ErrorIconAlignment.MiddleLeft)
+                    ErrorProvider1.SetError(Values(j), APC715NFunction.Info_615(ParaSet_APC715N.info_Text.误差太大_不能写入))
+                End If
+            Next
+            ComCmd.WriteJZData = CompanyJZAddr + 1
+        Catch ex
+
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Restores the default factor 1000 for battery 1, D+ and battery 2. It uses the same 18-word
     ''' layout and start address as Btn_All_2.
     ''' </summary>
