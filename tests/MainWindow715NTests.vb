@@ -134,10 +134,15 @@ Public Class MainWindow715NTests
     End Sub
 
     <Fact>
-    Public Sub ClockPageShowsTheControllerTime()
-        Register(JianKongAddr + JianKong.控制器时间年, 26)
-        Dim f = Page("TimeAdjust")
-        RunUntil(Function() f.Controls(0).Controls(0).Text = "控制器时间年: 26")
+    Public Sub ClockPageSetButtonWritesTheClockToTheController()
+        Register(1203, ContrPassword)
+        Dim Rows = Page("TimeAdjust").Controls(0).Controls
+        CType(Rows(0), UserControl.EditConfig_).CValue = 27
+        CType(Rows(6), UserControl.EditConfig_).CValue = 45
+        CType(Rows(7), Button).PerformClick()
+        RunUntil(Function() Common.ComCmd.WriteJZData = 0)
+        Assert.Equal(27, Register(JianKongAddr + JianKong.控制器时间年))
+        Assert.Equal(45, Register(JianKongAddr + JianKong.控制器时间秒))
     End Sub
 
     <Fact>
@@ -216,6 +221,21 @@ Public Class MainWindow715NTests
         readzkList.Clear()
         Assert.True(ReadWriteZiKu(0, 11, &H8037000, 8))
         Assert.Equal(New Byte() {1, 2, &HA0, &HFF}, readzkList.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub LanguagePackPageWritesTwice()
+        Window.Menu_Translate.PerformClick()
+        Dim f = CType(Common.fr, Frm_Translate)
+        For Each Line In {"A", "B"}
+            f.TextBox1.Text = Line
+            f.Button2.PerformClick()
+            RunUntil(Function() f.Button2.Enabled AndAlso Not Common.ComCmd.WriteLangString)
+        Next
+        Window.Timer1.Stop()
+        readzkList.Clear()
+        Assert.True(ReadWriteZiKu(0, 11, &H8037000, 2))
+        Assert.Equal(CByte("&H" & ZK.MenuString.Substring(0, 2)), readzkList(0))
     End Sub
 
     <Fact>

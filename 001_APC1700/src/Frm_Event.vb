@@ -24,7 +24,7 @@ Partial Public Class Frm_Event
         Dim English As Boolean = (Language = _Language.English)
         Button1.Text = IIf(English, "Read Event Log", IIf(Language = _Language.TraditionalChinese, "讀取歷史記錄", "读取历史记录"))
         Button2.Text = IIf(English, "Clear Event Log", IIf(Language = _Language.TraditionalChinese, "清除歷史記錄", "清除历史记录"))
-        Dim Captions() As String = If(English, {"Type", "Event", "Date", "Time", "Value"}, {"类型", "事件", "日期", "时间", "数值"})
+        Dim Captions() As String = If(English, {"Type", "Event", "Date", "Time", "Value"}, If(Language = _Language.TraditionalChinese, {"類型", "事件", "日期", "時間", "數值"}, {"类型", "事件", "日期", "时间", "数值"}))
         For Each Caption As String In Captions
             ListView1.Columns.Add(Caption, 150)
         Next

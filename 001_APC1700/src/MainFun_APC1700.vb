@@ -1,12 +1,11 @@
 Module MainFun_APC1700
     'write config and realtimedata
     Dim APC615InPW As New InPW
-    ''' <summary>The event log page on screen, or a hidden one while another page is open.</summary>
-    Private ReadOnly Property APC615Frm_Event As Frm_Event
-        Get
-            Return If(TryCast(DALDARA.Common.fr, Frm_Event), New Frm_Event)
-        End Get
-    End Property
+    ''' <summary>Enables Button1 of the event log page again, when it is the page on screen.</summary>
+    Private Sub EnableReadButton()
+        Dim Page As Frm_Event = TryCast(DALDARA.Common.fr, Frm_Event)
+        If Page IsNot Nothing Then Page.Button1.Enabled = True
+    End Sub
     Public Sub MainWork_APC715N()
         WorkNum += 1
         ' This check runs after the increment, so while WriteJZData is nonzero every pass runs
@@ -546,10 +545,10 @@ Module MainFun_APC1700
                 If ReadEventlogF() = True Then
                     MsgBox(Common_APC1700.Info(ParaSet_APC1700.info_Text.读历史记录成功), MsgBoxStyle.Information, Common_APC1700.Info(ParaSet_APC1700.info_Text.提示))
 
-                    APC615Frm_Event.Button1.Enabled = True
+                    EnableReadButton()
                 Else
                     MsgBox(Common_APC1700.Info(ParaSet_APC1700.info_Text.读历史记录失败), MsgBoxStyle.Information, Common_APC1700.Info(ParaSet_APC1700.info_Text.提示))
-                    APC615Frm_Event.Button1.Enabled = True
+                    EnableReadButton()
                 End If
 
             Case 9  'clear history data

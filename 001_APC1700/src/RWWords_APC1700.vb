@@ -10,12 +10,11 @@ Imports APC1700.USB_HID_APC1700
 
 Module RWWords_APC1700
 
-    ''' <summary>The language pack page on screen, or a hidden one while another page is open.</summary>
-    Private ReadOnly Property APC615Frm_Translate As Frm_Translate
-        Get
-            Return If(TryCast(DALDARA.Common.fr, Frm_Translate), New Frm_Translate)
-        End Get
-    End Property
+    ''' <summary>Enables Button2 of the language pack page again, when it is the page on screen.</summary>
+    Private Sub EnableWriteButton()
+        Dim Page As Frm_Translate = TryCast(DALDARA.Common.fr, Frm_Translate)
+        If Page IsNot Nothing Then Page.Button2.Enabled = True
+    End Sub
 
     ''' <summary>
     ''' Offsets must match Set_Config_string_Position. Each string spans 10 registers, so sensor
@@ -1511,14 +1510,14 @@ OutP:
         If ((Len(ZK.ByteNum) / 2) Mod 2048) = 0 Then
             If ReadWriteZiKu(0, 9, &H8037000, 0) = False Then
                 WorkNum = 0
-                APC615Frm_Translate.Button2.Enabled = True
+                EnableWriteButton()
                 Exit Sub
             End If
 
             For Dp_Hex = 0 To Kp - 1
                 If ReadWriteZiKu(0, 9, &H8037000UL + Dp_Hex * 2048, 1) = False Then
                     WorkNum = 0
-                    APC615Frm_Translate.Button2.Enabled = True
+                    EnableWriteButton()
                     Exit Sub
                 End If
 
@@ -1527,14 +1526,14 @@ OutP:
         Else
             If ReadWriteZiKu(0, 9, &H8037000, 0) = False Then
                 WorkNum = 0
-                APC615Frm_Translate.Button2.Enabled = True
+                EnableWriteButton()
                 Exit Sub
             End If
 
             For Dp_Hex = 0 To Kp - 1
                 If ReadWriteZiKu(0, 9, &H8037000UL + Dp_Hex * 2048, 1) = False Then
                     WorkNum = 0
-                    APC615Frm_Translate.Button2.Enabled = True
+                    EnableWriteButton()
                     Exit Sub
                 End If
 
@@ -1558,7 +1557,7 @@ OutP:
 
             End If
             ZK.WritingLang = False
-            APC615Frm_Translate.Button2.Enabled = True
+            EnableWriteButton()
         End If
         ZK.ByteNum = ""
     End Sub

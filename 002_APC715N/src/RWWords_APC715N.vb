@@ -9,10 +9,11 @@ Imports DALDARA.PicDefine
 ''' </summary>
 Module RWWords_APC715N
 
-    ''' <summary>
-    ''' WriteFlashString re-enables Button2 on this instance, which is created with the module.
-    ''' </summary>
-    Dim APC615Frm_Translate As New Frm_Translate
+    ''' <summary>Enables Button2 of the language pack page again, when it is the page on screen.</summary>
+    Private Sub EnableWriteButton()
+        Dim Page As Frm_Translate = TryCast(Common.fr, Frm_Translate)
+        If Page IsNot Nothing Then Page.Button2.Enabled = True
+    End Sub
 
     '得到配置寄存器字符串-参视图
     Public Sub Get_Config_string()
@@ -1910,8 +1911,9 @@ OutHere:
                     ZK.ByteNum = ZK.ByteNum & GetZiku(AscW((Microsoft.VisualBasic.Mid(ZK.StrWord, K, 1)))) '下发新启动界面字库内容
                 End If
             Next
-            ' DataLeng is UInt16, so at 24 bytes a glyph it fits up to 2730 glyphs.
-            If ReadWriteZiKu(0, 10, IIf(ZK.StrDefaultNum >= 256, &H803E000, &H803C800), Len(ZK.ByteNum) / 2, ZK.ByteNum) = False Then
+            ' DataLeng counts hex digits and is UInt16, so at 48 digits a glyph it fits up to 1365
+            ' glyphs.
+            If ReadWriteZiKu(0, 10, IIf(ZK.StrDefaultNum >= 256, &H803E000, &H803C800), Len(ZK.ByteNum), ZK.ByteNum) = False Then
                 WorkNum = 0
 
                 Exit Sub
@@ -1991,7 +1993,7 @@ OutHere:
                     Exit Sub
                 End If
             Next
-            If ReadWriteZiKu(0, 10, &H803C000, Len(ZK.StrWordUcode) / 2, ZK.StrWordUcode) = False Then
+            If ReadWriteZiKu(0, 10, &H803C000, Len(ZK.StrWordUcode), ZK.StrWordUcode) = False Then
                 MsgBox(APC715NFunction.Info_615(info_Text.写入数据失败))
                 WorkNum = 0
 
@@ -2017,7 +2019,7 @@ OutHere:
         Dim K As UInt16
         Dim ByteSize As Integer
         Common.ProgressBar.Visible = True
-        ByteSize = (Len(ZK.ByteNum) / 2 / 2048)
+        ByteSize = Math.Ceiling(Len(ZK.ByteNum) / 2 / 2048)
 
 
         ' ZK.MenuString is sent as is to one page at &H8037000, with its hex length passed as
@@ -2077,19 +2079,19 @@ OutHere:
         ' digits.
         ZK.ByteNum = ZK.MenuString
 
-        ByteSize = (Len(ZK.ByteNum) / 2 / 2048)
+        ByteSize = Math.Ceiling(Len(ZK.ByteNum) / 2 / 2048)
 
         If Len(ZK.ByteNum) / 2 Mod 2048 = 0 Then
             If ReadWriteZiKu(0, 9, &H8037000, 0) = False Then
                 WorkNum = 0
-                ' Button2 on APC615Frm_Translate is re-enabled on each early exit.
-                APC615Frm_Translate.Button2.Enabled = True
+                ' Button2 of the language pack page is re-enabled on each early exit.
+                EnableWriteButton()
                 Exit Sub
             End If
             For I = 0 To 9
                 If ReadWriteZiKu(0, 9, &H8037000 + I * 2048, 1) = False Then
                     WorkNum = 0
-                    APC615Frm_Translate.Button2.Enabled = True
+                    EnableWriteButton()
                     Exit Sub
                 End If
                 If ByteSize > 0 Then
@@ -2102,13 +2104,13 @@ OutHere:
 
             If ReadWriteZiKu(0, 9, &H8037000, 0) = False Then
                 WorkNum = 0
-                APC615Frm_Translate.Button2.Enabled = True
+                EnableWriteButton()
                 Exit Sub
             End If
             For N = 0 To 9
                 If ReadWriteZiKu(0, 9, &H8037000 + N * 2048, 1) = False Then
                     WorkNum = 0
-                    APC615Frm_Translate.Button2.Enabled = True
+                    EnableWriteButton()
                     Exit Sub
                 End If
                 If ByteSize > 0 Then
@@ -2134,7 +2136,7 @@ OutHere:
                 End If
 
                 ZK.WritingLang = False
-                APC615Frm_Translate.Button2.Enabled = True
+                EnableWriteButton()
             End If
             ZK.ByteNum = ""
         End If
