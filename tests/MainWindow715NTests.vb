@@ -300,6 +300,16 @@ Public Class MainWindow715NTests
     End Sub
 
     <Fact>
+    Public Sub SettingsReadWithEmptyLabelsAreSavedAndOpenedAgain()
+        Common.ComCmd.RConfig = True
+        RunUntil(Function() Not Common.ComCmd.RConfig)
+        Dim File As String = IO.Path.GetTempFileName() & ".hgm"
+        Assert.True(Window.Controller.SaveFile(File))
+        Assert.True(Window.Controller.LoadFile(File))
+        Assert.Equal("", Config_string.传感器3字符串)
+    End Sub
+
+    <Fact>
     Public Sub PrintWritesTheSettingsTextAndShowsItsPreview()
         Dim Temp As String = Application.StartupPath & "\PrintConfigTemp.hgm"
         If IO.File.Exists(Temp) Then IO.File.Delete(Temp)

@@ -145,7 +145,8 @@ Module RWWords_APC1700
                     End If
                 End If
             Next
-            Return Trim(result)
+            ' A label ends at its first zero byte.
+            Return Trim(Split(result, Chr(0))(0))
         Else
             For Dp2 = 0 To 9
                 Hex1 = RWcon.ConfigList(N + Dp2).ModValue
@@ -203,8 +204,9 @@ Module RWWords_APC1700
                 End If
 
             Next
-            ' Trim drops the space padding that string_Conversion_A adds to fill 20 bytes.
-            Return Trim(result)
+            ' A label ends at its first zero byte; Trim drops the space padding that
+            ' string_Conversion_A adds to fill 20 bytes.
+            Return Trim(Split(result, Chr(0))(0))
         End If
 
     End Function

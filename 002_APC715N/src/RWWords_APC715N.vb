@@ -411,7 +411,8 @@ Module RWWords_APC715N
                 End If
                 I = I + 1
             Loop Until I > 9
-            Return Trim(str)
+            ' A label ends at its first zero byte.
+            Return Trim(Split(str, Chr(0))(0))
 
         Else
 
@@ -474,7 +475,8 @@ Module RWWords_APC715N
                 End If
                 I = I + 1
             Loop Until I > 9
-            Return Trim(str)
+            ' A label ends at its first zero byte.
+            Return Trim(Split(str, Chr(0))(0))
 
         End If
 
