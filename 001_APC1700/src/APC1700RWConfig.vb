@@ -121,6 +121,7 @@ Public Class APC1700RWConfig
                             ' Stepping back makes Next repeat the same entry. Retries continue
                             ' until the user cancels.
                             i = i - 1
+                            Continue For
                         Else
                             Return False
                         End If

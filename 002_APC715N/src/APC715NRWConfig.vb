@@ -50,6 +50,7 @@ Public Class APC715NRWConfig
                 If Not ReadWriteData(0, 6, ConfigList(i).Address, ConfigList(i).IndataValue, 0) Then
                     If MsgBox(APC715NFunction.Info_615(ParaSet_APC715N.info_Text.写入数据失败), MsgBoxStyle.RetryCancel + MsgBoxStyle.Exclamation) = MsgBoxResult.Retry Then
                         i = i - 1
+                        Continue For
                     Else
                         Return False
                     End If
