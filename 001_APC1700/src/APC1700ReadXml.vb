@@ -285,13 +285,13 @@ Public Class APC1700ReadXml
             Return Nothing
         End If
         Dim myNode As XmlNode = xmlDoc.SelectSingleNode("//ComboBoxItem")
-        curNode = myNode.SelectSingleNode("//" & NodeName)
+        curNode = myNode.SelectSingleNode(".//" & NodeName)
 
         If Not curNode Is Nothing Then
             curNodeList = curNode.ChildNodes
 
-            ' The array is sized by all child nodes, comments and whitespace included. With 3
-            ' elements and 1 comment the length is 4 and the last entry stays Nothing.
+            ' The array is first sized by all child nodes, comments and whitespace included, then
+            ' trimmed to the elements read. With 3 elements and 1 comment the length is 3.
             Dim ParaStr(curNodeList.Count - 1) As String
             Dim index As Integer = 0
             Dim Node As XmlNode
@@ -301,6 +301,7 @@ Public Class APC1700ReadXml
                     index = index + 1
                 End If
             Next
+            ReDim Preserve ParaStr(index - 1)
             Return ParaStr
         Else
             Return Nothing
