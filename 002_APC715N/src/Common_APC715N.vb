@@ -303,6 +303,7 @@ CONTINUEVALUE:
             ByteLeng = ByteLeng - 1
 
             If ByteLeng > 0 Then GoTo ReWriteData '返回帧不对则重新发送一遍，200.201总站,200.001单站忽略返回帧继续发送下一幀,经常会出错，最多发两遍
+            GoTo ErrorHand1
         End If
         ' This steps to the next chunk: the window moves by MaxLeng, and ByteNum goes back to 0 so
         ' the reply size is recomputed. DataLeng 200 over USB becomes 107 after the first frame,
@@ -538,12 +539,13 @@ ErrorHand1:
         End If
         ModPassword = InData(0)
         If ModPassword <> ContrPassword Then
-            Dim InPW As New InPW
-            If InPW.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Return ReadPWResult.密码正确
-            Else
-                Return ReadPWResult.密码错误
-            End If
+            Using InPW As New InPW
+                If InPW.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    Return ReadPWResult.密码正确
+                Else
+                    Return ReadPWResult.密码错误
+                End If
+            End Using
         Else
             Return ReadPWResult.密码正确
         End If
