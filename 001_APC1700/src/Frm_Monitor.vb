@@ -461,11 +461,12 @@ Partial Public Class Frm_Monitor
             Format(Define_APC1700.RealTimeData(76) Mod 100, "00") & ":" & _
              Format(Define_APC1700.RealTimeData(77) Mod 100, "00")
 
-            ' Each array has 21 slots (indices 0–20).
-            Dim Alarms1() As String = New String(20) {}
+            ' Alarms1 and Warn1 have 96 slots (indices 0–95), one per status bit; the others have
+            ' 21 slots (indices 0–20).
+            Dim Alarms1() As String = New String(95) {}
             Dim Alarms2() As String = New String(20) {}
             Dim Alarms3() As String = New String(20) {}
-            Dim Warn1() As String = New String(20) {}
+            Dim Warn1() As String = New String(95) {}
             Dim Warn2() As String = New String(20) {}
             ' This call runs before the shutdown and warning tables are copied below.
             Call InitUserCustomStringInArray() '20200120 20200205
@@ -510,10 +511,10 @@ Partial Public Class Frm_Monitor
                     Lbl_Alarm1.BackColor = Color.Red
                     Lbl_Alarm1.ForeColor = Color.White
                 End If
-                ' The list is rebuilt only when the first 20 slots differ from the last tick's
-                ' set. An unchanged alarm set leaves the ListBox alone.
-                For j As UInt16 = 0 To 19
-                    If Alarms1Str(j) <> Alarms1(j) Then
+                ' The list is rebuilt only when a slot differs from the last tick's set. An
+                ' unchanged alarm set leaves the ListBox alone.
+                For j As UInt16 = 0 To UBound(Alarms1)
+                    If j > UBound(Alarms1Str) OrElse Alarms1Str(j) <> Alarms1(j) Then
                         ListBox1.Items.Clear()
                         Alarms1Str = Alarms1
                         For k As UInt16 = 1 To AlarmCount
@@ -574,9 +575,9 @@ Partial Public Class Frm_Monitor
                 Else
                     Lbl_Alarm4.BackColor = Color.Yellow
                 End If
-                ' Same change test as the alarm list: only the first 20 entries are compared.
-                For j As UInt16 = 0 To 19
-                    If Alarms4Str(j) <> Warn1(j) Then
+                ' Same change test as the alarm list.
+                For j As UInt16 = 0 To UBound(Warn1)
+                    If j > UBound(Alarms4Str) OrElse Alarms4Str(j) <> Warn1(j) Then
                         ListBox4.Items.Clear()
                         Alarms4Str = Warn1
 
