@@ -46,9 +46,8 @@ Public Class APC715N
     Public Overrides Sub Clear_Config_String()
         '清空字符串配置
         Config_string.控制器描述1 = ""
-        ' Every label is set to an empty string rather than Nothing. SaveFile calls
-        ' GetHashCode on the 函数 strings, which throws on Nothing, so this reset keeps that
-        ' loop from stopping early.
+        ' Every label is set to an empty string rather than Nothing, the same value SaveFile
+        ' writes for a 函数 label that is Nothing.
         Config_string.传感器1字符串 = ""
         Config_string.传感器2字符串 = ""
         Config_string.传感器3字符串 = ""
@@ -1120,18 +1119,18 @@ Public Class APC715N
             MsgIDst(17) = Config_string.函数18显示字符串
             MsgIDst(18) = Config_string.函数19显示字符串
             MsgIDst(19) = Config_string.函数20显示字符串
-            ' An exception in this loop, such as GetHashCode on a label that is Nothing, ends
-            ' it silently. The remaining labels are not written, PLCString is still closed,
-            ' and the save reports success. On load the missing labels become Nothing.
+            ' A label that is Nothing is written as an empty string. Any other exception in
+            ' this loop reaches the caller.
             Try
                 For i = 0 To 19
+                    If MsgIDst(i) Is Nothing Then MsgIDst(i) = ""
                     xmlw.WriteStartElement("N" & Format(i, "0000"))
                     Dim itestcode As Integer = MsgIDst(i).GetHashCode()
                     xmlw.WriteAttributeString("Value", IIf(MsgIDst(i).GetHashCode() = -105859732, "", MsgIDst(i)))
                     xmlw.WriteEndElement()
                 Next
             Catch ex As Exception
-
+                Throw
             End Try
 
             xmlw.WriteEndElement()
@@ -1150,8 +1149,7 @@ Public Class APC715N
     ''' <summary>
     ''' Reads a file written by SaveFile and applies it to the shared configuration. It returns
     ''' False on any failure, but the load is not atomic: values applied before the failing step
-    ''' stay in place. Missing sections are skipped and keep their current values, except the
-    ''' PLC function labels, which are overwritten even when PLCString is absent.
+    ''' stay in place. Missing sections are skipped and keep their current values.
     ''' </summary>
     Public Overrides Function LoadFile(ByVal FileName As String) As Boolean
         Dim xmlDoc As New System.Xml.XmlDocument()
@@ -1421,9 +1419,8 @@ Public Class APC715N
 
         End If
 
-        ' The assignments after this block run even when PLCString is missing, and then all
-        ' twenty function labels become Nothing. XMLfun(19) holds 20 entries, so a
-        ' twenty-first child throws.
+        ' When PLCString is missing the twenty function labels keep their values. XMLfun(19)
+        ' holds 20 entries, so a twenty-first child throws.
         TotalCount = 0
         Dim XMLfun(19) As String
         xmlNodeFunSet = xmlDoc.SelectSingleNode("//PLCString")
@@ -1433,6 +1430,7 @@ Public Class APC715N
                 TotalCount = TotalCount + 1
             Next
         End If
+        If xmlNodeFunSet Is Nothing Then Exit Sub
 
         Config_string.函数1显示字符串 = XMLfun(0)
         Config_string.函数2显示字符串 = XMLfun(1)
