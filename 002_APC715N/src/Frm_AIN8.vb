@@ -133,17 +133,16 @@ Public Class Frm_AIN8
                         LblV.Text = Cint16(RealTimeData(SensorValue)) & "°C" & "," & Format(32 + Cint16(RealTimeData(SensorValue)) * 1.8, "###") & "°F"
                     End If
                 Case 2
-                    ' Unit code 3 only changes the first label to MPa instead of kPa; the Bar and
-                    ' Psi arithmetic is the same either way.
+                    ' Unit code 3 reads the raw value as tenths of MPa, that is bar, as the monitor
+                    ' page does; other codes read it as kPa.
                     If Unit = 3 Then
                         If RealTimeData(SensorValue) = 32767 Then
                             LblV.Text = "++++MPa,++++Bar,++++Psi"
                         ElseIf RealTimeData(SensorValue) = 32766 Then
                             LblV.Text = "####MPa,####Bar,####Psi"
                         Else
-                            ' Bar is the raw value / 100 and Psi is the raw value × 0.145. For
-                            ' example, 250 gives 2.50 Bar and 36.25 Psi.
-                            LblV.Text = Cint16(RealTimeData(SensorValue)) & "MPa," & Format(Cint16(RealTimeData(SensorValue)) / 100, "0.00") & "Bar," & Format(Cint16(RealTimeData(SensorValue)) * 0.145, "0.00") & "Psi"
+                            ' For example, 25 gives 2.5MPa, 25.00Bar and 362.50Psi.
+                            LblV.Text = Format(Cint16(RealTimeData(SensorValue)) / 10, "0.0") & "MPa," & Format(Cint16(RealTimeData(SensorValue)), "0.00") & "Bar," & Format(Cint16(RealTimeData(SensorValue)) * 14.5, "0.00") & "Psi"
                         End If
                     Else
                         If RealTimeData(SensorValue) = 32767 Then
