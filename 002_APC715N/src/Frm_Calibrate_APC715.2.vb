@@ -428,7 +428,7 @@ Partial Public Class Frm_Calibrate_APC715
 
             End If
         Catch ex As Exception
-
+            System.Diagnostics.Trace.TraceError(ex.ToString())
         End Try
     End Sub
 
