@@ -306,7 +306,7 @@ Partial Public Class Frm_Calibrate_APC715
         ' Channel 9 reads ConfigList(401), continuing the step of 50 per channel.
         If BigConfig_1400.ConfigList(401).ModValue = 2 Then
             NumericUpDown19.Value = 12
-            RSensorType.Sensor(8) = 2
+            RSensorType.Sensor(8) = 1
         ElseIf BigConfig_1400.ConfigList(401).ModValue = 3 Then
             NumericUpDown19.Value = 5
             RSensorType.Sensor(8) = 2
@@ -321,7 +321,7 @@ Partial Public Class Frm_Calibrate_APC715
         ' Channel 10 reads ConfigList(451) and writes the last array slot, Sensor(9).
         If BigConfig_1400.ConfigList(451).ModValue = 2 Then
             NumericUpDown110.Value = 12
-            RSensorType.Sensor(9) = 2
+            RSensorType.Sensor(9) = 1
         ElseIf BigConfig_1400.ConfigList(451).ModValue = 3 Then
             NumericUpDown110.Value = 5
             RSensorType.Sensor(9) = 2
