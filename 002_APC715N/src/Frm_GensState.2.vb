@@ -275,21 +275,21 @@ Partial Public Class Frm_GensState
                     ElseIf RealTimeData(119) = 32766 Then
                         LblV_33.Text = "####°C,####°F"
                     Else
-                        LblV_33.Text = CStr(Cint16(RealTimeData(119))) & "°C" & Format(Cint16(RealTimeData(119)) * 1.8 + 32, "###") & "°F"
+                        LblV_33.Text = CStr(Cint16(RealTimeData(119))) & "°C," & Format(Cint16(RealTimeData(119)) * 1.8 + 32, "###") & "°F"
                     End If
                     If RealTimeData(120) = 32767 Then
                         LblV_34.Text = "++++°C,++++°F"
                     ElseIf RealTimeData(120) = 32766 Then
                         LblV_34.Text = "####°C,####°F"
                     Else
-                        LblV_34.Text = CStr(Cint16(RealTimeData(120))) & "°C" & Format(Cint16(RealTimeData(120)) * 1.8 + 32, "###") & "°F"
+                        LblV_34.Text = CStr(Cint16(RealTimeData(120))) & "°C," & Format(Cint16(RealTimeData(120)) * 1.8 + 32, "###") & "°F"
                     End If
                     If RealTimeData(122) = 32767 Then
                         LblV_35.Text = "++++°C,++++°F"
                     ElseIf RealTimeData(122) = 32766 Then
                         LblV_35.Text = "####°C,####°F"
                     Else
-                        LblV_35.Text = CStr(Cint16(RealTimeData(122))) & "°C" & Format(Cint16(RealTimeData(122)) * 1.8 + 32, "###") & "°F"
+                        LblV_35.Text = CStr(Cint16(RealTimeData(122))) & "°C," & Format(Cint16(RealTimeData(122)) * 1.8 + 32, "###") & "°F"
                     End If
                     If RealTimeData(121) = 32767 Then
                         LblV_36.Text = "++++kPa"
@@ -350,14 +350,14 @@ Partial Public Class Frm_GensState
                     ElseIf RealTimeData(75) = 32766 Then
                         LblV_311.Text = "####°C,####°F"
                     Else
-                        LblV_311.Text = CStr(Cint16(RealTimeData(75))) & "°C" & Format(Cint16(RealTimeData(75)) * 1.8 + 32, "###") & "°F"
+                        LblV_311.Text = CStr(Cint16(RealTimeData(75))) & "°C," & Format(Cint16(RealTimeData(75)) * 1.8 + 32, "###") & "°F"
                     End If
                     If RealTimeData(76) = 32767 Then
                         LblV_312.Text = "++++°C,++++°F"
                     ElseIf RealTimeData(76) = 32766 Then
                         LblV_312.Text = "####°C,####°F"
                     Else
-                        LblV_312.Text = CStr(Cint16(RealTimeData(76))) & "°C" & Format(Cint16(RealTimeData(76)) * 1.8 + 32, "###") & "°F"
+                        LblV_312.Text = CStr(Cint16(RealTimeData(76))) & "°C," & Format(Cint16(RealTimeData(76)) * 1.8 + 32, "###") & "°F"
                     End If
                 End If
                 '工作状态 及再生计时
@@ -632,7 +632,7 @@ Partial Public Class Frm_GensState
                 End If
                 ' Same high and low word join as the flow total (157 high, 156 low), but with no
                 ' sentinel check.
-                Label10.Text = (CInt(RealTimeData(157)) << 16) + CInt(RealTimeData(156)) & " m³/h" '压缩空气总流量
+                Label10.Text = (CInt(RealTimeData(157)) << 16) + CInt(RealTimeData(156)) & " m³" '压缩空气总流量
                 If RealTimeData(92) = 32767 Then
                     Label8.Text = "++++ r/min"
                 ElseIf RealTimeData(92) = 32766 Then
@@ -641,13 +641,13 @@ Partial Public Class Frm_GensState
                     Label8.Text = RealTimeData(92) & " r/min" '主机速度
                 End If
 
-                ' New String(20) gives 21 slots, indices 0 to 20. Each list starts empty on every
-                ' tick, and TempNum counts how many slots are filled; the rest stay Nothing.
-                Dim Alarms1() As String = New String(20) {}
-                Dim Alarms2() As String = New String(20) {}
-                Dim Alarms3() As String = New String(20) {}
-                Dim Alarms4() As String = New String(20) {}
-                Dim Alarms5() As String = New String(20) {}
+                ' Each list has one slot per status bit of its category and starts empty on every
+                ' tick; TempNum counts how many slots are filled, and the rest stay Nothing.
+                Dim Alarms1() As String = New String(175) {}
+                Dim Alarms2() As String = New String(63) {}
+                Dim Alarms3() As String = New String(63) {}
+                Dim Alarms4() As String = New String(175) {}
+                Dim Alarms5() As String = New String(63) {}
                 ' 176 entries cover 11 words of 16 bits, which matches the i 0..10, j 0..15 loop
                 ' below. Each text table copied into it must have at least this many entries.
                 Dim StrArr_Temp() As String = New String(175) {}
@@ -698,10 +698,10 @@ Partial Public Class Frm_GensState
                         Lbl_Alarm1.ForeColor = Color.White
                     End If
 
-                    For i As UInt16 = 0 To 19
-                        ' The list is rebuilt only when one of the first 20 entries differs from
-                        ' the stored array.
-                        If Alarms1Str(i) <> Alarms1(i) Then   '防止重新写listbox1.item造成闪烁
+                    For i As UInt16 = 0 To UBound(Alarms1)
+                        ' The list is rebuilt only when an entry differs from the stored array
+                        ' or the stored array is shorter.
+                        If i > UBound(Alarms1Str) OrElse Alarms1Str(i) <> Alarms1(i) Then   '防止重新写listbox1.item造成闪烁
                             ListBox1.Items.Clear()
                             ' Keeps a reference to this tick's array, not a copy. That works only
                             ' because Alarms1 is allocated anew on every tick. If one array were
@@ -759,8 +759,8 @@ Partial Public Class Frm_GensState
                         Lbl_Alarm2.ForeColor = Color.White
                     End If
 
-                    For i As UInt16 = 0 To 19
-                        If Alarms2Str(i) <> Alarms2(i) Then
+                    For i As UInt16 = 0 To UBound(Alarms2)
+                        If i > UBound(Alarms2Str) OrElse Alarms2Str(i) <> Alarms2(i) Then
                             ListBox2.Items.Clear()
                             Alarms2Str = Alarms2
                             For j As UInt16 = 1 To TempNum2
@@ -810,8 +810,8 @@ Partial Public Class Frm_GensState
                         Lbl_Alarm3.ForeColor = Color.White
                     End If
 
-                    For i As UInt16 = 0 To 19
-                        If Alarms3Str(i) <> Alarms3(i) Then
+                    For i As UInt16 = 0 To UBound(Alarms3)
+                        If i > UBound(Alarms3Str) OrElse Alarms3Str(i) <> Alarms3(i) Then
                             ListBox3.Items.Clear()
                             Alarms3Str = Alarms3
                             For j As UInt16 = 1 To TempNum3
@@ -861,8 +861,8 @@ Partial Public Class Frm_GensState
                         Lbl_Alarm4.BackColor = Color.Yellow
                     End If
 
-                    For i As UInt16 = 0 To 19
-                        If Alarms4Str(i) <> Alarms4(i) Then
+                    For i As UInt16 = 0 To UBound(Alarms4)
+                        If i > UBound(Alarms4Str) OrElse Alarms4Str(i) <> Alarms4(i) Then
                             ListBox4.Items.Clear()
                             Alarms4Str = Alarms4
                             For j As UInt16 = 1 To TempNum4
@@ -912,8 +912,8 @@ Partial Public Class Frm_GensState
                         Lbl_Alarm5.ForeColor = Color.White
                     End If
 
-                    For i As UInt16 = 0 To 19
-                        If Alarms5Str(i) <> Alarms5(i) Then
+                    For i As UInt16 = 0 To UBound(Alarms5)
+                        If i > UBound(Alarms5Str) OrElse Alarms5Str(i) <> Alarms5(i) Then
                             ListBox5.Items.Clear()
                             Alarms5Str = Alarms5
                             For j As UInt16 = 1 To TempNum5

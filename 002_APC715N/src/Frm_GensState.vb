@@ -301,14 +301,13 @@ Partial Public Class Frm_GensState
     ''' <summary>
     ''' These five alarm arrays are Public, so any code can swap in a new array or change its
     ''' elements in place. Every holder of the same array reference sees those element changes. They
-    ''' are declared without bounds, so each stays Nothing until something assigns it. Reading
-    ''' Length, UBound or an element before then throws NullReferenceException.
+    ''' start with 21 empty slots, so the first alarm of a category differs from them.
     ''' </summary>
-    Public Alarms1Str As String()
-    Public Alarms2Str As String()
-    Public Alarms3Str As String()
-    Public Alarms4Str As String()
-    Public Alarms5Str As String()
+    Public Alarms1Str(20) As String
+    Public Alarms2Str(20) As String
+    Public Alarms3Str(20) As String
+    Public Alarms4Str(20) As String
+    Public Alarms5Str(20) As String
     ''' <summary>
     ''' Private, so only code in this class can fill these arrays, including its other partial
     ''' parts. Load keeps the designer captions in them: ten sensors, inputs and outputs, five
