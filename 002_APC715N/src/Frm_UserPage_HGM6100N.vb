@@ -234,13 +234,33 @@ Public Class Frm_UserPage_HGM6100N
         Next
 
         '----------------------------------------------------------
+        Dim oldControls(FLP.Controls.Count - 1) As Control
+        FLP.Controls.CopyTo(oldControls, 0)
         FLP.Controls.Clear()
+        For Each oldControl As Control In oldControls
+            DisposePage(oldControl)
+        Next
         ' The rebuilt pages are added as one batch with layout suspended, so the panel does not
         ' lay out once per page.
         FLP.SuspendLayout()
         FLP.Controls.AddRange(FLP_List.ToArray)
         SetPageID(FLP)
         FLP.ResumeLayout()
+    End Sub
+
+    Private Sub DisposePage(ByVal page As Control)
+        Dim TempDefinePage As DefinePage_HGM6100N = TryCast(page, DefinePage_HGM6100N)
+        If TempDefinePage IsNot Nothing Then
+            For Each rowControl As Control In TempDefinePage.TableLayoutPanel1.Controls
+                Dim DefineRow As DefineRow_HGM6100N = TryCast(rowControl, DefineRow_HGM6100N)
+                If DefineRow IsNot Nothing AndAlso DefineRow.PictureBox1.Image IsNot Nothing Then
+                    Dim rowImage As Image = DefineRow.PictureBox1.Image
+                    DefineRow.PictureBox1.Image = Nothing
+                    rowImage.Dispose()
+                End If
+            Next
+        End If
+        page.Dispose()
     End Sub
 
 #Region "保存"
