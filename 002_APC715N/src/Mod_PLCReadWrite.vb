@@ -165,10 +165,11 @@ Module Mod_PLCReadWrite
             Exit Function
         End If
 
-        PLC_Count = CInt(InData(0))
+        Dim readCount As Integer = CInt(InData(0))
         ' More rows than PLC_Logic_Data holds would overrun it, so the function returns before
         ' touching the arrays.
-        If PLC_Count > 690 Then Exit Function
+        If readCount > 690 Then Exit Function
+        PLC_Count = readCount
 
 #Region "开始读取所有数据"
 
@@ -293,7 +294,7 @@ Module Mod_PLCReadWrite
                 Else
                     Select Case tempNode.Instrument
                         Case 2, 3, 4
-                            tempNode.LblBottom.Text = Format(tempNode.Operator_Value1 / 10, "0.0") & unit & PLC_Define.Str_Operator_C(tempNode.InstrumentOperator_ID) & Format(tempNode.Operator_Value2 / 10, "0.0") & unit
+                            tempNode.LblBottom.Text = PLC_Define.Str_Operator_C(tempNode.InstrumentOperator_ID) & Format(tempNode.Operator_Value1 / 10, "0.0") & unit
                         Case Else
                             tempNode.LblBottom.Text = (PLC_Define.Str_Operator_C(tempNode.InstrumentOperator_ID) & tempNode.Operator_Value1) & unit
                     End Select
