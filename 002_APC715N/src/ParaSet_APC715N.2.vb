@@ -394,11 +394,11 @@ Partial Module ParaSet_APC715N
                             "149:Config8 High Shut", "150:Config8 Low Shut", "151:Config9 High Warn", "152:Config9 Low Warn", "153:Config9 High Shut", "154:Config9 Low Shut", "155:Config10 High Warn", "156:Config10 Low Warn", _
                             "157:Config10 High Shut", "158:Config10 Low Shut", "159:Reserved", "160:Reserved", "161:Over Flow Shutdown", "162:Over Flow Warn", "163:Reserved", "164:Reserved", _
                             "165:Reserved", "166:Reserved", "167:Reserved", "168:Reserved", "169:Reserved", "170:Reserved", "171:Reserved", "172:Reserved", _
-                            "173:Reserved", "174:Reserved", "175:Reserved", "176:Reserved", "177:Reserved", "178:AIN8 S1 HighShut", "179:AIN8 S1 LowShut", "180:AIN8 S1 HighWarn", _
-                            "181:AIN8 S1 LowWarn", "182:AIN8 S2 HighShut", "183:AIN8 S2 LowShut", "184:AIN8 S2 HighWarn", "185:AIN8 S2 LowWarn", "186:AIN8 S3 HighShut", "187:AIN8 S3 LowShut", _
-                            "188:AIN8 S3 HighWarn", "189:AIN8 S3 LowWarn", "190:AIN8 S4 HighShut", "191:AIN8 S4 LowShut", "192:AIN8 S4 HighWarn", "193:AIN8 S4 LowWarn", "194:AIN8 S5 HighShut", "195:AIN8 S5 LowShut", _
-                            "196:AIN8 S5 HighWarn", "197:AIN8 S5 LowWarn", "198:AIN8 S6 HighShut", "199:AIN8 S6 LowShut", "200:AIN8 S6 HighWarn", "201:AIN8 S6 LowWarn", "202:AIN8 S7 HighShut", "203:AIN8 S7 LowShut", _
-                            "204:AIN8 S7 HighWarn", "205:AIN8 S7 LowWarn", "206:AIN8 S8 HighShut", "207:AIN8 S8 LowShut", "208:AIN8 S8 HighWarn", "209:AIN8 S8 LowWarn", "210:Reserved", "211:Reserved", _
+                            "173:Reserved", "174:Reserved", "175:Reserved", "176:Reserved", "177:Reserved", "178:AIN8 S1 HighShut", "179:AIN8 S1 HighWarn", "180:AIN8 S1 LowShut", _
+                            "181:AIN8 S1 LowWarn", "182:AIN8 S2 HighShut", "183:AIN8 S2 HighWarn", "184:AIN8 S2 LowShut", "185:AIN8 S2 LowWarn", "186:AIN8 S3 HighShut", "187:AIN8 S3 HighWarn", _
+                            "188:AIN8 S3 LowShut", "189:AIN8 S3 LowWarn", "190:AIN8 S4 HighShut", "191:AIN8 S4 HighWarn", "192:AIN8 S4 LowShut", "193:AIN8 S4 LowWarn", "194:AIN8 S5 HighShut", "195:AIN8 S5 HighWarn", _
+                            "196:AIN8 S5 LowShut", "197:AIN8 S5 LowWarn", "198:AIN8 S6 HighShut", "199:AIN8 S6 HighWarn", "200:AIN8 S6 LowShut", "201:AIN8 S6 LowWarn", "202:AIN8 S7 HighShut", "203:AIN8 S7 HighWarn", _
+                            "204:AIN8 S7 LowShut", "205:AIN8 S7 LowWarn", "206:AIN8 S8 HighShut", "207:AIN8 S8 HighWarn", "208:AIN8 S8 LowShut", "209:AIN8 S8 LowWarn", "210:Reserved", "211:Reserved", _
                             "212:Reserved", "213:Reserved", "214:Reserved", "215:Reserved", "216:Reserved", "217:Reserved", "218:Reserved", "219:Reserved", _
                             "220:Reserved", "221:Reserved", "222:Reserved", "223:Reserved", "224:Reserved", "225:Reserved", "226:Reserved", "227:Reserved", "228:Reserved", "229:Reserved", _
                             "230:In Stop Mode", "231:In Manual Mode", "232:Reserved", "233:In Auto Mode", "234:Loading Status", "235:Reserved", "236:Reserved", "237:Reserved", "238:Reserved", "239:Reserved", _
@@ -706,7 +706,7 @@ Partial Module ParaSet_APC715N
     ''' </summary>
     Public SensorType4_C() As String = {"不使用", "温度传感器", "压力传感器", "液位传感器", "流量传感器", "振动传感器", "水质传感器"}
     Public SensorType4_TW() As String = {"不使用", "溫度傳感器", "壓力傳感器", "液位傳感器", "流量傳感器", "振动传感器", "水質傳感器"}
-    Public SensorType4_E() As String = {"Not Used", "Press. Sensor", "Press. Sensor", "Level Sensor", "Flow Sensor", "Shake Sensor", "Water Qlty. Sensor"}
+    Public SensorType4_E() As String = {"Not Used", "Temp. Sensor", "Press. Sensor", "Level Sensor", "Flow Sensor", "Shake Sensor", "Water Qlty. Sensor"}
     Public SensorType4_C1() As String = {"不使用", "温度传感器", "压力传感器", "液位传感器", "流量传感器", "振动传感器", "485通信获取", "水质传感器"}
     Public SensorType4_TW1() As String = {"不使用", "溫度傳感器", "壓力傳感器", "液位傳感器", "流量傳感器", "振動傳感器", "485通信獲取", "水質傳感器"}
     Public SensorType4_E1() As String = {"Not Used", "Temp. Sensor", "Press. Sensor", "Level Sensor", "Flow Sensor", "Shake Sensor", "485 Comm.Get", "Water Qlty. Sensor"}
@@ -805,8 +805,8 @@ Partial Module ParaSet_APC715N
     ''' </summary>
     Public StartEvent_TW() As String = {"手動開機", "手動停機", "自動停機", "遠端不帶載開機", "遠端帶載開機", "消防信號開機", "市電異常開機", "調度不帶載開機", "調度帶載開機", "需求開機", "孤島開機", _
                                       "管網壓力低開機", "維護保養復位"}
-    Public StartEvent_E() As String = {"Manual Start", "Manual Stop", "Auto Stop", "Remote Start OffLoad", "Remote Start OnLoad", "Fire Fight Start", "市电异常开机", "ScheduledRun OffLoad", "ScheduledRun OnLoad", "需求开机", "孤岛开机", _
-                                      "Pipe Pressure Low", "维护保养复位"}
+    Public StartEvent_E() As String = {"Manual Start", "Manual Stop", "Auto Stop", "Remote Start OffLoad", "Remote Start OnLoad", "Fire Fight Start", "Mains Fail Start", "ScheduledRun OffLoad", "ScheduledRun OnLoad", "Demand Start", "Island Start", _
+                                      "Pipe Pressure Low", "Maintenance Reset"}
 
 '停机报警
     Public ShutDown_C() As String = {"紧急停机报警", "发动机超速停机", "发动机欠速停机", "速度信号丢失报警", "保留", "保留", "保留", "保留", "起动失败报警", "保留", "维护时间到报警停机", "ECU报警停机", _
@@ -918,7 +918,7 @@ Partial Module ParaSet_APC715N
     ''' English fault idle names with the same 64 positions as FaultIdle_C.
     ''' </summary>
     Public FaultIdle_E() As String = {"Reserved", "Reserved", "Reserved", "Reserved", "Aux Input 1 Idle", "Aux Input 2 Idle", "Aux Input 3 Idle", "Aux Input 4 Idle", "Aux Input 5 Idle", "Aux Input 6 Idle", "Aux Input 7 Idle", "Aux Input 8 Idle", _
-                                      "Aux Input 9 Idle", "Reserved", "EXP Input Com Fail", "EXP Outpu Com Fail", "EXP Input 1 Idle", "EXP Input 2 Idle", "EXP Input 3 Idle", "EXP Input 4 Idle", "EXP Input 5 Idle", "EXP Input 6 Idle", "EXP Input 7 Idle", "EXP Input 8 Idle", _
+                                      "Aux Input 9 Idle", "Aux Input 10 Idle", "EXP Input Com Fail", "EXP Outpu Com Fail", "EXP Input 1 Idle", "EXP Input 2 Idle", "EXP Input 3 Idle", "EXP Input 4 Idle", "EXP Input 5 Idle", "EXP Input 6 Idle", "EXP Input 7 Idle", "EXP Input 8 Idle", _
                                       "EXP Input 9 Idle", "EXP Input 10 Idle", "EXP Input 11 Idle", "EXP Input 12 Idle", "EXP Input 13 Idle", "EXP Input 14 Idle", "EXP Input 15 Idle", "EXP Input 16 Idle", "PLC Function1 Idle", "PLC Function2 Idle", "PLC Function3 Idle", "PLC Function4 Idle", _
                                       "PLC Function5 Idle", "PLC Function6 Idle", "PLC Function7 Idle", "PLC Function8 Idle", "PLC Function9 Idle", "PLC Function10 Idle", "PLC Function11 Idle", "PLC Function12 Idle", "PLC Function13 Idle", "PLC Function14 Idle", "PLC Function15 Idle", "PLC Function16 Idle", _
                                       "PLC Function17 Idle", "PLC Function18 Idle", "PLC Function19 Idle", "PLC Function20 Idle", "Reserved", "Reserved", "Reserved", "Reserved", "Reserved", "Reserved", "Reserved", "Reserved", _
