@@ -76,8 +76,11 @@ Public Class MainWindow715NTests
         ' The stand-in's seed holds a fuel level where APC715N reports its run state.
         Register(JianKongAddr + JianKong.发动机状态, 0)
         Register(0, 2)
+        Register(1, &HFFFF)
+        Register(2, &HFFFF)
         Dim f = CType(Page("Engine Status"), Frm_GensState)
         RunUntil(Function() Common.AlarmType = Common._AlarmType.Al1 AndAlso f.LblV11.Text = GensState_C(0))
+        RunUntil(Function() f.ListBox1.Items.Count = 32)
     End Sub
 
     <Fact>
@@ -307,6 +310,16 @@ Public Class MainWindow715NTests
         Assert.True(Window.Controller.SaveFile(File))
         Assert.True(Window.Controller.LoadFile(File))
         Assert.Equal("", Config_string.传感器3字符串)
+        ' A file without the PLC label section keeps the labels, and saves and opens again.
+        Dim Doc As New System.Xml.XmlDocument()
+        Doc.Load(File)
+        Dim Labels As System.Xml.XmlNode = Doc.SelectSingleNode("//PLCString")
+        Labels.ParentNode.RemoveChild(Labels)
+        Doc.Save(File)
+        Assert.True(Window.Controller.LoadFile(File))
+        Assert.True(Window.Controller.SaveFile(File))
+        Assert.True(Window.Controller.LoadFile(File))
+        Assert.Equal("", Config_string.函数1显示字符串)
     End Sub
 
     <Fact>

@@ -64,9 +64,12 @@ Public Class MainWindowTests
     <Fact>
     Public Sub MonitorPollReadsLiveValuesAndTheAlarmLevel()
         Register(0, 2)
+        Register(1, &HFFFF)
+        Register(2, &HFFFF)
         Window.TreeView1.SelectedNode = Window.TreeView1.Nodes.Find("Engine Status", True)(0)
         RunUntil(Function() Common.AlarmType = Common._AlarmType.Al1)
         Assert.StartsWith("1500 r/min", CType(Common.fr, Frm_Monitor).LblV_11.Text)
+        RunUntil(Function() CType(Common.fr, Frm_Monitor).ListBox1.Items.Count = 32)
     End Sub
 
     <Fact>
