@@ -352,7 +352,7 @@ Partial Public Class Frm_Calibrate_APC715
                 LblV_32.Text = "20" & Format(JZSJData(57), "00") & "-" & Format(JZSJData(58), "00") & "-" & Format(JZSJData(59), "00")
                 ' Word 157 supplies the upper 16 bits and word 156 the lower 16. Example: 1 and
                 ' 500 give 65536 + 500 = 66036 m³.
-                LblV_41.Text = (RealTimeData(157) << 16) + RealTimeData(156) & " m³"
+                LblV_41.Text = (CInt(RealTimeData(157)) << 16) + CInt(RealTimeData(156)) & " m³"
                 ' ConfigList(151), (201), (251), (301) and (351) are the same entries
                 ' Config1SensorCurrentValue reads for channels 3 to 7 (1 + index * 50). So
                 ' ModValue 2 and 3 here are the same values that make those channels voltage and
