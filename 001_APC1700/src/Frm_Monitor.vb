@@ -714,8 +714,7 @@ Partial Public Class Frm_Monitor
     ''' RemoteContorlFlag, so the two differ only by that flag.
     ''' </summary>
     Private Sub Btn_11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_11.Click, Btn_12.Click, Btn_21.Click, Btn_22.Click, Btn_31.Click, Btn_32.Click, Btn_41.Click, Btn_42.Click
-        Dim Pairs() As Button = {Btn_11, Btn_12, Btn_21, Btn_22, Btn_31, Btn_32, Btn_41, Btn_42}
-        Dim n As Integer = Array.IndexOf(Pairs, sender)
+        Dim n As Integer = Array.IndexOf({Btn_11, Btn_12, Btn_21, Btn_22, Btn_31, Btn_32, Btn_41, Btn_42}, sender)
         Define_APC1700.RemoteContorlFlag = IIf(n Mod 2 = 0, 1, 0)
         If Not Define_APC1700.WorkNum = 4 Then Define_APC1700.WorkNum = 3
         Common.ComCmd.RemoteControl = 21 + n \ 2

@@ -1125,7 +1125,6 @@ Public Class APC715N
                 For i = 0 To 19
                     If MsgIDst(i) Is Nothing Then MsgIDst(i) = ""
                     xmlw.WriteStartElement("N" & Format(i, "0000"))
-                    Dim itestcode As Integer = MsgIDst(i).GetHashCode()
                     xmlw.WriteAttributeString("Value", IIf(MsgIDst(i).GetHashCode() = -105859732, "", MsgIDst(i)))
                     xmlw.WriteEndElement()
                 Next

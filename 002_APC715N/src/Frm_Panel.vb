@@ -41,7 +41,6 @@ Public Class Frm_Panel
     ''' every LED is reset to the unlit image.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim i_low As UInt16, i_high As UInt16
         If DALDARA.Common.ComData_Err Or DALDARA.Common.Com_Err Then
             Panel1.Enabled = False
             Panel2.Visible = False
@@ -98,8 +97,7 @@ Public Class Frm_Panel
             End If
 
             ' A remote-start state of 0 always hides the delay, whatever RealTimeData(145) holds.
-            i_high = Define_APC715N.RealTimeData(144)
-            Select Case i_high
+            Select Case Define_APC715N.RealTimeData(144)
                 Case 0
                     LblC_74.Visible = False
                     LblV_74.Visible = False
