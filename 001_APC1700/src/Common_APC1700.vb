@@ -87,10 +87,9 @@ Module Common_APC1700
         Dim BegBytes As UInt16
         Dim i As UInt16
         Dim WR_Err As Boolean
-        ' ByteLeng is the attempt budget, not a length. Each bad or missing reply costs one, so a
-        ' frame goes out at most three times. It is set once per call, so every chunk of a long
-        ' read draws on the same budget.
-        Dim ByteLeng As Byte = 3
+        ' Each bad or missing reply costs one attempt, so a frame goes out at most three times.
+        ' AttemptsLeft is set once per call, so every chunk of a long read draws on the same budget.
+        Dim AttemptsLeft As Byte = 3
         Dim StartByte As Byte = 3
         Dim DataLengTemp1, DataLengTemp As UInt16
         Dim MaxLeng As UInt16
@@ -275,8 +274,8 @@ CONTINUEVALUE:
                 ' A TCP timeout spends one attempt and resends from ReWriteData, which reaches
                 ' WriteAsyncData again. When the budget is gone the call fails.
                 If Tmr_Rxd_Flag Then
-                    ByteLeng = ByteLeng - 1
-                    If ByteLeng > 0 Then
+                    AttemptsLeft = AttemptsLeft - 1
+                    If AttemptsLeft > 0 Then
                         GoTo ReWriteData
                     Else
                         GoTo ErrorHand1
@@ -348,9 +347,9 @@ CONTINUEVALUE:
         End If
 
         If Not WR_Err Then
-            ByteLeng = ByteLeng - 1
+            AttemptsLeft = AttemptsLeft - 1
 
-            If ByteLeng > 0 Then GoTo ReWriteData '返回帧不对则重新发送一遍，200.201总站,200.001单站忽略返回帧继续发送下一幀,经常会出错，最多发两遍
+            If AttemptsLeft > 0 Then GoTo ReWriteData '返回帧不对则重新发送一遍，200.201总站,200.001单站忽略返回帧继续发送下一幀,经常会出错，最多发两遍
             GoTo ErrorHand1
         End If
         ' This steps to the next chunk: the window moves by MaxLeng, and ByteNum goes back to 0 so
