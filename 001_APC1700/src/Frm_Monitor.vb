@@ -748,23 +748,23 @@ Partial Public Class Frm_Monitor
             Case Else
                 Units = {""}
         End Select
-        Dim Text As String = ""
+        Dim Shown As String = ""
         For Each u As String In Units
             If Raw = 32767 Then
-                Text &= "++++" & u & ","
+                Shown &= "++++" & u & ","
             ElseIf Raw = 32766 Then
-                Text &= "####" & u & ","
+                Shown &= "####" & u & ","
             ElseIf u = "°F" Then
-                Text &= Format(32 + v * 1.8, "###") & u & ","
+                Shown &= Format(32 + v * 1.8, "###") & u & ","
             ElseIf u = "Bar" Then
-                Text &= Format(v / 100, "0.00") & u & ","
+                Shown &= Format(v / 100, "0.00") & u & ","
             ElseIf u = "Psi" Then
-                Text &= Format(v * 0.145, "0.00") & u & ","
+                Shown &= Format(v * 0.145, "0.00") & u & ","
             Else
-                Text &= v & u & ","
+                Shown &= v & u & ","
             End If
         Next
-        LblV.Text = Text.TrimEnd(","c)
+        LblV.Text = Shown.TrimEnd(","c)
     End Sub
 #End Region
 

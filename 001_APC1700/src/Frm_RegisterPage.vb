@@ -28,9 +28,9 @@ Public Class Frm_RegisterPage
     Protected Sub AddRows(ByVal Block As APC1700RWConfig, ByVal First As Integer, ByVal Last As Integer, Optional ByVal Names As Type = Nothing)
         For i As Integer = First To Last
             Dim Row As New UserControl.EditConfig_ With {.CNumMax = 65535, .CNumMin = 0}
-            Dim Name As String = Nothing
-            If Names IsNot Nothing Then Name = [Enum].GetName(Names, i)
-            Row.CName = If(Name, CStr(Block.ConfigList(i).Address))
+            Dim Caption As String = Nothing
+            If Names IsNot Nothing Then Caption = [Enum].GetName(Names, i)
+            Row.CName = If(Caption, CStr(Block.ConfigList(i).Address))
             Rows.Controls.Add(Row)
             Edits.Add(New KeyValuePair(Of APC1700Config, UserControl.EditConfig_)(Block.ConfigList(i), Row))
         Next
