@@ -420,7 +420,7 @@ Public Class APC1700
     Public Overrides Sub MainWork_APC()
         ' Base work runs before the controller-specific step.
         MyBase.MainWork_APC()
-        MainFun_APC1700.MainWork_APC715N()
+        MainFun_APC1700.MainWork_APC1700()
     End Sub
     
     Overrides Function SaveFile(ByVal FileName As String) As Boolean

@@ -6,7 +6,7 @@ Module MainFun_APC1700
         Dim Page As Frm_Event = TryCast(DALDARA.Common.fr, Frm_Event)
         If Page IsNot Nothing Then Page.Button1.Enabled = True
     End Sub
-    Public Sub MainWork_APC715N()
+    Public Sub MainWork_APC1700()
         WorkNum += 1
         ' This check runs after the increment, so while WriteJZData is nonzero every pass runs
         ' Case 11 and all other cases wait until it is cleared.
