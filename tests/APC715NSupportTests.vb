@@ -35,7 +35,7 @@ Public Class APC715NSupportTests
     <Fact>
     Public Sub WriteConfigWritesThePasswordOnlyWhenAsked()
         Using New StandIn()
-            BigConfig_1200.ConfigList(3).IndataValue = 1234
+            BigConfig_1200.ConfigList(Config_1200.密码设置).IndataValue = 1234
             IFWriteContrPassword = False
             Assert.True(BigConfig_1200.WriteConfig(0, 10))
             Assert.True(ReadWriteData(DALDARA.Common.ModAddr, 3, 1203, 1))
@@ -54,14 +54,14 @@ Public Class APC715NSupportTests
             WorkNum = 1
             MainWork_APC715N()
             Assert.Equal(1500US, RealTimeData(0))
-            Assert.Equal(CUShort(NewFontVer), RealTimeData(171))
+            Assert.Equal(CUShort(NewFontVer), RealTimeData(JianKong.控制器软件版本))
         End Using
     End Sub
 
     <Fact>
     Public Sub PLCImageWrittenIsReadBack()
         Using New StandIn()
-            RealTimeData(171) = NewFontVer
+            RealTimeData(JianKong.控制器软件版本) = NewFontVer
             InitPLC()
             PLC_Count = 3
             For i = 0 To 47

@@ -141,7 +141,7 @@ Public Class MainWindow715NTests
         Register(1203, ContrPassword)
         ' Sensors 9 and 10 are ratio channels: a reading of 10.00 on coefficient 1000.
         For Each n In {8, 9}
-            Register(JianKongAddr + 128 + 2 * (n - 8), 1000)
+            Register(JianKongAddr + JianKong.传感器9电阻 + 2 * (n - 8), 1000)
             Register(CompanyJZAddr + 1 + n, 1000)
         Next
         Dim f = CType(Page("DataAdjust"), Frm_Calibrate_APC715)

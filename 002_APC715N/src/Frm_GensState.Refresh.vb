@@ -29,7 +29,7 @@ Partial Public Class Frm_GensState
             Else
                 ' A value of 15 or more in register 171 enables the two current readouts and the
                 ' bit-7 relay override further down. Below 15, all of them are hidden.
-                If RealTimeData(171) >= 15 Then
+                If RealTimeData(JianKong.控制器软件版本) >= 15 Then
                     Label27.Visible = BitDataN(BitData(0), 7)
                     Label28.Visible = True
                     Label30.Visible = True
@@ -517,7 +517,7 @@ Partial Public Class Frm_GensState
                 '再生自动
                 LedDisplayN1(Pic_state6, BitData(0), 8)
                 '继电器
-                If RealTimeData(171) >= 15 Then
+                If RealTimeData(JianKong.控制器软件版本) >= 15 Then
                     ' With bit 7 of BitData(0) set, the four relay images are forced on whatever
                     ' bits 11 and 10 hold. The same bit drives Label27 at the top. When register
                     ' 171 is below 15, bits 11 and 10 alone decide.

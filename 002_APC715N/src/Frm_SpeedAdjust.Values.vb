@@ -177,10 +177,10 @@ Partial Public Class Frm_SpeedAdjust
             Lbl_14.Text = (BigConfig_2400.ConfigList(24).ModValue) & "r/s"
 
             Try
-                ' Entries 26 to 32 are displayed only when RealTimeData(171) is at least 12. Below
+                ' Entries 26 to 32 are displayed only when RealTimeData(JianKong.控制器软件版本) is at least 12. Below
                 ' that, these labels are not touched and keep whatever text they last had, such as
                 ' "- - -" from a tick with a communication error.
-                If RealTimeData(171) >= 12 Then
+                If RealTimeData(JianKong.控制器软件版本) >= 12 Then
                     Label4.Text = Format(BigConfig_2400.ConfigList(26).ModValue / 100, "0.00") & "V"
                     Label5.Text = Format(BigConfig_2400.ConfigList(27).ModValue / 100, "0.00") & "V"
                     Label6.Text = Format(BigConfig_2400.ConfigList(28).ModValue / 100, "0.00") & "V"
@@ -203,10 +203,10 @@ Partial Public Class Frm_SpeedAdjust
 
             End Try
 
-            ' This is a second, higher threshold. A RealTimeData(171) value from 12 to 15 shows
+            ' This is a second, higher threshold. A RealTimeData(JianKong.控制器软件版本) value from 12 to 15 shows
             ' the throttle and potentiometer block above but leaves these multi-gun labels
             ' unchanged.
-            If RealTimeData(171) >= 16 Then
+            If RealTimeData(JianKong.控制器软件版本) >= 16 Then
                 Label14.Text = (BigConfig_2400.ConfigList(34).ModValue) & "kPa"
                 Label13.Text = (BigConfig_2400.ConfigList(35).ModValue) & "r/min"
 

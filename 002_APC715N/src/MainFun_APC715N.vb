@@ -162,7 +162,7 @@ Module MainFun_APC715N
                 End If
                 ZK.WriteChinese = False
                 Set_Config_string_Position()
-                If RealTimeData(171) >= NewFontVer Then
+                If RealTimeData(JianKong.控制器软件版本) >= NewFontVer Then
                     ZK.WriteZiKuFlag = False
                     ' Too many new glyphs: offer to clear the device's glyphs; the write runs again later.
                     If Len(ZK.NewZK_Str) > ZK.NewZk_MaxNum Then
@@ -215,7 +215,7 @@ Module MainFun_APC715N
                         Exit Select
                     End If
                 End If
-                If RealTimeData(171) >= NewFontVer AndAlso (Len(ZK.ByteNum) > 0 Or ZK.ReWriteZK) Then
+                If RealTimeData(JianKong.控制器软件版本) >= NewFontVer AndAlso (Len(ZK.ByteNum) > 0 Or ZK.ReWriteZK) Then
                     Common.ProgressBar.Value = 10
                     ' A failed glyph write is retried by the next settings write.
                     ZK.ReWriteZK = Not NewZK_Write()
@@ -301,7 +301,7 @@ Module MainFun_APC715N
             Case 14 ' language pack
                 If ComCmd.WriteClearFlash Or ComCmd.WriteChars Or Not ComCmd.WriteLangString Then Exit Select
                 WriteFlashString()
-                If RealTimeData(171) >= NewFontVer Then
+                If RealTimeData(JianKong.控制器软件版本) >= NewFontVer Then
                     If ZK.LangString_WriteZk Then
                         If Len(ZK.NewZK_Str) > ZK.NewZk_MaxNum Then
                             If Not ClearZK() Then
@@ -329,12 +329,12 @@ Module MainFun_APC715N
             Case 15 ' font check: the firmware version decides the glyph layout
                 If Not ComCmd.ReadUcode Then Exit Select
                 ComCmd.ReadUcode = False
-                If Not ReadWriteData(Common.ModAddr, 3, JianKongAddr + 171, 1, 0) Then
+                If Not ReadWriteData(Common.ModAddr, 3, JianKongAddr + JianKong.控制器软件版本, 1, 0) Then
                     WorkNum = 0
                     Exit Select
                 End If
-                RealTimeData(171) = InData(0)
-                If RealTimeData(171) >= NewFontVer Then
+                RealTimeData(JianKong.控制器软件版本) = InData(0)
+                If RealTimeData(JianKong.控制器软件版本) >= NewFontVer Then
                     If Not ReadUnicode() Then
                         WorkNum = 0
                         Exit Select
@@ -409,7 +409,7 @@ Module MainFun_APC715N
     ''' 20003, codes from 20004) into ZK. An all-0 or all-&amp;HFFFF list counts as empty.
     ''' </summary>
     Public Function ReadUnicode() As Boolean
-        If RealTimeData(171) < NewFontVer Then Return True
+        If RealTimeData(JianKong.控制器软件版本) < NewFontVer Then Return True
         If Not ReadWriteData(Common.ModAddr, 3, 15000, 1, 0) Then Return ReadFailed()
         If InData(0) > 0 Then
             ZK.FixZK_Num = InData(0)

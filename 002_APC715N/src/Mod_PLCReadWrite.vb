@@ -562,7 +562,7 @@ Module Mod_PLCReadWrite
             End Select
             Dim data_code() As Byte = CmdByte
             '数据存放        
-            If (FunNum = 9 Or FunNum = 10) And RealTimeData(171) >= NewFontVer Then
+            If (FunNum = 9 Or FunNum = 10) And RealTimeData(JianKong.控制器软件版本) >= NewFontVer Then
                 ReDim Data(10)
             Else
                 ReDim Data(xx - 1)
@@ -630,10 +630,10 @@ Module Mod_PLCReadWrite
             End Select
 
             ' Acknowledgement check: bytes 6 to 8 must be 02 55 AA. Over TCP, function 9
-            ' checks bytes 0 and 1 for 02 55 instead. When RealTimeData(171) is below
+            ' checks bytes 0 and 1 for 02 55 instead. When RealTimeData(JianKong.控制器软件版本) is below
             ' NewFontVer, replies to 9 and 10 are not checked at all.
             If FunNum = 9 Or FunNum = 10 Then
-                If RealTimeData(171) >= NewFontVer Then
+                If RealTimeData(JianKong.控制器软件版本) >= NewFontVer Then
                     If Common.ComStyle = 2 Then
                         If FunNum = 9 Then
                             If (Data(0) = &H2 And Data(1) = &H55) And FunNum = 9 Then

@@ -4,7 +4,7 @@ Imports DALDARA.PicDefine
 ''' <summary>
 ''' Converts labels between text and the controller's byte codes, and moves fonts, code tables, menu
 ''' text and pictures into flash. There are two encodings. The newer one is used when
-''' RealTimeData(171) &gt;= NewFontVer and the older one otherwise. Reading and writing a label must
+''' RealTimeData(JianKong.控制器软件版本) &gt;= NewFontVer and the older one otherwise. Reading and writing a label must
 ''' use the same one.
 ''' </summary>
 Module RWWords_APC715N
@@ -170,7 +170,7 @@ Module RWWords_APC715N
         Temp4 = str + String_Other + strLabel
         STRBuffer = ""
 
-        If RealTimeData(171) >= NewFontVer Then  '基于V5.00固件
+        If RealTimeData(JianKong.控制器软件版本) >= NewFontVer Then  '基于V5.00固件
             For I = 0 To 19
                 If PLC_Function_Data(N + I) >= &HFA Then
                     STRBuffer = STRBuffer + Mid$(ZK.FixZk_Str, (PLC_Function_Data(N + I) - &HFA) * 256 + PLC_Function_Data(N + I + 1) + 1, 1)
@@ -232,7 +232,7 @@ Module RWWords_APC715N
         Temp4 = str + String_Other + strLabel
         TempStr_Hex = ""
         If Len(tempStr) > 0 Then
-            If RealTimeData(171) >= NewFontVer Then   '基于V5.00固件+新版控制器
+            If RealTimeData(JianKong.控制器软件版本) >= NewFontVer Then   '基于V5.00固件+新版控制器
                 For I As Integer = 1 To Len(tempStr)
                     K = I
                     TempZK = Mid(tempStr, K, 1)
@@ -315,7 +315,7 @@ Module RWWords_APC715N
         Dim K As Integer
 
         str = ""
-        If RealTimeData(171) >= NewFontVer Then '基于V5.00固件
+        If RealTimeData(JianKong.控制器软件版本) >= NewFontVer Then '基于V5.00固件
             I = 0
             Do
                 TempAsc_Strt = RWcon.ConfigList(N + I).ModValue
@@ -500,7 +500,7 @@ Module RWWords_APC715N
         Dim temp_Asc2 As Short
         Dim temp_hexData As String
         If Len(inString) > 0 Then
-            If RealTimeData(171) >= NewFontVer Then  '基于V5.00固件
+            If RealTimeData(JianKong.控制器软件版本) >= NewFontVer Then  '基于V5.00固件
                 Temp_List = New List(Of Byte)
                 For Temp_Asc = 1 To Len(inString)
 
@@ -828,7 +828,7 @@ TCP:
                 MyPacketInfo = Buf
                 ReDim Buf(9)
 
-                If RealTimeData(171) >= NewFontVer Then '基于V5.00固件
+                If RealTimeData(JianKong.控制器软件版本) >= NewFontVer Then '基于V5.00固件
                     If FunNum = 11 Then
                         ReDim Output(7 + I_Last / 2 + 1)
                     Else
@@ -1477,7 +1477,7 @@ OutHere:
         Dim THZK As String
         ChineseStr = ""
         I = 0
-        If RealTimeData(171) >= NewFontVer Then '基于V5.00固件
+        If RealTimeData(JianKong.控制器软件版本) >= NewFontVer Then '基于V5.00固件
 
             ' Length is measured in Encoding.Default bytes, and each Russian_Str character raises
             ' the 20-byte limit by one.
