@@ -1,5 +1,5 @@
 ''' <summary>
-''' A stand-in for the controller device, which this machine lacks. Started as
+''' A stand-in for the controller device, to run the program and its tests without one. Started as
 ''' "mono ControllerStandIn.exe PORT [seedfile]", it listens on 127.0.0.1:PORT, takes one client
 ''' after another, and answers the program's frames as the device answers them on its serial line:
 ''' whole frames with the Modbus CRC (reflected &amp;HA001, start &amp;HFFFF, low byte first), each
