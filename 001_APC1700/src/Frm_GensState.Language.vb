@@ -9,8 +9,8 @@ Partial Public Class Frm_GensState
     ''' </summary>
     Private Sub Linguister()
 
-        ' Chinese_C selects the Simplified Chinese captions. The ElseIf below selects Traditional
-        ' Chinese for Chinese_T.
+        ' SimplifiedChinese selects the Simplified Chinese captions. The ElseIf below selects
+        ' Traditional Chinese for TraditionalChinese.
         If DALDARA.Common.Language = DALDARA.Common._Language.SimplifiedChinese Then
             GroupBox1.Text = "发动机信息"
             LblC_11.Text = "发动机转速"

@@ -314,10 +314,6 @@ Partial Public Class Frm_GensState
     ''' maintenance and alarm labels.
     ''' </summary>
     Private ConfigSensorStr(9) As String
-    ''' <summary>
-    ''' "InputStr(9) As String" declares the same one-dimensional String array type as the one
-    ''' above. The different placement of the parentheses changes nothing.
-    ''' </summary>
     Private InputStr(9) As String
     Private OutputStr(9) As String
     Private WHStr(4) As String
