@@ -34,15 +34,15 @@ Public Class Frm_GW
 
     Private Sub ReadValue()
         Try
-            ComboBox3.SelectedIndex = Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.油压信号来源).IndataValue
-            Me.CheckBox1.Checked = Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.回油过滤).IndataValue
+            ComboBox3.SelectedIndex = Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.管网压力信号来源).IndataValue
+            Me.CheckBox1.Checked = Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.开机返回使能).IndataValue
             ' Thresholds can be negative (minimum -9000), so this read conversion must stay paired
             ' with the Cuint16 used when writing.
-            Me.EditConfig_1.CValue = Common_APC715N.Cint16(Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.回油过滤阈值).IndataValue)
-            Me.EditConfig_2.CValue = Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.回油过滤延时).IndataValue
-            Me.CheckBox2.Checked = Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.油压过低警告).IndataValue
-            Me.EditConfig_3.CValue = Common_APC715N.Cint16(Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.油压过低警告阈值).IndataValue)
-            Me.EditConfig_5.CValue = Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.油压过低警告延时).IndataValue
+            Me.EditConfig_1.CValue = Common_APC715N.Cint16(Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.开机返回阈值或百分比).IndataValue)
+            Me.EditConfig_2.CValue = Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.开机返回延时值).IndataValue
+            Me.CheckBox2.Checked = Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.过低开机使能).IndataValue
+            Me.EditConfig_3.CValue = Common_APC715N.Cint16(Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.过低开机阈值或百分比).IndataValue)
+            Me.EditConfig_5.CValue = Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.过低开机延时值).IndataValue
             ' Called directly because setting SelectedIndex to the index it already holds raises
             ' no SelectedIndexChanged, and the unit scale must still match the loaded source.
             ComboBox3_SelectedIndexChanged(Nothing, Nothing)
@@ -52,14 +52,14 @@ Public Class Frm_GW
     End Sub
 
     Private Sub WriteValue()
-        Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.油压信号来源).IndataValue = ComboBox3.SelectedIndex
+        Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.管网压力信号来源).IndataValue = ComboBox3.SelectedIndex
         ' Check states are stored as 1 or 0.
-        Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.回油过滤).IndataValue = IIf(Me.CheckBox1.Checked, 1, 0)
-        Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.回油过滤阈值).IndataValue = Common_APC715N.Cuint16(Me.EditConfig_1.CValue)
-        Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.回油过滤延时).IndataValue = Me.EditConfig_2.CValue
-        Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.油压过低警告).IndataValue = IIf(Me.CheckBox2.Checked, 1, 0)
-        Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.油压过低警告阈值).IndataValue = Common_APC715N.Cuint16(Me.EditConfig_3.CValue)
-        Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.油压过低警告延时).IndataValue = Me.EditConfig_5.CValue
+        Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.开机返回使能).IndataValue = IIf(Me.CheckBox1.Checked, 1, 0)
+        Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.开机返回阈值或百分比).IndataValue = Common_APC715N.Cuint16(Me.EditConfig_1.CValue)
+        Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.开机返回延时值).IndataValue = Me.EditConfig_2.CValue
+        Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.过低开机使能).IndataValue = IIf(Me.CheckBox2.Checked, 1, 0)
+        Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.过低开机阈值或百分比).IndataValue = Common_APC715N.Cuint16(Me.EditConfig_3.CValue)
+        Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.过低开机延时值).IndataValue = Me.EditConfig_5.CValue
     End Sub
 
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged

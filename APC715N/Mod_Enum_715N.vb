@@ -1448,17 +1448,6 @@ Module Mod_Enum_715N
         空载压力高警告返回
         空载压力高警告延时
         总数
-        ''' <summary>
-        ''' Names the pipe-pressure page (Frm_GW) gives its registers: signal source, start
-        ''' return (on, threshold, delay) and start when too low (on, threshold, delay).
-        ''' </summary>
-        油压信号来源 = 管网压力信号来源
-        回油过滤 = 开机返回使能
-        回油过滤阈值 = 开机返回阈值或百分比
-        回油过滤延时 = 开机返回延时值
-        油压过低警告 = 过低开机使能
-        油压过低警告阈值 = 过低开机阈值或百分比
-        油压过低警告延时 = 过低开机延时值
     End Enum
 
     ''' <summary>
