@@ -445,7 +445,8 @@ Module RWWords_APC1700
                     UniCode = Mid(inString, Dp, 1)
 
                     '无符号类型则无负数
-                    If AscW(UniCode) >= &HFA Or Asc(UniCode) < 0 Then
+                    ' From &HF0 up, since string_Conversion_B reads such a byte as a lead byte.
+                    If AscW(UniCode) >= &HF0 Or Asc(UniCode) < 0 Then
                         Kp = InStr(ZK.FixZk_Str, UniCode, CompareMethod.Binary)
                         If Kp > 0 Then
                             ' A glyph code is stored high byte first in the list so it reads back
@@ -555,7 +556,9 @@ Module RWWords_APC1700
         Dim ByteL As Long
         Dim Ticks As Long
 
-        ' Com_Hold stays True for the whole transfer and is cleared only at OutP.
+        ' Com_Hold stays True for the whole transfer and is cleared only at OutP, where a port
+        ' that throws also ends it as a failure.
+        On Error GoTo OutP
         Common.Com_Hold = True
 
         While 1 '分包循环-----
@@ -877,6 +880,9 @@ Module RWWords_APC1700
                             Da = Now
                             If Da.Ticks - ByteL > 20000000 Then
                                 '超时退出
+                                ' A function 10 reply is not checked below, so a packet with no
+                                ' reply fails here.
+                                If FunNum = 10 Then GoTo OutP
                                 Exit While
                             End If
                             Application.DoEvents()
@@ -1014,6 +1020,8 @@ OutP:
         HasReadLen = 0
         TotalLen = ByteLen
         ' -------- 分包循环-----
+        ' A port that throws during the transfer ends it as a failure at OutP.
+        On Error GoTo OutP
         Common.Com_Hold = True
         While 1
             '----------------待发送的第ByteLen个字节-----------
@@ -1044,6 +1052,8 @@ OutP:
 
             While 1
                 ComCmd.WritePicture = False
+                ' Each packet must succeed on its own, as in ReadWriteZiKu.
+                ReadWritePic = False
                 If Common.Com_Err Then GoTo OutP
                 If Common.ComStyle = 2 Then
                     '如果是网络通讯
@@ -1292,9 +1302,9 @@ OutP:
 
             '--------------删除汉字数据-----------------------
             For Kp = 0 To 7 - 1
-                ' With more than 256 default glyphs the first three blocks are skipped: 3 × 2048 =
+                ' With 256 or more default glyphs the first three blocks are skipped: 3 × 2048 =
                 ' 6144 bytes, exactly 256 glyphs of 24 bytes each.
-                If ZK.StrDefaultNum > 256 And Kp < 3 Then
+                If ZK.StrDefaultNum >= 256 And Kp < 3 Then
                 Else
                     If ReadWriteZiKu(0, 9, &H803C800UL + 2048 * Kp, 1) = False Then
                         WorkNum = 0
@@ -1361,7 +1371,7 @@ OutP:
 
             '----------------------------------------------------------------------
             For Kp = 0 To 5 - 1
-                If ZK.StrDefaultNum > 256 And Kp < 3 Then
+                If ZK.StrDefaultNum >= 256 And Kp < 3 Then
                 Else
                     If ReadWriteZiKu(0, 9, &H803C800UL + 2048 * Kp, 2) = False Then
                         WorkNum = 0

@@ -73,6 +73,7 @@ Public Class DefinePage_HGM6100N
                     TableLayoutPanel1.Controls.Clear()
                     TableLayoutPanel1.Enabled = False
                     PnlAlarm.Visible = False
+                    PnlUserpage.Visible = True
                     PicNewPage.Visible = False
             End Select
 
@@ -133,8 +134,11 @@ Public Class DefinePage_HGM6100N
     Public Sub SetButtonVisible(Optional ByVal isShow As Boolean = False)
         ' The insert buttons appear only if another page fits. That means fewer than PageCount
         ' pages, or exactly PageCount pages with the placeholder last, since inserting removes the
-        ' placeholder. With isShow False, or on a placeholder, all four buttons are hidden.
+        ' placeholder. The move and close icons show on every page but the placeholder. With isShow
+        ' False, or on a placeholder, all four buttons are hidden.
         If isShow = True And Me.PageType <> Enum_PageType1.NewPage Then
+            PictureBox2.Visible = True
+            PictureBox3.Visible = True
             If Me.Parent.Controls.Count < UserPageDefine_HGM6100N.PageCount Then
                 PicLeftNew.Visible = True
                 PicRightNew.Visible = True

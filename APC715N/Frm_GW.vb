@@ -22,8 +22,8 @@ Public Class Frm_GW
 
     Private Sub Frm_Sensor_Oil_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Linguister()
-        ' Items must be added before ReadValue, since setting SelectedIndex beyond the list throws
-        ' and only a message box reports it.
+        ' Items must be added before ReadValue. A stored source outside the list leaves the combo
+        ' empty, and WriteValue then keeps the stored source.
         Common_APC715N.AddComboItem(ComboBox3, ParaSet_APC715N.SensorSelect_C, ParaSet_APC715N.SensorSelect_TW, ParaSet_APC715N.SensorSelect_E, Nothing, Nothing)
         ReadValue()
     End Sub
@@ -34,7 +34,7 @@ Public Class Frm_GW
 
     Private Sub ReadValue()
         Try
-            ComboBox3.SelectedIndex = Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.管网压力信号来源).IndataValue
+            ComboBox3.SelectedIndex = IIf(Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.管网压力信号来源).IndataValue < ComboBox3.Items.Count, Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.管网压力信号来源).IndataValue, -1)
             Me.CheckBox1.Checked = Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.开机返回使能).IndataValue
             ' Thresholds can be negative (minimum -9000), so this read conversion must stay paired
             ' with the Cuint16 used when writing.
@@ -52,7 +52,7 @@ Public Class Frm_GW
     End Sub
 
     Private Sub WriteValue()
-        Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.管网压力信号来源).IndataValue = ComboBox3.SelectedIndex
+        If ComboBox3.SelectedIndex >= 0 Then Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.管网压力信号来源).IndataValue = ComboBox3.SelectedIndex
         ' Check states are stored as 1 or 0.
         Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.开机返回使能).IndataValue = IIf(Me.CheckBox1.Checked, 1, 0)
         Define_APC715N.BigConfig_1400.ConfigList(Mod_Enum_715N.Config_1400.开机返回阈值或百分比).IndataValue = Common_APC715N.Cuint16(Me.EditConfig_1.CValue)

@@ -28,9 +28,9 @@ Public Class Frm_Level
     Private Sub ReadValue()
         Try
             ' Indices 528 to 532 must match those in WriteValue. The combo items are added in Load
-            ' before this runs, so a stored index outside the list throws, and the remaining
-            ' fields are not loaded.
-            ComboBox3.SelectedIndex = Define_APC715N.BigConfig_1400.ConfigList(528).IndataValue
+            ' before this runs. A stored index outside the list leaves the combo empty, and
+            ' WriteValue then keeps the stored index.
+            ComboBox3.SelectedIndex = IIf(Define_APC715N.BigConfig_1400.ConfigList(528).IndataValue < ComboBox3.Items.Count, Define_APC715N.BigConfig_1400.ConfigList(528).IndataValue, -1)
 
             CheckBox2.Checked = Define_APC715N.BigConfig_1400.ConfigList(529).IndataValue
             EditConfig_4.CValue = Define_APC715N.BigConfig_1400.ConfigList(530).IndataValue
@@ -43,7 +43,7 @@ Public Class Frm_Level
     End Sub
 
     Private Sub WriteValue()
-        Define_APC715N.BigConfig_1400.ConfigList(528).IndataValue = ComboBox3.SelectedIndex()
+        If ComboBox3.SelectedIndex >= 0 Then Define_APC715N.BigConfig_1400.ConfigList(528).IndataValue = ComboBox3.SelectedIndex()
 
         ' The pump output is stored as 1 or 0. ReadValue turns it back into Checked.
         Define_APC715N.BigConfig_1400.ConfigList(529).IndataValue = IIf(CheckBox2.Checked, 1, 0)

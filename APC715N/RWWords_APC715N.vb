@@ -292,7 +292,8 @@ Module RWWords_APC715N
             End If
 
             ' Every piece is two or four hex digits, so the length is even and Len / 2 is whole.
-            For I As Integer = 0 To Len(TempStr_Hex) / 2 - 1
+            ' Bytes past the twentieth are dropped, as in string_Conversion_A.
+            For I As Integer = 0 To Math.Min(Len(TempStr_Hex) / 2, 20) - 1
                 PLC_Function_Data(Index + I) = Val("&H" + (Microsoft.VisualBasic.Mid(TempStr_Hex, I * 2 + 1, 2)))
             Next
             For I As Integer = Len(TempStr_Hex) / 2 To 19
@@ -512,12 +513,13 @@ Module RWWords_APC715N
                         Temp_List.Add(CByte(Temp_Throw))
 
                     Else
-                        ' Characters from &HFA up, or double-byte in the system code page, become
-                        ' two bytes. The value is 64000 (&HFA00) plus the position less one if the
+                        ' Characters from &HF0 up, or double-byte in the system code page, become
+                        ' two bytes, since string_Conversion_B reads a byte from &HF0 up as a lead
+                        ' byte. The value is 64000 (&HFA00) plus the position less one if the
                         ' character is in ZK.FixZk_Str. Otherwise it is 61440 (&HF000) plus the
                         ' position less one if it is in ZK.NewZK_Str. Example: position 6 in
                         ' ZK.FixZk_Str gives bytes &HFA, &H05.
-                        If AscW(Temp_Str) >= &HFA Or Asc(Temp_Str) < 0 Then
+                        If AscW(Temp_Str) >= &HF0 Or Asc(Temp_Str) < 0 Then
                             Temp_Num = InStr((ZK.FixZk_Str), Temp_Str, CompareMethod.Binary)
                             If Temp_Num > 0 Then
                                 Temp_Throw = (64000 + Temp_Num - 1).ToString
@@ -647,10 +649,11 @@ Module RWWords_APC715N
         Dim EndTime As Long
         Dim zk_ycode As UInt16 = 240
         ReDim Output(9)
-        ' Com_Hold stays True for the whole transfer and is cleared at OutHere. An exception
-        ' thrown outside the progress Try leaves the method with Com_Hold still set.
+        ' Com_Hold stays True for the whole transfer and is cleared at OutHere. A port that
+        ' throws during the transfer ends it as a failure there too.
         Com_Hold = True
 
+        Try
         Do
             Try
                 ' Progress errors are swallowed so that a value outside the bar's range never
@@ -1003,6 +1006,9 @@ TCP:
 
                             EndTime = Now.Ticks
                             If EndTime - StartTime > 20000000 Then
+                                ' A FunNum 10 reply is not checked below, so a chunk with no
+                                ' reply fails here.
+                                If FunNum = 10 Then GoTo OutHere
                                 Exit Do
                             End If
 
@@ -1116,6 +1122,9 @@ TCP:
             End If
 
         Loop
+        Catch
+            SendFlag = False
+        End Try
 OutHere:
         If SendFlag = False Then
             ComData_Err = True
@@ -1155,6 +1164,8 @@ OutHere:
         Dim DataOffset As Integer = 0
         Dim BarLastValue As UInt16 = 0
         TmpByteLen = ByteLen
+        ' A port that throws during the transfer ends it as a failure at OutHere.
+        On Error GoTo OutHere
         Com_Hold = True
         Do
             If ComCmd.WritePicture = True Then
@@ -1189,6 +1200,8 @@ OutHere:
 
             Do
                 ComCmd.WritePicture = False
+                ' Each chunk must succeed on its own, as in ReadWriteZiKu.
+                SendFlag = False
                 If Com_Err = True Then
 
                     GoTo OutHere
@@ -1837,12 +1850,12 @@ OutHere:
 
                 Exit Sub
             End If
-            ' These are seven 2048-byte pages from &H803C800. With ZK.StrDefaultNum above 256 the
-            ' first three are skipped: 3 * 2048 = &H1800 puts the first handled page at &H803E000,
-            ' where WriteFlashZK then starts. The last page, &H803C800 + 6 * 2048, is &H803F800,
-            ' the same page handled below.
+            ' These are seven 2048-byte pages from &H803C800. With ZK.StrDefaultNum at 256 or more
+            ' the first three are skipped: 3 * 2048 = &H1800 puts the first handled page at
+            ' &H803E000, where WriteFlashZK then starts. The last page, &H803C800 + 6 * 2048, is
+            ' &H803F800, the same page handled below.
             For I = 0 To 6
-                If ((ZK.StrDefaultNum > 256) And (I < 3)) Then
+                If ((ZK.StrDefaultNum >= 256) And (I < 3)) Then
                 Else
                     If ReadWriteZiKu(0, 9, &H803C800 + 2048 * I, 1) = False Then
                         WorkNum = 0
@@ -1923,7 +1936,7 @@ OutHere:
             ' Five pages from &H803C800 get length 2, with the first three skipped under the same
             ' rule as above.
             For I = 0 To 4
-                If ((ZK.StrDefaultNum > 256) And (I < 3)) Then
+                If ((ZK.StrDefaultNum >= 256) And (I < 3)) Then
                 Else
                     If ReadWriteZiKu(0, 9, &H803C800 + 2048 * I, 2) = False Then
                         WorkNum = 0

@@ -47,9 +47,15 @@ Public Class MainWindow715NTests
     <Fact>
     Public Sub ReadSettingsBringsTheControllerValuesIntoTheBlocks()
         Register(1201, 7)
+        Register(BigConfig_1400.ConfigList(528).Address, 11)
+        Register(BigConfig_1400.ConfigList(530).Address, 30)
         Common.ComCmd.RConfig = True
         RunUntil(Function() Not Common.ComCmd.RConfig AndAlso Common.ReadWriteFlag)
         Assert.Equal(7, CInt(BigConfig_1200.ConfigList(1).IndataValue))
+        ' A signal source outside the level page's list leaves the pump settings shown and kept.
+        Assert.Equal(30, CInt(CType(Page("Oil Level"), Frm_Level).EditConfig_4.CValue))
+        Page("Module")
+        Assert.Equal({11, 30}, {CInt(BigConfig_1400.ConfigList(528).IndataValue), CInt(BigConfig_1400.ConfigList(530).IndataValue)})
     End Sub
 
     <Fact>
@@ -97,6 +103,7 @@ Public Class MainWindow715NTests
 
     <Fact>
     Public Sub PanelKeySendsItsRemoteCommand()
+        Register(JianKongAddr + JianKong.发动机状态, 0)
         Dim f = CType(Page("Remote Control"), Frm_Panel)
         GetType(Frm_Panel).GetMethod("Label4_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.Label1, EventArgs.Empty})
         Assert.Equal(2, Common.ComCmd.RemoteControl)
@@ -191,12 +198,15 @@ Public Class MainWindow715NTests
         InitPLC()
         PLC_Count = 1
         PLC_Logic_Data(0, 0) = 9
+        ' A function label past its 20 bytes leaves the next function's bytes alone.
+        Config_string.函数1显示字符串 = New String("F"c, 25)
         Unchanged()
         f.BtnWrite.PerformClick()
         RunUntil(Function() Not Common.ComCmd.WConfig)
         PLC_Logic_Data(0, 0) = 0
         f.BtnRead.PerformClick()
         Assert.StartsWith("001: 09", f.ListBox2.Items(0))
+        Assert.Equal(0, CInt(PLC_Function_Data(30)))
     End Sub
 
     <Fact>
@@ -205,10 +215,19 @@ Public Class MainWindow715NTests
         Dim Row1 As Integer = BigConfig_1200.ConfigList(14).Address
         Register(Row1, &H600)
         Register(Row1 + 1, &H700)
+        Register(BigConfig_1200.ConfigList(20).Address, &HFE00)
         Dim f = CType(Page("UserPage"), Frm_UserPage_HGM6100N)
         Common.ComCmd.RConfig = True
         RunUntil(Function() Not Common.ComCmd.RConfig)
-        Dim Rows = CType(f.FlowLayoutPanel2.Controls(0), DefinePage_HGM6100N).TableLayoutPanel1
+        Dim Pages = f.FlowLayoutPanel2.Controls
+        ' The second page is a full user page, and the page under the pointer shows its move and
+        ' close icons, also when the pointer comes back from another page.
+        Assert.True(CType(Pages(1), DefinePage_HGM6100N).PnlUserpage.Visible)
+        For Each i In {0, 1, 0}
+            CType(Pages(i), DefinePage_HGM6100N).MouseEnter_Define()
+        Next
+        Assert.True(CType(Pages(0), DefinePage_HGM6100N).PictureBox3.Visible)
+        Dim Rows = CType(Pages(0), DefinePage_HGM6100N).TableLayoutPanel1
         CType(Rows.GetControlFromPosition(0, 0), DefineRow_HGM6100N).DeleteMe()
         Answer = DialogResult.Yes
         Window.Menu_WriteConfig.PerformClick()
@@ -246,6 +265,7 @@ Public Class MainWindow715NTests
     Public Sub CustomLabelIsWrittenAndReadBack()
         Register(1203, ContrPassword)
         Config_string.传感器3字符串 = "Tank"
+        Config_string.传感器2字符串 = "Tönk"
         Unchanged()
         Common.ComCmd.WConfig = True
         RunUntil(Function() Not Common.ComCmd.WConfig)
@@ -253,6 +273,7 @@ Public Class MainWindow715NTests
         Common.ComCmd.RConfig = True
         RunUntil(Function() Not Common.ComCmd.RConfig)
         Assert.Equal("Tank", Config_string.传感器3字符串)
+        Assert.Equal("Tönk", Config_string.传感器2字符串)
     End Sub
 
     <Fact>
@@ -264,6 +285,15 @@ Public Class MainWindow715NTests
         readzkList.Clear()
         Assert.True(ReadWriteZiKu(0, 11, &H8037000, 8))
         Assert.Equal(New Byte() {1, 2, &HA0, &HFF}, readzkList.ToArray())
+        ' A serial port that throws ends the transfer as a failure and frees the link.
+        Dim Style As Integer = Common.ComStyle
+        Common.ComStyle = 1
+        Try
+            Assert.False(ReadWriteZiKu(0, 11, &H8037000, 8))
+        Finally
+            Common.ComStyle = Style
+        End Try
+        Assert.False(Common.Com_Hold)
     End Sub
 
     <Fact>
